@@ -39,7 +39,7 @@ Partial Public Class CLFVEBOLL
                 ' default.
                 If PDB_TipoBFImb = "0" Then PDB_TipoBFImb = "40"
                 PDB_LogControlloVuoti = oCldBoll.GetSettingBusDitt(strDittaCorrente, "BSVEBOLL", "Opzioni", ".", "PDB_LogControlloVuoti", "", " ", "0")
-                oCldBoll.PDB_LogControlloVuoti = PDB_LogControlloVuoti
+                oClhBoll.PDB_LogControlloVuoti = PDB_LogControlloVuoti
                 PDB_SerieDraftEAD = oCldBoll.GetSettingBusDitt(strDittaCorrente, "BSVEBOLL", "Opzioni", ".", "PDB_SerieDraftEAD", "", " ", "")
                 PDB_TracciatoFase4EAD = oCldBoll.GetSettingBusDitt(strDittaCorrente, "BSVEBOLL", "Opzioni", ".", "PDB_TracciatoFase4EAD", "", " ", "P")
                 PDB_ElencoUMScatole = oCldBoll.GetSettingBusDitt(strDittaCorrente, "BS15TELE", "Opzioni", ".", "UMCartoneScatola", "", " ", "")

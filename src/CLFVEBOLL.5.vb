@@ -7,7 +7,6 @@ Imports SytaVan.CLN__STD
 '--------------------------------------------------------------------------------
 Partial Public Class CLFVEBOLL : Inherits CLEVEBOLL
     '--------------------------------------------------------------------------------------
-    Public Property oClhBoll As CLHVEBOLL
 
 
     ''' <summary>

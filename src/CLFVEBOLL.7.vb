@@ -410,7 +410,7 @@ Partial Public Class CLFVEBOLL
     Public Overridable Overloads Function SalvaRifARC(ByVal strTipoDoc As String, ByVal nAnno As Int32, ByVal strSerie As String, ByVal lNumdoc As Int32, ByVal strNumeroARC As String) As Boolean
         SalvaRifARC = True
         Try
-            SalvaRifARC = oCldBoll.SalvaRifARC(strDittaCorrente, strTipoDoc, nAnno, strSerie, lNumdoc, strNumeroARC)
+            SalvaRifARC = oClhBoll.SalvaRifARC(strDittaCorrente, strTipoDoc, nAnno, strSerie, lNumdoc, strNumeroARC)
         Catch ex As Exception
             GestErr(ex, Me, "")
             ' Any exception reports False. Otherwise the result is what oCldBoll returns.

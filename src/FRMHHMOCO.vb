@@ -6,7 +6,7 @@ Partial Public Class FRMHHMOCO
     '
     ' Dichiarazione variabili
     '
-    Public oCleBoll As CLEVEBOLL
+    Public oCleBoll As CLFVEBOLL
     Public oCallParams As CLE__CLDP
 
     Public ds As New DataSet

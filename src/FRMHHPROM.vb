@@ -8,7 +8,7 @@ Option Explicit On
 Partial Public Class FRMHHPROM
     Inherits FRM__CHIL
     ''--- Variabili utilizzate dal controller
-    Public Shadows oCleBoll As CLEVEBOLL
+    Public Shadows oCleBoll As CLFVEBOLL
     ''--- Variabili utilizzate dall'interfaccia grafica
     Public Shadows oCallParams As CLE__CLDP
     Public ds As New DataSet

@@ -1,7 +1,7 @@
 Partial Public Class FRMHHRICA
     Inherits FRM__CHIL
 
-    Public oCleBoll As CLEVEBOLL
+    Public oCleBoll As CLFVEBOLL
     Public oCallParams As CLE__CLDP
     Public ds As DataSet = New DataSet
     Public dcPromo As BindingSource = New BindingSource

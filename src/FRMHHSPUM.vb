@@ -15,7 +15,7 @@ Imports System.Windows.Forms
 Imports SytaVan.CLE__CLDP.enum_campi_zoom
 Partial Public Class FRMHHSPUM
     Inherits FRM__CHIL
-    Public oCleBoll As CLEVEBOLL
+    Public oCleBoll As CLFVEBOLL
     Public oCallParams As CLE__CLDP
 
     'DataSetPerSalvataggio

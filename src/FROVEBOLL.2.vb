@@ -25,7 +25,7 @@ Partial Public Class FROVEBOLL
       '------------------------------------------------------------------
       ' BOLLA
       '------------------------------------------------------------------
-      cePageEAD.NTSSetParam(oMenu, "EAD", "BNVEBOLL")
+      cePageEAD.NTSSetParam(oMenu, "EAD", "BNVEBOLL", New CLE__CLDP)
 
 
       AddHandler cePageEAD.EseguiEADRiserva, AddressOf cePageEAD_EseguiEADRiserva
@@ -33,7 +33,7 @@ Partial Public Class FROVEBOLL
       AddHandler cePageEAD.EseguiInvioEADReale, AddressOf cePageEAD_EseguiInvioEADReale
       AddHandler cePageEAD.EseguiEADAggiornaCliente, AddressOf cePageEAD_EseguiEADAggiornaCliente
 
-      cePageCMR.NTSSetParam(oMenu, "CMR", "BNVEBOLL")
+      cePageCMR.NTSSetParam(oMenu, "CMR", "BNVEBOLL", New CLE__CLDP)
       Dim Par1 As New CLE__CLDP
       Par1.ctlPar1 = oCleBoll
       ' The Vuoti page receives the document business object through Par1.ctlPar1.

@@ -9,7 +9,6 @@ Imports DevExpress.XtraBars
 Partial Public Class FROVEBOLL
     Inherits FRMVEBOLL
 
-    Property oClfBoll As CLFVEBOLL
 
     ''' <summary>
     ''' Gestisce gli eventi generati dall'entity, indicati nella proprieta' TipoEvento.
@@ -178,6 +177,36 @@ Partial Public Class FROVEBOLL
             GestErr(ex, Me, "")
         End Try
 
+    End Sub
+
+    ''' <summary>
+    ''' Shows the document's 60 empties slots (TESTAC) on the Vuoti page: container, description,
+    ''' previous, delivered and returned quantity, balance (previous + delivered - returned) and
+    ''' their values at the slot's price.
+    ''' </summary>
+    Overridable Sub PDB_VisualizzaCastellettoVuoti()
+        Try
+            If CType(oCleBoll, CLEMGDOCU).dttETC Is Nothing OrElse CType(oCleBoll, CLEMGDOCU).dttETC.Rows.Count = 0 Then Exit Sub
+            Dim rw As DataRow = CType(oCleBoll, CLEMGDOCU).dttETC.Rows(0)
+            For i As Integer = 1 To 60
+                Dim dPrec As Decimal = NTSCDec(rw("tm_hhprecvuoto" & i))
+                Dim dCons As Decimal = NTSCDec(rw("tm_hhconsvuoto" & i))
+                Dim dResi As Decimal = NTSCDec(rw("tm_hhresovuoto" & i))
+                Dim dPrezzo As Decimal = NTSCDec(rw("tm_hhprzvuoto" & i))
+                cePageVuoti.Controls.Find("lbTm_hhvuoto" & i, True)(0).Text = NTSCStr(rw("tm_hhvuoto" & i))
+                cePageVuoti.Controls.Find("lbTm_hhdesvuoto" & i, True)(0).Text = NTSCStr(rw("tm_hhdesvuoto" & i))
+                cePageVuoti.Controls.Find("lbTm_hhprecvuoto" & i, True)(0).Text = dPrec.ToString(oApp.FormatQta)
+                cePageVuoti.Controls.Find("lbTm_hhconsvuoto" & i, True)(0).Text = dCons.ToString(oApp.FormatQta)
+                cePageVuoti.Controls.Find("edTm_hhresovuoto" & i, True)(0).Text = dResi.ToString("0.###")
+                cePageVuoti.Controls.Find("lbXx_saldoQ" & i, True)(0).Text = (dPrec + dCons - dResi).ToString(oApp.FormatQta)
+                cePageVuoti.Controls.Find("lbXx_precedentiV" & i, True)(0).Text = (dPrec * dPrezzo).ToString(oApp.FormatImporti)
+                cePageVuoti.Controls.Find("lbXx_consegnatiV" & i, True)(0).Text = (dCons * dPrezzo).ToString(oApp.FormatImporti)
+                cePageVuoti.Controls.Find("lbXx_resiV" & i, True)(0).Text = (dResi * dPrezzo).ToString(oApp.FormatImporti)
+                cePageVuoti.Controls.Find("lbXx_saldoV" & i, True)(0).Text = ((dPrec + dCons - dResi) * dPrezzo).ToString(oApp.FormatImporti)
+            Next
+        Catch ex As Exception
+            GestErr(ex, Me, "")
+        End Try
     End Sub
 
     Overridable Sub PDB_StampaSpumanti(ByVal nDestin As Integer, ByVal CausaleScarico As Integer, ByVal OraOperazione As String, ByVal Metodo As String, ByVal TotaleLitri As Decimal, ByVal TotaleGradi As Decimal, _

@@ -59,7 +59,7 @@ Partial Public Class FROVESCAL
     ''' Runs on every entry into the lines grid and hides the register flag and MCR batch columns
     ''' again, so their designer setting of Visible = True holds only until then.
     ''' </summary>
-    Public Overridable Sub grRighe_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Public Overridable Sub grRighe_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles grRighe.Enter
 
         ec_hhstarimb.Visible = False
 

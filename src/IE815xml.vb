@@ -269,7 +269,7 @@ Public Class IE815xml
         If datain = DateTime.MinValue Then
             Return ""
         End If
-        Return Format(Year(datain), "0000") + Format(Month(datain), "00") + Format(Day(datain), "00")
+        Return Format(Year(datain), "0000") + Format(Month(datain), "00") + Format(DateAndTime.Day(datain), "00")
     End Function
     ''' <summary>
     ''' Only the time of day is used: two digits each for hour (0-23), minute and second.

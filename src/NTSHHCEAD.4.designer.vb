@@ -1,5 +1,5 @@
 Partial Class NTSHHCEAD
-    Inherits SytaVan.SOLNONEXUserControl
+    Inherits SytaVan.NTSUserControl
 
     'NOTA: la procedura che segue è richiesta da Progettazione Windows Form
     'Può essere modificata in Progettazione Windows Form.  
@@ -7,108 +7,108 @@ Partial Class NTSHHCEAD
     <System.Diagnostics.DebuggerStepThrough()>
     Public Overridable Sub InitializeComponent()
         Dim resources As ComponentModel.ComponentResourceManager = New ComponentModel.ComponentResourceManager(GetType(NTSHHCEAD))
-        Me.PN15GEAD = New SytaVan.SOLNONEXPanel()
-        Me.FLP15GEAD = New SytaVan.SOLNONEXFlowLayoutPanel()
-        Me.fmEADRiferimento = New SytaVan.SOLNONEXGroupBox()
-        Me.cmdEADRiserva = New SytaVan.SOLNONEXButton()
-        Me.cmdEADRileggiCliente = New SytaVan.SOLNONEXButton()
-        Me.cmdInvioEADReale = New SytaVan.SOLNONEXButton()
-        Me.cmdInvioEADProva = New SytaVan.SOLNONEXButton()
-        Me.lbEt_hhdaa = New SytaVan.SOLNONEXLabel()
-        Me.lbAn_hhtipodestinazione = New SytaVan.SOLNONEXLabel()
-        Me.edxx_hhdatfat = New SytaVan.SOLNONEXTextBoxData()
-        Me.lbAn_hhtipomessaggio = New SytaVan.SOLNONEXLabel()
-        Me.edxx_hhnumfat = New SytaVan.SOLNONEXTextBoxStr()
-        Me.lbAn_hhcertificatoesenzione = New SytaVan.SOLNONEXLabel()
-        Me.lbxx_hhdatfat = New SytaVan.SOLNONEXLabel()
-        Me.edEt_hhdaa = New SytaVan.SOLNONEXTextBoxStr()
-        Me.lbxx_hhnumfat = New SytaVan.SOLNONEXLabel()
-        Me.lbxx_hhnumeroarc = New SytaVan.SOLNONEXLabel()
-        Me.cbAn_hhtipodestinazione = New SytaVan.SOLNONEXComboBox()
-        Me.cbAn_hhtipomessaggio = New SytaVan.SOLNONEXComboBox()
-        Me.edAn_hhcertificatoesenzione = New SytaVan.SOLNONEXTextBoxStr()
-        Me.edxx_hhnumeroarc = New SytaVan.SOLNONEXTextBoxStr()
-        Me.fmEADDestinatario = New SytaVan.SOLNONEXGroupBox()
-        Me.lbDestinatarioStato = New SytaVan.SOLNONEXLabel()
-        Me.edDestinatarioStato = New SytaVan.SOLNONEXTextBoxStr()
-        Me.lbxx_DestinatarioStato = New SytaVan.SOLNONEXLabel()
-        Me.edDestinatarioNumeroCivico = New SytaVan.SOLNONEXTextBoxStr()
-        Me.cbDestinatarioLinguaDescrizioni = New SytaVan.SOLNONEXComboBox()
-        Me.edDestinatarioCitta = New SytaVan.SOLNONEXTextBoxStr()
-        Me.edDestinatarioCap = New SytaVan.SOLNONEXTextBoxStr()
-        Me.edDestinatarioIndirizzo = New SytaVan.SOLNONEXTextBoxStr()
-        Me.lbDestinatarioCitta = New SytaVan.SOLNONEXLabel()
-        Me.lbDestinatarioNumeroCivico = New SytaVan.SOLNONEXLabel()
-        Me.lbDestinatarioLinguaDescrizioni = New SytaVan.SOLNONEXLabel()
-        Me.lbDestinatarioCap = New SytaVan.SOLNONEXLabel()
-        Me.lbDestinatarioIndirizzo = New SytaVan.SOLNONEXLabel()
-        Me.edDestinatarioDenominazione = New SytaVan.SOLNONEXTextBoxStr()
-        Me.lbDestinatarioDenominazione = New SytaVan.SOLNONEXLabel()
-        Me.lbAn_hhaccisa = New SytaVan.SOLNONEXLabel()
-        Me.lbAn_hhufficiodestinazione = New SytaVan.SOLNONEXLabel()
-        Me.lbAn_hhstatoaccisa = New SytaVan.SOLNONEXLabel()
-        Me.edAn_hhaccisa = New SytaVan.SOLNONEXTextBoxStr()
-        Me.edAn_hhufficiodestinazione = New SytaVan.SOLNONEXTextBoxStr()
-        Me.edAn_hhstatoaccisa = New SytaVan.SOLNONEXTextBoxStr()
-        Me.lbXx_hhstatoaccisa = New SytaVan.SOLNONEXLabel()
-        Me.fmEADLuogoDestinazione = New SytaVan.SOLNONEXGroupBox()
-        Me.lbLuogoDestinazioneStato = New SytaVan.SOLNONEXLabel()
-        Me.edLuogoDestinazioneStato = New SytaVan.SOLNONEXTextBoxStr()
-        Me.lbxx_LuogoDestinazioneStato = New SytaVan.SOLNONEXLabel()
-        Me.cbLuogoDestinazioneLinguaDescrizioni = New SytaVan.SOLNONEXComboBox()
-        Me.edLuogoDestinazioneCitta = New SytaVan.SOLNONEXTextBoxStr()
-        Me.edLuogoDestinazioneCap = New SytaVan.SOLNONEXTextBoxStr()
-        Me.edLuogoDestinazioneNumeroCivico = New SytaVan.SOLNONEXTextBoxStr()
-        Me.edLuogoDestinazioneIndirizzo = New SytaVan.SOLNONEXTextBoxStr()
-        Me.lbLuogoDestinazioneCitta = New SytaVan.SOLNONEXLabel()
-        Me.lbLuogoDestinazioneNumeroCivico = New SytaVan.SOLNONEXLabel()
-        Me.lbLuogoDestinazioneLinguaDescrizioni = New SytaVan.SOLNONEXLabel()
-        Me.lbLuogoDestinazioneCap = New SytaVan.SOLNONEXLabel()
-        Me.lbLuogoDestinazioneIndirizzo = New SytaVan.SOLNONEXLabel()
-        Me.edLuogoDestinazioneDenominazione = New SytaVan.SOLNONEXTextBoxStr()
-        Me.lbLuogoDestinazioneDenominazione = New SytaVan.SOLNONEXLabel()
-        Me.edAn_hhaccisa2 = New SytaVan.SOLNONEXTextBoxStr()
-        Me.lbAn_hhaccisa2 = New SytaVan.SOLNONEXLabel()
-        Me.fmEADTrasporto = New SytaVan.SOLNONEXGroupBox()
-        Me.edxx_hhduratatrasporto = New SytaVan.SOLNONEXTextBoxNum()
-        Me.lbxx_hhresponsabile = New SytaVan.SOLNONEXLabel()
-        Me.cbxx_hhresponsabile = New SytaVan.SOLNONEXComboBox()
-        Me.lbxx_hhumtrasporto = New SytaVan.SOLNONEXLabel()
-        Me.cbxx_hhumtrasporto = New SytaVan.SOLNONEXComboBox()
-        Me.lbxx_hhduratatrasporto = New SytaVan.SOLNONEXLabel()
-        Me.lbxx_hhtrasportomod = New SytaVan.SOLNONEXLabel()
-        Me.cbxx_hhtrasportomod = New SytaVan.SOLNONEXComboBox()
-        Me.lbxx_hhtrasportounita = New SytaVan.SOLNONEXLabel()
-        Me.cbxx_hhtrasportounita = New SytaVan.SOLNONEXComboBox()
-        Me.lbxx_hhtrasportotarga = New SytaVan.SOLNONEXLabel()
-        Me.edxx_hhtrasportotarga = New SytaVan.SOLNONEXTextBoxStr()
-        Me.lbxx_hhtipologiaspeditore = New SytaVan.SOLNONEXLabel()
-        Me.cbxx_hhtipologiaspeditore = New SytaVan.SOLNONEXComboBox()
-        Me.cbxx_hhtrasportoinfolingua = New SytaVan.SOLNONEXComboBox()
-        Me.edxx_hhtrasportoinfo = New SytaVan.SOLNONEXTextBoxStr()
-        Me.lbxx_hhtrasportoinfolingua = New SytaVan.SOLNONEXLabel()
-        Me.lbxx_hhtrasportoinfo = New SytaVan.SOLNONEXLabel()
-        Me.fmEADTrasportatore = New SytaVan.SOLNONEXGroupBox()
-        Me.lbxx_hhtrasportopiva = New SytaVan.SOLNONEXLabel()
-        Me.edxx_hhtrasportopiva = New SytaVan.SOLNONEXTextBoxStr()
-        Me.lbxx_hhtrasportodenominazione = New SytaVan.SOLNONEXLabel()
-        Me.edxx_hhtrasportodenominazione = New SytaVan.SOLNONEXTextBoxStr()
-        Me.lbxx_hhtrasportoindirizzo = New SytaVan.SOLNONEXLabel()
-        Me.edxx_hhtrasportoindirizzo = New SytaVan.SOLNONEXTextBoxStr()
-        Me.lbxx_hhtrasportoncivico = New SytaVan.SOLNONEXLabel()
-        Me.edxx_hhtrasportoncivico = New SytaVan.SOLNONEXTextBoxStr()
-        Me.lbxx_hhtrasportocap = New SytaVan.SOLNONEXLabel()
-        Me.edxx_hhtrasportocap = New SytaVan.SOLNONEXTextBoxStr()
-        Me.lbxx_hhtrasportocitta = New SytaVan.SOLNONEXLabel()
-        Me.edxx_hhtrasportocitta = New SytaVan.SOLNONEXTextBoxStr()
-        Me.lbxx_hhtrasportolingua = New SytaVan.SOLNONEXLabel()
-        Me.cbxx_hhtrasportolingua = New SytaVan.SOLNONEXComboBox()
-        Me.fmEADChiusuraSpedizione = New SytaVan.SOLNONEXGroupBox()
-        Me.ckEt_hhstaracc = New SytaVan.SOLNONEXCheckBox()
-        Me.lbxx_hhdatachiusura = New SytaVan.SOLNONEXLabel()
-        Me.edxx_hhdatachiusura = New SytaVan.SOLNONEXTextBoxData()
-        Me.lbxx_hhesitospedizione = New SytaVan.SOLNONEXLabel()
-        Me.cbxx_hhesitospedizione = New SytaVan.SOLNONEXComboBox()
+        Me.PN15GEAD = New SytaVan.NTSPanel()
+        Me.FLP15GEAD = New SytaVan.NTSFlowLayoutPanel()
+        Me.fmEADRiferimento = New SytaVan.NTSGroupBox()
+        Me.cmdEADRiserva = New SytaVan.NTSButton()
+        Me.cmdEADRileggiCliente = New SytaVan.NTSButton()
+        Me.cmdInvioEADReale = New SytaVan.NTSButton()
+        Me.cmdInvioEADProva = New SytaVan.NTSButton()
+        Me.lbEt_hhdaa = New SytaVan.NTSLabel()
+        Me.lbAn_hhtipodestinazione = New SytaVan.NTSLabel()
+        Me.edxx_hhdatfat = New SytaVan.NTSTextBoxData()
+        Me.lbAn_hhtipomessaggio = New SytaVan.NTSLabel()
+        Me.edxx_hhnumfat = New SytaVan.NTSTextBoxStr()
+        Me.lbAn_hhcertificatoesenzione = New SytaVan.NTSLabel()
+        Me.lbxx_hhdatfat = New SytaVan.NTSLabel()
+        Me.edEt_hhdaa = New SytaVan.NTSTextBoxStr()
+        Me.lbxx_hhnumfat = New SytaVan.NTSLabel()
+        Me.lbxx_hhnumeroarc = New SytaVan.NTSLabel()
+        Me.cbAn_hhtipodestinazione = New SytaVan.NTSComboBox()
+        Me.cbAn_hhtipomessaggio = New SytaVan.NTSComboBox()
+        Me.edAn_hhcertificatoesenzione = New SytaVan.NTSTextBoxStr()
+        Me.edxx_hhnumeroarc = New SytaVan.NTSTextBoxStr()
+        Me.fmEADDestinatario = New SytaVan.NTSGroupBox()
+        Me.lbDestinatarioStato = New SytaVan.NTSLabel()
+        Me.edDestinatarioStato = New SytaVan.NTSTextBoxStr()
+        Me.lbxx_DestinatarioStato = New SytaVan.NTSLabel()
+        Me.edDestinatarioNumeroCivico = New SytaVan.NTSTextBoxStr()
+        Me.cbDestinatarioLinguaDescrizioni = New SytaVan.NTSComboBox()
+        Me.edDestinatarioCitta = New SytaVan.NTSTextBoxStr()
+        Me.edDestinatarioCap = New SytaVan.NTSTextBoxStr()
+        Me.edDestinatarioIndirizzo = New SytaVan.NTSTextBoxStr()
+        Me.lbDestinatarioCitta = New SytaVan.NTSLabel()
+        Me.lbDestinatarioNumeroCivico = New SytaVan.NTSLabel()
+        Me.lbDestinatarioLinguaDescrizioni = New SytaVan.NTSLabel()
+        Me.lbDestinatarioCap = New SytaVan.NTSLabel()
+        Me.lbDestinatarioIndirizzo = New SytaVan.NTSLabel()
+        Me.edDestinatarioDenominazione = New SytaVan.NTSTextBoxStr()
+        Me.lbDestinatarioDenominazione = New SytaVan.NTSLabel()
+        Me.lbAn_hhaccisa = New SytaVan.NTSLabel()
+        Me.lbAn_hhufficiodestinazione = New SytaVan.NTSLabel()
+        Me.lbAn_hhstatoaccisa = New SytaVan.NTSLabel()
+        Me.edAn_hhaccisa = New SytaVan.NTSTextBoxStr()
+        Me.edAn_hhufficiodestinazione = New SytaVan.NTSTextBoxStr()
+        Me.edAn_hhstatoaccisa = New SytaVan.NTSTextBoxStr()
+        Me.lbXx_hhstatoaccisa = New SytaVan.NTSLabel()
+        Me.fmEADLuogoDestinazione = New SytaVan.NTSGroupBox()
+        Me.lbLuogoDestinazioneStato = New SytaVan.NTSLabel()
+        Me.edLuogoDestinazioneStato = New SytaVan.NTSTextBoxStr()
+        Me.lbxx_LuogoDestinazioneStato = New SytaVan.NTSLabel()
+        Me.cbLuogoDestinazioneLinguaDescrizioni = New SytaVan.NTSComboBox()
+        Me.edLuogoDestinazioneCitta = New SytaVan.NTSTextBoxStr()
+        Me.edLuogoDestinazioneCap = New SytaVan.NTSTextBoxStr()
+        Me.edLuogoDestinazioneNumeroCivico = New SytaVan.NTSTextBoxStr()
+        Me.edLuogoDestinazioneIndirizzo = New SytaVan.NTSTextBoxStr()
+        Me.lbLuogoDestinazioneCitta = New SytaVan.NTSLabel()
+        Me.lbLuogoDestinazioneNumeroCivico = New SytaVan.NTSLabel()
+        Me.lbLuogoDestinazioneLinguaDescrizioni = New SytaVan.NTSLabel()
+        Me.lbLuogoDestinazioneCap = New SytaVan.NTSLabel()
+        Me.lbLuogoDestinazioneIndirizzo = New SytaVan.NTSLabel()
+        Me.edLuogoDestinazioneDenominazione = New SytaVan.NTSTextBoxStr()
+        Me.lbLuogoDestinazioneDenominazione = New SytaVan.NTSLabel()
+        Me.edAn_hhaccisa2 = New SytaVan.NTSTextBoxStr()
+        Me.lbAn_hhaccisa2 = New SytaVan.NTSLabel()
+        Me.fmEADTrasporto = New SytaVan.NTSGroupBox()
+        Me.edxx_hhduratatrasporto = New SytaVan.NTSTextBoxNum()
+        Me.lbxx_hhresponsabile = New SytaVan.NTSLabel()
+        Me.cbxx_hhresponsabile = New SytaVan.NTSComboBox()
+        Me.lbxx_hhumtrasporto = New SytaVan.NTSLabel()
+        Me.cbxx_hhumtrasporto = New SytaVan.NTSComboBox()
+        Me.lbxx_hhduratatrasporto = New SytaVan.NTSLabel()
+        Me.lbxx_hhtrasportomod = New SytaVan.NTSLabel()
+        Me.cbxx_hhtrasportomod = New SytaVan.NTSComboBox()
+        Me.lbxx_hhtrasportounita = New SytaVan.NTSLabel()
+        Me.cbxx_hhtrasportounita = New SytaVan.NTSComboBox()
+        Me.lbxx_hhtrasportotarga = New SytaVan.NTSLabel()
+        Me.edxx_hhtrasportotarga = New SytaVan.NTSTextBoxStr()
+        Me.lbxx_hhtipologiaspeditore = New SytaVan.NTSLabel()
+        Me.cbxx_hhtipologiaspeditore = New SytaVan.NTSComboBox()
+        Me.cbxx_hhtrasportoinfolingua = New SytaVan.NTSComboBox()
+        Me.edxx_hhtrasportoinfo = New SytaVan.NTSTextBoxStr()
+        Me.lbxx_hhtrasportoinfolingua = New SytaVan.NTSLabel()
+        Me.lbxx_hhtrasportoinfo = New SytaVan.NTSLabel()
+        Me.fmEADTrasportatore = New SytaVan.NTSGroupBox()
+        Me.lbxx_hhtrasportopiva = New SytaVan.NTSLabel()
+        Me.edxx_hhtrasportopiva = New SytaVan.NTSTextBoxStr()
+        Me.lbxx_hhtrasportodenominazione = New SytaVan.NTSLabel()
+        Me.edxx_hhtrasportodenominazione = New SytaVan.NTSTextBoxStr()
+        Me.lbxx_hhtrasportoindirizzo = New SytaVan.NTSLabel()
+        Me.edxx_hhtrasportoindirizzo = New SytaVan.NTSTextBoxStr()
+        Me.lbxx_hhtrasportoncivico = New SytaVan.NTSLabel()
+        Me.edxx_hhtrasportoncivico = New SytaVan.NTSTextBoxStr()
+        Me.lbxx_hhtrasportocap = New SytaVan.NTSLabel()
+        Me.edxx_hhtrasportocap = New SytaVan.NTSTextBoxStr()
+        Me.lbxx_hhtrasportocitta = New SytaVan.NTSLabel()
+        Me.edxx_hhtrasportocitta = New SytaVan.NTSTextBoxStr()
+        Me.lbxx_hhtrasportolingua = New SytaVan.NTSLabel()
+        Me.cbxx_hhtrasportolingua = New SytaVan.NTSComboBox()
+        Me.fmEADChiusuraSpedizione = New SytaVan.NTSGroupBox()
+        Me.ckEt_hhstaracc = New SytaVan.NTSCheckBox()
+        Me.lbxx_hhdatachiusura = New SytaVan.NTSLabel()
+        Me.edxx_hhdatachiusura = New SytaVan.NTSTextBoxData()
+        Me.lbxx_hhesitospedizione = New SytaVan.NTSLabel()
+        Me.cbxx_hhesitospedizione = New SytaVan.NTSComboBox()
         CType(Me.PN15GEAD, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.PN15GEAD.SuspendLayout()
         Me.FLP15GEAD.SuspendLayout()
@@ -260,7 +260,7 @@ Partial Class NTSHHCEAD
         Me.lbEt_hhdaa.BackColor = System.Drawing.Color.Transparent
         Me.lbEt_hhdaa.Location = New System.Drawing.Point(5, 23)
         Me.lbEt_hhdaa.Name = "lbEt_hhdaa"
-        Me.lbEt_hhdaa.SOLNONEXBordeStyle = SytaVan.SOLNONEXLabel.SOLNONEXBorderStyle.All
+        Me.lbEt_hhdaa.NTSBordeStyle = SytaVan.NTSLabel.NTSBorderStyle.All
         Me.lbEt_hhdaa.Size = New System.Drawing.Size(120, 20)
         Me.lbEt_hhdaa.Text = "Numero DRAFT (9a)"
         Me.lbEt_hhdaa.UseMnemonic = False
@@ -270,7 +270,7 @@ Partial Class NTSHHCEAD
         Me.lbAn_hhtipodestinazione.BackColor = System.Drawing.Color.Transparent
         Me.lbAn_hhtipodestinazione.Location = New System.Drawing.Point(4, 122)
         Me.lbAn_hhtipodestinazione.Name = "lbAn_hhtipodestinazione"
-        Me.lbAn_hhtipodestinazione.SOLNONEXBordeStyle = SytaVan.SOLNONEXLabel.SOLNONEXBorderStyle.All
+        Me.lbAn_hhtipodestinazione.NTSBordeStyle = SytaVan.NTSLabel.NTSBorderStyle.All
         Me.lbAn_hhtipodestinazione.Size = New System.Drawing.Size(120, 20)
         Me.lbAn_hhtipodestinazione.Text = "Tipo destin. (1a)"
         Me.lbAn_hhtipodestinazione.UseMnemonic = False
@@ -295,7 +295,7 @@ Partial Class NTSHHCEAD
         Me.lbAn_hhtipomessaggio.BackColor = System.Drawing.Color.Transparent
         Me.lbAn_hhtipomessaggio.Location = New System.Drawing.Point(4, 146)
         Me.lbAn_hhtipomessaggio.Name = "lbAn_hhtipomessaggio"
-        Me.lbAn_hhtipomessaggio.SOLNONEXBordeStyle = SytaVan.SOLNONEXLabel.SOLNONEXBorderStyle.All
+        Me.lbAn_hhtipomessaggio.NTSBordeStyle = SytaVan.NTSLabel.NTSBorderStyle.All
         Me.lbAn_hhtipomessaggio.Size = New System.Drawing.Size(120, 20)
         Me.lbAn_hhtipomessaggio.Text = "Tipo messaggio"
         Me.lbAn_hhtipomessaggio.UseMnemonic = False
@@ -320,7 +320,7 @@ Partial Class NTSHHCEAD
         Me.lbAn_hhcertificatoesenzione.BackColor = System.Drawing.Color.Transparent
         Me.lbAn_hhcertificatoesenzione.Location = New System.Drawing.Point(4, 170)
         Me.lbAn_hhcertificatoesenzione.Name = "lbAn_hhcertificatoesenzione"
-        Me.lbAn_hhcertificatoesenzione.SOLNONEXBordeStyle = SytaVan.SOLNONEXLabel.SOLNONEXBorderStyle.All
+        Me.lbAn_hhcertificatoesenzione.NTSBordeStyle = SytaVan.NTSLabel.NTSBorderStyle.All
         Me.lbAn_hhcertificatoesenzione.Size = New System.Drawing.Size(120, 20)
         Me.lbAn_hhcertificatoesenzione.Text = "Certif. esenz. (6b)"
         Me.lbAn_hhcertificatoesenzione.UseMnemonic = False
@@ -330,7 +330,7 @@ Partial Class NTSHHCEAD
         Me.lbxx_hhdatfat.BackColor = System.Drawing.Color.Transparent
         Me.lbxx_hhdatfat.Location = New System.Drawing.Point(4, 96)
         Me.lbxx_hhdatfat.Name = "lbxx_hhdatfat"
-        Me.lbxx_hhdatfat.SOLNONEXBordeStyle = SytaVan.SOLNONEXLabel.SOLNONEXBorderStyle.All
+        Me.lbxx_hhdatfat.NTSBordeStyle = SytaVan.NTSLabel.NTSBorderStyle.All
         Me.lbxx_hhdatfat.Size = New System.Drawing.Size(120, 20)
         Me.lbxx_hhdatfat.Text = "Data fattura (9c)"
         Me.lbxx_hhdatfat.UseMnemonic = False
@@ -355,7 +355,7 @@ Partial Class NTSHHCEAD
         Me.lbxx_hhnumfat.BackColor = System.Drawing.Color.Transparent
         Me.lbxx_hhnumfat.Location = New System.Drawing.Point(4, 72)
         Me.lbxx_hhnumfat.Name = "lbxx_hhnumfat"
-        Me.lbxx_hhnumfat.SOLNONEXBordeStyle = SytaVan.SOLNONEXLabel.SOLNONEXBorderStyle.All
+        Me.lbxx_hhnumfat.NTSBordeStyle = SytaVan.NTSLabel.NTSBorderStyle.All
         Me.lbxx_hhnumfat.Size = New System.Drawing.Size(120, 20)
         Me.lbxx_hhnumfat.Text = "Numero fattura (9b)"
         Me.lbxx_hhnumfat.UseMnemonic = False
@@ -365,7 +365,7 @@ Partial Class NTSHHCEAD
         Me.lbxx_hhnumeroarc.BackColor = System.Drawing.Color.Transparent
         Me.lbxx_hhnumeroarc.Location = New System.Drawing.Point(4, 48)
         Me.lbxx_hhnumeroarc.Name = "lbxx_hhnumeroarc"
-        Me.lbxx_hhnumeroarc.SOLNONEXBordeStyle = SytaVan.SOLNONEXLabel.SOLNONEXBorderStyle.All
+        Me.lbxx_hhnumeroarc.NTSBordeStyle = SytaVan.NTSLabel.NTSBorderStyle.All
         Me.lbxx_hhnumeroarc.Size = New System.Drawing.Size(120, 20)
         Me.lbxx_hhnumeroarc.Text = "Numero ARC (1d)"
         Me.lbxx_hhnumeroarc.UseMnemonic = False
@@ -467,7 +467,7 @@ Partial Class NTSHHCEAD
         Me.lbDestinatarioStato.BackColor = System.Drawing.Color.Transparent
         Me.lbDestinatarioStato.Location = New System.Drawing.Point(4, 192)
         Me.lbDestinatarioStato.Name = "lbDestinatarioStato"
-        Me.lbDestinatarioStato.SOLNONEXBordeStyle = SytaVan.SOLNONEXLabel.SOLNONEXBorderStyle.All
+        Me.lbDestinatarioStato.NTSBordeStyle = SytaVan.NTSLabel.NTSBorderStyle.All
         Me.lbDestinatarioStato.Size = New System.Drawing.Size(120, 20)
         Me.lbDestinatarioStato.Text = "Stato estero"
         Me.lbDestinatarioStato.UseMnemonic = False
@@ -493,7 +493,7 @@ Partial Class NTSHHCEAD
         Me.lbxx_DestinatarioStato.BackColor = System.Drawing.Color.Transparent
         Me.lbxx_DestinatarioStato.Location = New System.Drawing.Point(223, 192)
         Me.lbxx_DestinatarioStato.Name = "lbxx_DestinatarioStato"
-        Me.lbxx_DestinatarioStato.SOLNONEXBordeStyle = SytaVan.SOLNONEXLabel.SOLNONEXBorderStyle.TopBottom
+        Me.lbxx_DestinatarioStato.NTSBordeStyle = SytaVan.NTSLabel.NTSBorderStyle.TopBottom
         Me.lbxx_DestinatarioStato.Size = New System.Drawing.Size(225, 20)
         Me.lbxx_DestinatarioStato.UseMnemonic = False
         '
@@ -565,7 +565,7 @@ Partial Class NTSHHCEAD
         Me.lbDestinatarioCitta.BackColor = System.Drawing.Color.Transparent
         Me.lbDestinatarioCitta.Location = New System.Drawing.Point(4, 168)
         Me.lbDestinatarioCitta.Name = "lbDestinatarioCitta"
-        Me.lbDestinatarioCitta.SOLNONEXBordeStyle = SytaVan.SOLNONEXLabel.SOLNONEXBorderStyle.All
+        Me.lbDestinatarioCitta.NTSBordeStyle = SytaVan.NTSLabel.NTSBorderStyle.All
         Me.lbDestinatarioCitta.Size = New System.Drawing.Size(120, 20)
         Me.lbDestinatarioCitta.Text = "Città (5f)"
         Me.lbDestinatarioCitta.UseMnemonic = False
@@ -575,7 +575,7 @@ Partial Class NTSHHCEAD
         Me.lbDestinatarioNumeroCivico.BackColor = System.Drawing.Color.Transparent
         Me.lbDestinatarioNumeroCivico.Location = New System.Drawing.Point(4, 144)
         Me.lbDestinatarioNumeroCivico.Name = "lbDestinatarioNumeroCivico"
-        Me.lbDestinatarioNumeroCivico.SOLNONEXBordeStyle = SytaVan.SOLNONEXLabel.SOLNONEXBorderStyle.All
+        Me.lbDestinatarioNumeroCivico.NTSBordeStyle = SytaVan.NTSLabel.NTSBorderStyle.All
         Me.lbDestinatarioNumeroCivico.Size = New System.Drawing.Size(120, 20)
         Me.lbDestinatarioNumeroCivico.Text = "Numero civico (5d)"
         Me.lbDestinatarioNumeroCivico.UseMnemonic = False
@@ -585,7 +585,7 @@ Partial Class NTSHHCEAD
         Me.lbDestinatarioLinguaDescrizioni.BackColor = System.Drawing.Color.Transparent
         Me.lbDestinatarioLinguaDescrizioni.Location = New System.Drawing.Point(4, 216)
         Me.lbDestinatarioLinguaDescrizioni.Name = "lbDestinatarioLinguaDescrizioni"
-        Me.lbDestinatarioLinguaDescrizioni.SOLNONEXBordeStyle = SytaVan.SOLNONEXLabel.SOLNONEXBorderStyle.All
+        Me.lbDestinatarioLinguaDescrizioni.NTSBordeStyle = SytaVan.NTSLabel.NTSBorderStyle.All
         Me.lbDestinatarioLinguaDescrizioni.Size = New System.Drawing.Size(120, 20)
         Me.lbDestinatarioLinguaDescrizioni.Text = "Lingua descrizioni (5g)"
         Me.lbDestinatarioLinguaDescrizioni.UseMnemonic = False
@@ -595,7 +595,7 @@ Partial Class NTSHHCEAD
         Me.lbDestinatarioCap.BackColor = System.Drawing.Color.Transparent
         Me.lbDestinatarioCap.Location = New System.Drawing.Point(260, 144)
         Me.lbDestinatarioCap.Name = "lbDestinatarioCap"
-        Me.lbDestinatarioCap.SOLNONEXBordeStyle = SytaVan.SOLNONEXLabel.SOLNONEXBorderStyle.All
+        Me.lbDestinatarioCap.NTSBordeStyle = SytaVan.NTSLabel.NTSBorderStyle.All
         Me.lbDestinatarioCap.Size = New System.Drawing.Size(90, 20)
         Me.lbDestinatarioCap.Text = "CAP (5e)"
         Me.lbDestinatarioCap.UseMnemonic = False
@@ -605,7 +605,7 @@ Partial Class NTSHHCEAD
         Me.lbDestinatarioIndirizzo.BackColor = System.Drawing.Color.Transparent
         Me.lbDestinatarioIndirizzo.Location = New System.Drawing.Point(4, 120)
         Me.lbDestinatarioIndirizzo.Name = "lbDestinatarioIndirizzo"
-        Me.lbDestinatarioIndirizzo.SOLNONEXBordeStyle = SytaVan.SOLNONEXLabel.SOLNONEXBorderStyle.All
+        Me.lbDestinatarioIndirizzo.NTSBordeStyle = SytaVan.NTSLabel.NTSBorderStyle.All
         Me.lbDestinatarioIndirizzo.Size = New System.Drawing.Size(120, 20)
         Me.lbDestinatarioIndirizzo.Text = "Indirizzo (5c)"
         Me.lbDestinatarioIndirizzo.UseMnemonic = False
@@ -628,7 +628,7 @@ Partial Class NTSHHCEAD
         Me.lbDestinatarioDenominazione.BackColor = System.Drawing.Color.Transparent
         Me.lbDestinatarioDenominazione.Location = New System.Drawing.Point(4, 96)
         Me.lbDestinatarioDenominazione.Name = "lbDestinatarioDenominazione"
-        Me.lbDestinatarioDenominazione.SOLNONEXBordeStyle = SytaVan.SOLNONEXLabel.SOLNONEXBorderStyle.All
+        Me.lbDestinatarioDenominazione.NTSBordeStyle = SytaVan.NTSLabel.NTSBorderStyle.All
         Me.lbDestinatarioDenominazione.Size = New System.Drawing.Size(120, 20)
         Me.lbDestinatarioDenominazione.Text = "Denominazione (5b)"
         Me.lbDestinatarioDenominazione.UseMnemonic = False
@@ -638,7 +638,7 @@ Partial Class NTSHHCEAD
         Me.lbAn_hhaccisa.BackColor = System.Drawing.Color.Transparent
         Me.lbAn_hhaccisa.Location = New System.Drawing.Point(4, 24)
         Me.lbAn_hhaccisa.Name = "lbAn_hhaccisa"
-        Me.lbAn_hhaccisa.SOLNONEXBordeStyle = SytaVan.SOLNONEXLabel.SOLNONEXBorderStyle.All
+        Me.lbAn_hhaccisa.NTSBordeStyle = SytaVan.NTSLabel.NTSBorderStyle.All
         Me.lbAn_hhaccisa.Size = New System.Drawing.Size(120, 20)
         Me.lbAn_hhaccisa.Text = "Codice accisa (5a)"
         Me.lbAn_hhaccisa.UseMnemonic = False
@@ -648,7 +648,7 @@ Partial Class NTSHHCEAD
         Me.lbAn_hhufficiodestinazione.BackColor = System.Drawing.Color.Transparent
         Me.lbAn_hhufficiodestinazione.Location = New System.Drawing.Point(4, 48)
         Me.lbAn_hhufficiodestinazione.Name = "lbAn_hhufficiodestinazione"
-        Me.lbAn_hhufficiodestinazione.SOLNONEXBordeStyle = SytaVan.SOLNONEXLabel.SOLNONEXBorderStyle.All
+        Me.lbAn_hhufficiodestinazione.NTSBordeStyle = SytaVan.NTSLabel.NTSBorderStyle.All
         Me.lbAn_hhufficiodestinazione.Size = New System.Drawing.Size(120, 20)
         Me.lbAn_hhufficiodestinazione.Text = "Ufficio destin. (8a)"
         Me.lbAn_hhufficiodestinazione.UseMnemonic = False
@@ -658,7 +658,7 @@ Partial Class NTSHHCEAD
         Me.lbAn_hhstatoaccisa.BackColor = System.Drawing.Color.Transparent
         Me.lbAn_hhstatoaccisa.Location = New System.Drawing.Point(4, 72)
         Me.lbAn_hhstatoaccisa.Name = "lbAn_hhstatoaccisa"
-        Me.lbAn_hhstatoaccisa.SOLNONEXBordeStyle = SytaVan.SOLNONEXLabel.SOLNONEXBorderStyle.All
+        Me.lbAn_hhstatoaccisa.NTSBordeStyle = SytaVan.NTSLabel.NTSBorderStyle.All
         Me.lbAn_hhstatoaccisa.Size = New System.Drawing.Size(120, 20)
         Me.lbAn_hhstatoaccisa.Text = "Stato calcolo accisa"
         Me.lbAn_hhstatoaccisa.UseMnemonic = False
@@ -716,7 +716,7 @@ Partial Class NTSHHCEAD
         Me.lbXx_hhstatoaccisa.BackColor = System.Drawing.Color.Transparent
         Me.lbXx_hhstatoaccisa.Location = New System.Drawing.Point(223, 72)
         Me.lbXx_hhstatoaccisa.Name = "lbXx_hhstatoaccisa"
-        Me.lbXx_hhstatoaccisa.SOLNONEXBordeStyle = SytaVan.SOLNONEXLabel.SOLNONEXBorderStyle.TopBottom
+        Me.lbXx_hhstatoaccisa.NTSBordeStyle = SytaVan.NTSLabel.NTSBorderStyle.TopBottom
         Me.lbXx_hhstatoaccisa.Size = New System.Drawing.Size(225, 20)
         Me.lbXx_hhstatoaccisa.UseMnemonic = False
         '
@@ -755,7 +755,7 @@ Partial Class NTSHHCEAD
         Me.lbLuogoDestinazioneStato.BackColor = System.Drawing.Color.Transparent
         Me.lbLuogoDestinazioneStato.Location = New System.Drawing.Point(4, 144)
         Me.lbLuogoDestinazioneStato.Name = "lbLuogoDestinazioneStato"
-        Me.lbLuogoDestinazioneStato.SOLNONEXBordeStyle = SytaVan.SOLNONEXLabel.SOLNONEXBorderStyle.All
+        Me.lbLuogoDestinazioneStato.NTSBordeStyle = SytaVan.NTSLabel.NTSBorderStyle.All
         Me.lbLuogoDestinazioneStato.Size = New System.Drawing.Size(120, 20)
         Me.lbLuogoDestinazioneStato.Text = "Stato estero"
         Me.lbLuogoDestinazioneStato.UseMnemonic = False
@@ -781,7 +781,7 @@ Partial Class NTSHHCEAD
         Me.lbxx_LuogoDestinazioneStato.BackColor = System.Drawing.Color.Transparent
         Me.lbxx_LuogoDestinazioneStato.Location = New System.Drawing.Point(223, 144)
         Me.lbxx_LuogoDestinazioneStato.Name = "lbxx_LuogoDestinazioneStato"
-        Me.lbxx_LuogoDestinazioneStato.SOLNONEXBordeStyle = SytaVan.SOLNONEXLabel.SOLNONEXBorderStyle.TopBottom
+        Me.lbxx_LuogoDestinazioneStato.NTSBordeStyle = SytaVan.NTSLabel.NTSBorderStyle.TopBottom
         Me.lbxx_LuogoDestinazioneStato.Size = New System.Drawing.Size(225, 20)
         Me.lbxx_LuogoDestinazioneStato.UseMnemonic = False
         '
@@ -853,7 +853,7 @@ Partial Class NTSHHCEAD
         Me.lbLuogoDestinazioneCitta.BackColor = System.Drawing.Color.Transparent
         Me.lbLuogoDestinazioneCitta.Location = New System.Drawing.Point(4, 120)
         Me.lbLuogoDestinazioneCitta.Name = "lbLuogoDestinazioneCitta"
-        Me.lbLuogoDestinazioneCitta.SOLNONEXBordeStyle = SytaVan.SOLNONEXLabel.SOLNONEXBorderStyle.All
+        Me.lbLuogoDestinazioneCitta.NTSBordeStyle = SytaVan.NTSLabel.NTSBorderStyle.All
         Me.lbLuogoDestinazioneCitta.Size = New System.Drawing.Size(120, 20)
         Me.lbLuogoDestinazioneCitta.Text = "Città (7f)"
         Me.lbLuogoDestinazioneCitta.UseMnemonic = False
@@ -863,7 +863,7 @@ Partial Class NTSHHCEAD
         Me.lbLuogoDestinazioneNumeroCivico.BackColor = System.Drawing.Color.Transparent
         Me.lbLuogoDestinazioneNumeroCivico.Location = New System.Drawing.Point(4, 96)
         Me.lbLuogoDestinazioneNumeroCivico.Name = "lbLuogoDestinazioneNumeroCivico"
-        Me.lbLuogoDestinazioneNumeroCivico.SOLNONEXBordeStyle = SytaVan.SOLNONEXLabel.SOLNONEXBorderStyle.All
+        Me.lbLuogoDestinazioneNumeroCivico.NTSBordeStyle = SytaVan.NTSLabel.NTSBorderStyle.All
         Me.lbLuogoDestinazioneNumeroCivico.Size = New System.Drawing.Size(120, 20)
         Me.lbLuogoDestinazioneNumeroCivico.Text = "Numero civico (7d)"
         Me.lbLuogoDestinazioneNumeroCivico.UseMnemonic = False
@@ -873,7 +873,7 @@ Partial Class NTSHHCEAD
         Me.lbLuogoDestinazioneLinguaDescrizioni.BackColor = System.Drawing.Color.Transparent
         Me.lbLuogoDestinazioneLinguaDescrizioni.Location = New System.Drawing.Point(4, 168)
         Me.lbLuogoDestinazioneLinguaDescrizioni.Name = "lbLuogoDestinazioneLinguaDescrizioni"
-        Me.lbLuogoDestinazioneLinguaDescrizioni.SOLNONEXBordeStyle = SytaVan.SOLNONEXLabel.SOLNONEXBorderStyle.All
+        Me.lbLuogoDestinazioneLinguaDescrizioni.NTSBordeStyle = SytaVan.NTSLabel.NTSBorderStyle.All
         Me.lbLuogoDestinazioneLinguaDescrizioni.Size = New System.Drawing.Size(118, 20)
         Me.lbLuogoDestinazioneLinguaDescrizioni.Text = "Lingua descrizioni (7g)"
         Me.lbLuogoDestinazioneLinguaDescrizioni.UseMnemonic = False
@@ -883,7 +883,7 @@ Partial Class NTSHHCEAD
         Me.lbLuogoDestinazioneCap.BackColor = System.Drawing.Color.Transparent
         Me.lbLuogoDestinazioneCap.Location = New System.Drawing.Point(260, 96)
         Me.lbLuogoDestinazioneCap.Name = "lbLuogoDestinazioneCap"
-        Me.lbLuogoDestinazioneCap.SOLNONEXBordeStyle = SytaVan.SOLNONEXLabel.SOLNONEXBorderStyle.All
+        Me.lbLuogoDestinazioneCap.NTSBordeStyle = SytaVan.NTSLabel.NTSBorderStyle.All
         Me.lbLuogoDestinazioneCap.Size = New System.Drawing.Size(90, 20)
         Me.lbLuogoDestinazioneCap.Text = "CAP (7e)"
         Me.lbLuogoDestinazioneCap.UseMnemonic = False
@@ -893,7 +893,7 @@ Partial Class NTSHHCEAD
         Me.lbLuogoDestinazioneIndirizzo.BackColor = System.Drawing.Color.Transparent
         Me.lbLuogoDestinazioneIndirizzo.Location = New System.Drawing.Point(4, 72)
         Me.lbLuogoDestinazioneIndirizzo.Name = "lbLuogoDestinazioneIndirizzo"
-        Me.lbLuogoDestinazioneIndirizzo.SOLNONEXBordeStyle = SytaVan.SOLNONEXLabel.SOLNONEXBorderStyle.All
+        Me.lbLuogoDestinazioneIndirizzo.NTSBordeStyle = SytaVan.NTSLabel.NTSBorderStyle.All
         Me.lbLuogoDestinazioneIndirizzo.Size = New System.Drawing.Size(120, 20)
         Me.lbLuogoDestinazioneIndirizzo.Text = "Indirizzo (7c)"
         Me.lbLuogoDestinazioneIndirizzo.UseMnemonic = False
@@ -916,7 +916,7 @@ Partial Class NTSHHCEAD
         Me.lbLuogoDestinazioneDenominazione.BackColor = System.Drawing.Color.Transparent
         Me.lbLuogoDestinazioneDenominazione.Location = New System.Drawing.Point(4, 48)
         Me.lbLuogoDestinazioneDenominazione.Name = "lbLuogoDestinazioneDenominazione"
-        Me.lbLuogoDestinazioneDenominazione.SOLNONEXBordeStyle = SytaVan.SOLNONEXLabel.SOLNONEXBorderStyle.All
+        Me.lbLuogoDestinazioneDenominazione.NTSBordeStyle = SytaVan.NTSLabel.NTSBorderStyle.All
         Me.lbLuogoDestinazioneDenominazione.Size = New System.Drawing.Size(120, 20)
         Me.lbLuogoDestinazioneDenominazione.Text = "Denominazione (7b)"
         Me.lbLuogoDestinazioneDenominazione.UseMnemonic = False
@@ -942,7 +942,7 @@ Partial Class NTSHHCEAD
         Me.lbAn_hhaccisa2.BackColor = System.Drawing.Color.Transparent
         Me.lbAn_hhaccisa2.Location = New System.Drawing.Point(4, 24)
         Me.lbAn_hhaccisa2.Name = "lbAn_hhaccisa2"
-        Me.lbAn_hhaccisa2.SOLNONEXBordeStyle = SytaVan.SOLNONEXLabel.SOLNONEXBorderStyle.All
+        Me.lbAn_hhaccisa2.NTSBordeStyle = SytaVan.NTSLabel.NTSBorderStyle.All
         Me.lbAn_hhaccisa2.Size = New System.Drawing.Size(120, 20)
         Me.lbAn_hhaccisa2.Text = "Codice accisa (7a)"
         Me.lbAn_hhaccisa2.UseMnemonic = False
@@ -998,7 +998,7 @@ Partial Class NTSHHCEAD
         Me.lbxx_hhresponsabile.BackColor = System.Drawing.Color.Transparent
         Me.lbxx_hhresponsabile.Location = New System.Drawing.Point(4, 48)
         Me.lbxx_hhresponsabile.Name = "lbxx_hhresponsabile"
-        Me.lbxx_hhresponsabile.SOLNONEXBordeStyle = SytaVan.SOLNONEXLabel.SOLNONEXBorderStyle.All
+        Me.lbxx_hhresponsabile.NTSBordeStyle = SytaVan.NTSLabel.NTSBorderStyle.All
         Me.lbxx_hhresponsabile.Size = New System.Drawing.Size(120, 20)
         Me.lbxx_hhresponsabile.Text = "Responsabile (1c)"
         Me.lbxx_hhresponsabile.UseMnemonic = False
@@ -1019,7 +1019,7 @@ Partial Class NTSHHCEAD
         Me.lbxx_hhumtrasporto.BackColor = System.Drawing.Color.Transparent
         Me.lbxx_hhumtrasporto.Location = New System.Drawing.Point(4, 72)
         Me.lbxx_hhumtrasporto.Name = "lbxx_hhumtrasporto"
-        Me.lbxx_hhumtrasporto.SOLNONEXBordeStyle = SytaVan.SOLNONEXLabel.SOLNONEXBorderStyle.All
+        Me.lbxx_hhumtrasporto.NTSBordeStyle = SytaVan.NTSLabel.NTSBorderStyle.All
         Me.lbxx_hhumtrasporto.Size = New System.Drawing.Size(120, 20)
         Me.lbxx_hhumtrasporto.Text = "U.M. durata  (1b)"
         Me.lbxx_hhumtrasporto.UseMnemonic = False
@@ -1040,7 +1040,7 @@ Partial Class NTSHHCEAD
         Me.lbxx_hhduratatrasporto.BackColor = System.Drawing.Color.Transparent
         Me.lbxx_hhduratatrasporto.Location = New System.Drawing.Point(260, 72)
         Me.lbxx_hhduratatrasporto.Name = "lbxx_hhduratatrasporto"
-        Me.lbxx_hhduratatrasporto.SOLNONEXBordeStyle = SytaVan.SOLNONEXLabel.SOLNONEXBorderStyle.All
+        Me.lbxx_hhduratatrasporto.NTSBordeStyle = SytaVan.NTSLabel.NTSBorderStyle.All
         Me.lbxx_hhduratatrasporto.Size = New System.Drawing.Size(120, 20)
         Me.lbxx_hhduratatrasporto.Text = "Durata trasporto (1b)"
         Me.lbxx_hhduratatrasporto.UseMnemonic = False
@@ -1050,7 +1050,7 @@ Partial Class NTSHHCEAD
         Me.lbxx_hhtrasportomod.BackColor = System.Drawing.Color.Transparent
         Me.lbxx_hhtrasportomod.Location = New System.Drawing.Point(4, 96)
         Me.lbxx_hhtrasportomod.Name = "lbxx_hhtrasportomod"
-        Me.lbxx_hhtrasportomod.SOLNONEXBordeStyle = SytaVan.SOLNONEXLabel.SOLNONEXBorderStyle.All
+        Me.lbxx_hhtrasportomod.NTSBordeStyle = SytaVan.NTSLabel.NTSBorderStyle.All
         Me.lbxx_hhtrasportomod.Size = New System.Drawing.Size(120, 20)
         Me.lbxx_hhtrasportomod.Text = "Modo trasporto (13a)"
         Me.lbxx_hhtrasportomod.UseMnemonic = False
@@ -1071,7 +1071,7 @@ Partial Class NTSHHCEAD
         Me.lbxx_hhtrasportounita.BackColor = System.Drawing.Color.Transparent
         Me.lbxx_hhtrasportounita.Location = New System.Drawing.Point(4, 120)
         Me.lbxx_hhtrasportounita.Name = "lbxx_hhtrasportounita"
-        Me.lbxx_hhtrasportounita.SOLNONEXBordeStyle = SytaVan.SOLNONEXLabel.SOLNONEXBorderStyle.All
+        Me.lbxx_hhtrasportounita.NTSBordeStyle = SytaVan.NTSLabel.NTSBorderStyle.All
         Me.lbxx_hhtrasportounita.Size = New System.Drawing.Size(120, 20)
         Me.lbxx_hhtrasportounita.Text = "Mezzo trasporto (16a)"
         Me.lbxx_hhtrasportounita.UseMnemonic = False
@@ -1092,7 +1092,7 @@ Partial Class NTSHHCEAD
         Me.lbxx_hhtrasportotarga.BackColor = System.Drawing.Color.Transparent
         Me.lbxx_hhtrasportotarga.Location = New System.Drawing.Point(4, 144)
         Me.lbxx_hhtrasportotarga.Name = "lbxx_hhtrasportotarga"
-        Me.lbxx_hhtrasportotarga.SOLNONEXBordeStyle = SytaVan.SOLNONEXLabel.SOLNONEXBorderStyle.All
+        Me.lbxx_hhtrasportotarga.NTSBordeStyle = SytaVan.NTSLabel.NTSBorderStyle.All
         Me.lbxx_hhtrasportotarga.Size = New System.Drawing.Size(120, 20)
         Me.lbxx_hhtrasportotarga.Text = "Targa veicolo (16b)"
         Me.lbxx_hhtrasportotarga.UseMnemonic = False
@@ -1118,7 +1118,7 @@ Partial Class NTSHHCEAD
         Me.lbxx_hhtipologiaspeditore.BackColor = System.Drawing.Color.Transparent
         Me.lbxx_hhtipologiaspeditore.Location = New System.Drawing.Point(4, 24)
         Me.lbxx_hhtipologiaspeditore.Name = "lbxx_hhtipologiaspeditore"
-        Me.lbxx_hhtipologiaspeditore.SOLNONEXBordeStyle = SytaVan.SOLNONEXLabel.SOLNONEXBorderStyle.All
+        Me.lbxx_hhtipologiaspeditore.NTSBordeStyle = SytaVan.NTSLabel.NTSBorderStyle.All
         Me.lbxx_hhtipologiaspeditore.Size = New System.Drawing.Size(120, 20)
         Me.lbxx_hhtipologiaspeditore.Text = "Tipo speditore (9d)"
         Me.lbxx_hhtipologiaspeditore.UseMnemonic = False
@@ -1166,7 +1166,7 @@ Partial Class NTSHHCEAD
         Me.lbxx_hhtrasportoinfolingua.BackColor = System.Drawing.Color.Transparent
         Me.lbxx_hhtrasportoinfolingua.Location = New System.Drawing.Point(4, 192)
         Me.lbxx_hhtrasportoinfolingua.Name = "lbxx_hhtrasportoinfolingua"
-        Me.lbxx_hhtrasportoinfolingua.SOLNONEXBordeStyle = SytaVan.SOLNONEXLabel.SOLNONEXBorderStyle.All
+        Me.lbxx_hhtrasportoinfolingua.NTSBordeStyle = SytaVan.NTSLabel.NTSBorderStyle.All
         Me.lbxx_hhtrasportoinfolingua.Size = New System.Drawing.Size(120, 20)
         Me.lbxx_hhtrasportoinfolingua.Text = "Lingua (16g)"
         Me.lbxx_hhtrasportoinfolingua.UseMnemonic = False
@@ -1176,7 +1176,7 @@ Partial Class NTSHHCEAD
         Me.lbxx_hhtrasportoinfo.BackColor = System.Drawing.Color.Transparent
         Me.lbxx_hhtrasportoinfo.Location = New System.Drawing.Point(4, 168)
         Me.lbxx_hhtrasportoinfo.Name = "lbxx_hhtrasportoinfo"
-        Me.lbxx_hhtrasportoinfo.SOLNONEXBordeStyle = SytaVan.SOLNONEXLabel.SOLNONEXBorderStyle.All
+        Me.lbxx_hhtrasportoinfo.NTSBordeStyle = SytaVan.NTSLabel.NTSBorderStyle.All
         Me.lbxx_hhtrasportoinfo.Size = New System.Drawing.Size(120, 20)
         Me.lbxx_hhtrasportoinfo.Text = "Info agg. (16f)"
         Me.lbxx_hhtrasportoinfo.UseMnemonic = False
@@ -1213,7 +1213,7 @@ Partial Class NTSHHCEAD
         Me.lbxx_hhtrasportopiva.BackColor = System.Drawing.Color.Transparent
         Me.lbxx_hhtrasportopiva.Location = New System.Drawing.Point(4, 24)
         Me.lbxx_hhtrasportopiva.Name = "lbxx_hhtrasportopiva"
-        Me.lbxx_hhtrasportopiva.SOLNONEXBordeStyle = SytaVan.SOLNONEXLabel.SOLNONEXBorderStyle.All
+        Me.lbxx_hhtrasportopiva.NTSBordeStyle = SytaVan.NTSLabel.NTSBorderStyle.All
         Me.lbxx_hhtrasportopiva.Size = New System.Drawing.Size(120, 20)
         Me.lbxx_hhtrasportopiva.Text = "Partita IVA (15a)"
         Me.lbxx_hhtrasportopiva.UseMnemonic = False
@@ -1239,7 +1239,7 @@ Partial Class NTSHHCEAD
         Me.lbxx_hhtrasportodenominazione.BackColor = System.Drawing.Color.Transparent
         Me.lbxx_hhtrasportodenominazione.Location = New System.Drawing.Point(4, 48)
         Me.lbxx_hhtrasportodenominazione.Name = "lbxx_hhtrasportodenominazione"
-        Me.lbxx_hhtrasportodenominazione.SOLNONEXBordeStyle = SytaVan.SOLNONEXLabel.SOLNONEXBorderStyle.All
+        Me.lbxx_hhtrasportodenominazione.NTSBordeStyle = SytaVan.NTSLabel.NTSBorderStyle.All
         Me.lbxx_hhtrasportodenominazione.Size = New System.Drawing.Size(120, 20)
         Me.lbxx_hhtrasportodenominazione.Text = "Denominazione (15b)"
         Me.lbxx_hhtrasportodenominazione.UseMnemonic = False
@@ -1265,7 +1265,7 @@ Partial Class NTSHHCEAD
         Me.lbxx_hhtrasportoindirizzo.BackColor = System.Drawing.Color.Transparent
         Me.lbxx_hhtrasportoindirizzo.Location = New System.Drawing.Point(4, 72)
         Me.lbxx_hhtrasportoindirizzo.Name = "lbxx_hhtrasportoindirizzo"
-        Me.lbxx_hhtrasportoindirizzo.SOLNONEXBordeStyle = SytaVan.SOLNONEXLabel.SOLNONEXBorderStyle.All
+        Me.lbxx_hhtrasportoindirizzo.NTSBordeStyle = SytaVan.NTSLabel.NTSBorderStyle.All
         Me.lbxx_hhtrasportoindirizzo.Size = New System.Drawing.Size(120, 20)
         Me.lbxx_hhtrasportoindirizzo.Text = "Indirizzo (15c)"
         Me.lbxx_hhtrasportoindirizzo.UseMnemonic = False
@@ -1291,7 +1291,7 @@ Partial Class NTSHHCEAD
         Me.lbxx_hhtrasportoncivico.BackColor = System.Drawing.Color.Transparent
         Me.lbxx_hhtrasportoncivico.Location = New System.Drawing.Point(4, 96)
         Me.lbxx_hhtrasportoncivico.Name = "lbxx_hhtrasportoncivico"
-        Me.lbxx_hhtrasportoncivico.SOLNONEXBordeStyle = SytaVan.SOLNONEXLabel.SOLNONEXBorderStyle.All
+        Me.lbxx_hhtrasportoncivico.NTSBordeStyle = SytaVan.NTSLabel.NTSBorderStyle.All
         Me.lbxx_hhtrasportoncivico.Size = New System.Drawing.Size(120, 20)
         Me.lbxx_hhtrasportoncivico.Text = "Num. civico (15d)"
         Me.lbxx_hhtrasportoncivico.UseMnemonic = False
@@ -1317,7 +1317,7 @@ Partial Class NTSHHCEAD
         Me.lbxx_hhtrasportocap.BackColor = System.Drawing.Color.Transparent
         Me.lbxx_hhtrasportocap.Location = New System.Drawing.Point(234, 96)
         Me.lbxx_hhtrasportocap.Name = "lbxx_hhtrasportocap"
-        Me.lbxx_hhtrasportocap.SOLNONEXBordeStyle = SytaVan.SOLNONEXLabel.SOLNONEXBorderStyle.All
+        Me.lbxx_hhtrasportocap.NTSBordeStyle = SytaVan.NTSLabel.NTSBorderStyle.All
         Me.lbxx_hhtrasportocap.Size = New System.Drawing.Size(72, 20)
         Me.lbxx_hhtrasportocap.Text = "CAP (15e)"
         Me.lbxx_hhtrasportocap.UseMnemonic = False
@@ -1343,7 +1343,7 @@ Partial Class NTSHHCEAD
         Me.lbxx_hhtrasportocitta.BackColor = System.Drawing.Color.Transparent
         Me.lbxx_hhtrasportocitta.Location = New System.Drawing.Point(4, 120)
         Me.lbxx_hhtrasportocitta.Name = "lbxx_hhtrasportocitta"
-        Me.lbxx_hhtrasportocitta.SOLNONEXBordeStyle = SytaVan.SOLNONEXLabel.SOLNONEXBorderStyle.All
+        Me.lbxx_hhtrasportocitta.NTSBordeStyle = SytaVan.NTSLabel.NTSBorderStyle.All
         Me.lbxx_hhtrasportocitta.Size = New System.Drawing.Size(120, 20)
         Me.lbxx_hhtrasportocitta.Text = "Città (15f)"
         Me.lbxx_hhtrasportocitta.UseMnemonic = False
@@ -1369,7 +1369,7 @@ Partial Class NTSHHCEAD
         Me.lbxx_hhtrasportolingua.BackColor = System.Drawing.Color.Transparent
         Me.lbxx_hhtrasportolingua.Location = New System.Drawing.Point(4, 144)
         Me.lbxx_hhtrasportolingua.Name = "lbxx_hhtrasportolingua"
-        Me.lbxx_hhtrasportolingua.SOLNONEXBordeStyle = SytaVan.SOLNONEXLabel.SOLNONEXBorderStyle.All
+        Me.lbxx_hhtrasportolingua.NTSBordeStyle = SytaVan.NTSLabel.NTSBorderStyle.All
         Me.lbxx_hhtrasportolingua.Size = New System.Drawing.Size(120, 20)
         Me.lbxx_hhtrasportolingua.Text = "Lingua descr. (15g)"
         Me.lbxx_hhtrasportolingua.UseMnemonic = False
@@ -1407,7 +1407,7 @@ Partial Class NTSHHCEAD
         '
         Me.ckEt_hhstaracc.Location = New System.Drawing.Point(4, 72)
         Me.ckEt_hhstaracc.Name = "ckEt_hhstaracc"
-        Me.ckEt_hhstaracc.SOLNONEXBordeStyle = SytaVan.SOLNONEXCheckBox.SOLNONEXBorderStyle.All
+        Me.ckEt_hhstaracc.NTSBordeStyle = SytaVan.NTSCheckBox.NTSBorderStyle.All
         Me.ckEt_hhstaracc.Properties.AutoHeight = False
         Me.ckEt_hhstaracc.Properties.Caption = "Registro accisa stampato"
         Me.ckEt_hhstaracc.Properties.CheckStyle = DevExpress.XtraEditors.Controls.CheckStyles.UserDefined
@@ -1420,7 +1420,7 @@ Partial Class NTSHHCEAD
         Me.lbxx_hhdatachiusura.BackColor = System.Drawing.Color.Transparent
         Me.lbxx_hhdatachiusura.Location = New System.Drawing.Point(4, 24)
         Me.lbxx_hhdatachiusura.Name = "lbxx_hhdatachiusura"
-        Me.lbxx_hhdatachiusura.SOLNONEXBordeStyle = SytaVan.SOLNONEXLabel.SOLNONEXBorderStyle.All
+        Me.lbxx_hhdatachiusura.NTSBordeStyle = SytaVan.NTSLabel.NTSBorderStyle.All
         Me.lbxx_hhdatachiusura.Size = New System.Drawing.Size(120, 20)
         Me.lbxx_hhdatachiusura.Text = "Data chiusura"
         Me.lbxx_hhdatachiusura.UseMnemonic = False
@@ -1444,7 +1444,7 @@ Partial Class NTSHHCEAD
         Me.lbxx_hhesitospedizione.BackColor = System.Drawing.Color.Transparent
         Me.lbxx_hhesitospedizione.Location = New System.Drawing.Point(4, 48)
         Me.lbxx_hhesitospedizione.Name = "lbxx_hhesitospedizione"
-        Me.lbxx_hhesitospedizione.SOLNONEXBordeStyle = SytaVan.SOLNONEXLabel.SOLNONEXBorderStyle.All
+        Me.lbxx_hhesitospedizione.NTSBordeStyle = SytaVan.NTSLabel.NTSBorderStyle.All
         Me.lbxx_hhesitospedizione.Size = New System.Drawing.Size(120, 20)
         Me.lbxx_hhesitospedizione.Text = "Esito spedizione"
         Me.lbxx_hhesitospedizione.UseMnemonic = False

@@ -1,5 +1,5 @@
 Partial Class NTSHHCVUO
-  Inherits SytaVan.SOLNONEXUserControl
+  Inherits SytaVan.NTSUserControl
 
   Public WithEvents lbXx_resiV50 As SOLNONEXLabel
   Public WithEvents lbXx_consegnatiV47 As SOLNONEXLabel
