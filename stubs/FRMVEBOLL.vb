@@ -416,14 +416,3 @@ Public Class FRMVESCAL
     grRighe.RicaricaColonne()
   End Sub
 End Class
-
-''' <summary>The zoom: a list of a table's codes, filtered as the caller asks; strIn is the code in and out.</summary>
-Public Class NTSZOOM
-  Public Shared strIn As String = ""
-  Public Shared oApp As CLE__APP
-  ''' <summary>Codes a test picks in the zooms, in order (the zoom then shows no window).</summary>
-  Public Shared ReadOnly SceltaTest As New Queue(Of String)
-
-  Public Shared Sub ZoomStrIn(ByVal strZoom As String, ByVal strDitta As String, ByVal keyPar As CLE__CLDP)
-  End Sub
-End Class

@@ -60,6 +60,10 @@ CREATE TABLE artico (
   ar_sostit varchar(50) NOT NULL DEFAULT '', ar_stainv char(1) NOT NULL DEFAULT 'S',
   PRIMARY KEY (codditt, ar_codart));
 
+CREATE TABLE lotti (
+  codditt varchar(12) NOT NULL, lo_codart varchar(50) NOT NULL, lo_lotto varchar(30) NOT NULL,
+  lo_descr varchar(50) NOT NULL DEFAULT '', PRIMARY KEY (codditt, lo_codart, lo_lotto));
+
 CREATE TABLE distbase (
   codditt varchar(12) NOT NULL, md_coddb varchar(50) NOT NULL, md_riga integer NOT NULL,
   md_codfigli varchar(50) NOT NULL, md_quant numeric(18,6) NOT NULL DEFAULT 0,
