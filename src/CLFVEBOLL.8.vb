@@ -334,7 +334,7 @@ Partial Public Class CLFVEBOLL
           bRitorno = False
           ThrowRemoteEvent(New NTSEventArgs("", Me.oApp.Tr(Me, 128679568125475724, "Non è stata specificata la posizione del programma AcciseAuto.DLL. Non è possibile generare il documento EAD.")))
         Else
-          Dim DirAcciseEX As String = Path.Combine(DirAPP, "AcciseAuto.DLL")
+          Dim DirAcciseEX As String = Path.Combine(DirAPP, "AcciseAuto.dll")
           If Not File.Exists(DirAcciseEX) Then
             bRitorno = False
             ThrowRemoteEvent(New NTSEventArgs("", Me.oApp.Tr(Me, 128679568125475725, "Programma AcciseAuto.DLL non trovato. Non è possibile generare il documento EAD.")))
