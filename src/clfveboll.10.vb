@@ -18,6 +18,16 @@ Partial Public Class CLFVEBOLL
     ' ANAGRA table ends here with False.
     TrasmissioneEAD = False
     Try
+      ' The EAD data it reads, looked up as VerificaDatiEAD and LeggiDatiEAD do: general excise data,
+      ' the customer and its state, the DESTDIV rows of the document's destination and of the
+      ' customer's EAD destination and place, the EAD destination's state.
+      oCldBoll.LeggiTabellaSemplice(strDittaCorrente, "TABHHDIBE", PDB_dsEAD, False, "tb_coddibe = 1", "tb_coddibe")
+      Dim drAna As DataRow = LeggiDatoEAD("ANAGRA", "ANAGRA", dttET.Rows(0)("et_conto")).Rows(0)
+      LeggiDatoEAD("STATO", "TABSTAT", drAna("an_stato"))
+      LeggiDatoEAD("DESTDIV", "DESTDIV", dttET.Rows(0)("et_coddest"))
+      LeggiDatoEAD("LUOGODEST_EAD", "DESTDIV", drAna("an_hhluogodestead"))
+      Dim dttDestEAD As DataTable = LeggiDatoEAD("DEST_EAD", "DESTDIV", drAna("an_hhdestinead"))
+      LeggiDatoEAD("STATO_DEST_EAD", "TABSTAT", If(dttDestEAD.Rows.Count = 1, dttDestEAD.Rows(0)("dd_stato"), ""))
       Dim Dati815 As New IE815xml  ' Classe per gestire XML
       Dati815.EAD.NUMLOCALEDAA = CLN__STD.NTSCStr(dttET.Rows(0)("et_hhdaa")).Trim
       Dati815.EAD.NUMDOC = CLN__STD.NTSCStr(dttET.Rows(0)("xx_hhnumfat"))
@@ -255,5 +265,14 @@ Partial Public Class CLFVEBOLL
     End Try
   End Function
 
+  ''' <summary>The row of code oCodice in strTabella (a DESTDIV row of the document's customer) as table strNome of PDB_dsEAD.</summary>
+  Private Function LeggiDatoEAD(ByVal strNome As String, ByVal strTabella As String, ByVal oCodice As Object) As DataTable
+    Dim dtt As DataTable = Nothing
+    oCldDocu.ValCodiceDb(CLN__STD.NTSCStr(oCodice), strDittaCorrente, strTabella, If(strTabella = "TABSTAT", "S", "N"), "", dtt, CLN__STD.NTSCStr(dttET.Rows(0)("et_conto")))
+    dtt.TableName = strNome
+    If PDB_dsEAD.Tables.Contains(strNome) Then PDB_dsEAD.Tables.Remove(strNome)
+    PDB_dsEAD.Tables.Add(dtt)
+    Return dtt
+  End Function
 
 End Class
