@@ -21,13 +21,13 @@ Partial Public Class CLFVEBOLL
                 If NTSCStr(e.Row("xx_hhnumeroarc")) = "" AndAlso oCldDocu.ValCodiceDb(NTSCInt(e.Row("et_conto")).ToString, strDittaCorrente, "ANAGRA", "N", vbNullString, dttClifor) Then
                     If dttClifor.Rows.Count > 0 Then
                         If NTSCInt(dttClifor.Rows(0)("an_hhdestinead")) > 0 Then
-                            oCldDocu.ValCodiceDb(NTSCStr(dttClifor.Rows(0)("an_hhdestinead")), strDittaCorrente, "DESTDIV", "N", "", dttDestDiv, NTSCStr(e.ProposedValue), , "")
+                            oCldDocu.ValCodiceDb(NTSCStr(dttClifor.Rows(0)("an_hhdestinead")), strDittaCorrente, "DESTDIV", "N", "", dttDestDiv, NTSCStr(e.Row("et_conto")), , "")
                         End If
                         ' Without a customer-level EAD place, the chosen destination itself is
                         ' looked up as the place. The code and extra argument are passed in the
                         ' opposite order from the lookups above.
                         If NTSCInt(dttClifor.Rows(0)("an_hhluogodestead")) > 0 Then
-                            oCldDocu.ValCodiceDb(NTSCStr(dttClifor.Rows(0)("an_hhluogodestead")), strDittaCorrente, "DESTDIV", "N", "", dttDestLuo, NTSCStr(e.ProposedValue), , "")
+                            oCldDocu.ValCodiceDb(NTSCStr(dttClifor.Rows(0)("an_hhluogodestead")), strDittaCorrente, "DESTDIV", "N", "", dttDestLuo, NTSCStr(e.Row("et_conto")), , "")
                         Else
                             If NTSCInt(e.ProposedValue) > 0 Then
                                 oCldDocu.ValCodiceDb(NTSCStr(e.ProposedValue), strDittaCorrente, "DESTDIV", "N", "", dttDestLuo, NTSCStr(e.Row("et_conto")), , "")

@@ -191,6 +191,10 @@ Namespace Global.DevExpress.XtraEditors
   Public Class SimpleButton
     Inherits Button
     Public Property ImageText As String = ""
+    ''' <summary>A click: raises Click when the button is enabled, also on a form not shown.</summary>
+    Public Shadows Sub PerformClick()
+      If Enabled Then OnClick(EventArgs.Empty)
+    End Sub
   End Class
 
   Public Class XtraUserControl
