@@ -308,21 +308,31 @@ Namespace Global.DevExpress.XtraGrid
     DisplayText = 1
   End Enum
 
-  ''' <summary>The grid: a DataGridView that shows the visible columns of its main view.</summary>
+  ''' <summary>
+  ''' The grid: a DataGridView showing the visible columns of its main view over the rows of its
+  ''' BindingSource, redrawn when they change; a user's cell edit goes to the row, the current cell
+  ''' moves the BindingSource (Down on the last row adds a new one). The rows are drawn only once
+  ''' the grid is on screen.
+  ''' </summary>
   Public Class GridControl
     Inherits UserControl
     Implements ISupportInitialize
     Public ReadOnly dgvRighe As New DataGridView
     Private oDataSource As Object
     Private oMainView As DevExpress.XtraGrid.Views.Base.BaseView
+    Private bRidisegna As Boolean
+    Private bRidisegnoChiesto As Boolean
     Public ReadOnly Property ViewCollection As New DevExpress.XtraGrid.Views.Base.ViewCollection
     Public ReadOnly Property EmbeddedNavigator As New Control
 
     Public Sub New()
       dgvRighe.Dock = DockStyle.Fill
-      dgvRighe.AutoGenerateColumns = False
       dgvRighe.AllowUserToAddRows = False
+      dgvRighe.AllowUserToDeleteRows = False
       Controls.Add(dgvRighe)
+      AddHandler dgvRighe.CellEndEdit, AddressOf dgvRighe_CellEndEdit
+      AddHandler dgvRighe.CurrentCellChanged, AddressOf dgvRighe_CurrentCellChanged
+      AddHandler dgvRighe.KeyDown, AddressOf dgvRighe_KeyDown
     End Sub
 
     Public Property MainView As DevExpress.XtraGrid.Views.Base.BaseView
@@ -335,28 +345,116 @@ Namespace Global.DevExpress.XtraGrid
       End Set
     End Property
 
+    Private ReadOnly Property Vista As DevExpress.XtraGrid.Views.Grid.GridView
+      Get
+        Return TryCast(oMainView, DevExpress.XtraGrid.Views.Grid.GridView)
+      End Get
+    End Property
+
     Public Property DataSource As Object
       Get
         Return oDataSource
       End Get
       Set(ByVal value As Object)
+        Dim bsVecchia As BindingSource = TryCast(oDataSource, BindingSource)
+        If bsVecchia IsNot Nothing Then
+          RemoveHandler bsVecchia.ListChanged, AddressOf Sorgente_Cambiata
+          RemoveHandler bsVecchia.PositionChanged, AddressOf Sorgente_Cambiata
+        End If
         oDataSource = value
-        RicaricaColonne()
-        dgvRighe.DataSource = value
+        Dim bs As BindingSource = TryCast(value, BindingSource)
+        If bs IsNot Nothing Then
+          AddHandler bs.ListChanged, AddressOf Sorgente_Cambiata
+          AddHandler bs.PositionChanged, AddressOf Sorgente_Cambiata
+        End If
         If oMainView IsNot Nothing Then oMainView.OnDataSourceChanged()
+        RicaricaColonne()
       End Set
     End Property
 
+    Protected Overrides Sub OnHandleCreated(ByVal e As EventArgs)
+      MyBase.OnHandleCreated(e)
+      RicaricaColonne()
+    End Sub
+
+    Private Sub Sorgente_Cambiata(ByVal sender As Object, ByVal e As EventArgs)
+      If Not IsHandleCreated OrElse bRidisegnoChiesto Then Return
+      bRidisegnoChiesto = True
+      BeginInvoke(New Action(AddressOf RidisegnaRighe))
+    End Sub
+
     ''' <summary>Shows the visible columns of the main view, in their VisibleIndex order.</summary>
     Public Sub RicaricaColonne()
-      Dim grv As DevExpress.XtraGrid.Views.Grid.GridView = TryCast(oMainView, DevExpress.XtraGrid.Views.Grid.GridView)
-      If grv Is Nothing Then Return
+      If Vista Is Nothing OrElse Not IsHandleCreated Then Return
+      bRidisegna = True
+      dgvRighe.Rows.Clear()
       dgvRighe.Columns.Clear()
-      For Each col As DevExpress.XtraGrid.Columns.GridColumn In grv.Columns.OrderBy(Function(c) c.VisibleIndex)
+      For Each col As DevExpress.XtraGrid.Columns.GridColumn In Vista.Columns.OrderBy(Function(c) c.VisibleIndex)
         If Not col.Visible OrElse String.IsNullOrEmpty(col.FieldName) Then Continue For
-        dgvRighe.Columns.Add(New DataGridViewTextBoxColumn With {.Name = col.Name, .DataPropertyName = col.FieldName,
-                             .HeaderText = col.Caption, .ReadOnly = Not col.OptionsColumn.AllowEdit OrElse col.OptionsColumn.ReadOnly})
+        dgvRighe.Columns.Add(New DataGridViewTextBoxColumn With {.Name = col.Name, .HeaderText = col.Caption, .Tag = col,
+                             .ReadOnly = Not col.OptionsColumn.AllowEdit OrElse col.OptionsColumn.ReadOnly})
       Next
+      bRidisegna = False
+      RidisegnaRighe()
+    End Sub
+
+    ''' <summary>Draws the rows of the BindingSource and puts the current cell on its position.</summary>
+    Public Sub RidisegnaRighe()
+      bRidisegnoChiesto = False
+      Dim bs As BindingSource = TryCast(oDataSource, BindingSource)
+      If bs Is Nothing OrElse Vista Is Nothing OrElse dgvRighe.IsCurrentCellInEditMode Then Return
+      bRidisegna = True
+      Try
+        dgvRighe.Rows.Clear()
+        For i As Integer = 0 To bs.Count - 1
+          Dim dr As DataRow = Vista.GetDataRow(i)
+          Dim vValori(dgvRighe.Columns.Count - 1) As Object
+          For c As Integer = 0 To dgvRighe.Columns.Count - 1
+            Dim strCampo As String = ColonnaVista(c).FieldName
+            If dr IsNot Nothing AndAlso dr.Table.Columns.Contains(strCampo) Then vValori(c) = dr(strCampo)
+          Next
+          dgvRighe.Rows.Add(vValori)
+        Next
+        If bs.Position >= 0 AndAlso bs.Position < dgvRighe.Rows.Count AndAlso dgvRighe.Columns.Count > 0 Then
+          Dim nCol As Integer = If(dgvRighe.CurrentCell Is Nothing, 0, dgvRighe.CurrentCell.ColumnIndex)
+          dgvRighe.CurrentCell = dgvRighe.Rows(bs.Position).Cells(nCol)
+        End If
+      Finally
+        bRidisegna = False
+      End Try
+    End Sub
+
+    Private Function ColonnaVista(ByVal nCol As Integer) As DevExpress.XtraGrid.Columns.GridColumn
+      Return CType(dgvRighe.Columns(nCol).Tag, DevExpress.XtraGrid.Columns.GridColumn)
+    End Function
+
+    Private Sub dgvRighe_CurrentCellChanged(ByVal sender As Object, ByVal e As EventArgs)
+      If bRidisegna OrElse dgvRighe.CurrentCell Is Nothing Then Return
+      Vista.FocusedRowHandle = dgvRighe.CurrentCell.RowIndex
+      Vista.FocusedColumn = ColonnaVista(dgvRighe.CurrentCell.ColumnIndex)
+    End Sub
+
+    ''' <summary>A user's edit of a cell: the value goes into the row (through the entity's checks).</summary>
+    Private Sub dgvRighe_CellEndEdit(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)
+      If bRidisegna Then Return
+      Dim dr As DataRow = Vista.GetDataRow(e.RowIndex)
+      Dim strCampo As String = ColonnaVista(e.ColumnIndex).FieldName
+      If dr Is Nothing OrElse Not dr.Table.Columns.Contains(strCampo) Then Return
+      Dim oVal As Object = dgvRighe.Rows(e.RowIndex).Cells(e.ColumnIndex).Value
+      If oVal Is Nothing OrElse (TypeOf oVal Is String AndAlso CStr(oVal) = "" AndAlso dr.Table.Columns(strCampo).DataType IsNot GetType(String)) Then oVal = DBNull.Value
+      Try
+        dr(strCampo) = oVal
+      Catch ex As Exception
+        MessageBox.Show(ex.Message)
+      End Try
+      Sorgente_Cambiata(Me, EventArgs.Empty)
+    End Sub
+
+    Private Sub dgvRighe_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+      If e.KeyCode = Keys.Down AndAlso dgvRighe.CurrentCell IsNot Nothing AndAlso dgvRighe.CurrentCell.RowIndex = dgvRighe.Rows.Count - 1 Then
+        Vista.NuovaRiga()
+        e.Handled = True
+      End If
     End Sub
 
     Public Sub BeginInit() Implements ISupportInitialize.BeginInit
@@ -641,6 +739,10 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
 
     Public Sub Focus()
       If GridControl IsNot Nothing Then GridControl.Focus()
+    End Sub
+
+    ''' <summary>A new row at the end, as the user asks with Down on the last row.</summary>
+    Public Overridable Sub NuovaRiga()
     End Sub
   End Class
 End Namespace

@@ -265,14 +265,25 @@ Public Class NTSGridView
     Return GetFocusedDataRow()
   End Function
 
-  ''' <summary>Moves to a new row at the end of the data.</summary>
+  Public Overrides Sub NuovaRiga()
+    NTSNuovo("")
+  End Sub
+
+  ''' <summary>Moves to a new row at the end of the data (a new row of the table, with its defaults).</summary>
   Public Sub NTSNuovo(ByVal strPar As String)
     Dim bs As BindingSource = BindingSource
     If bs Is Nothing OrElse Not NTSAllowInsert Then Return
     bs.EndEdit()
-    Dim drv As DataRowView = CType(bs.AddNew(), DataRowView)
-    bs.EndEdit()
-    bs.Position = bs.IndexOf(drv)
+    Dim dv As DataView = TryCast(bs.List, DataView)
+    If dv Is Nothing Then Return
+    Dim dr As DataRow = dv.Table.NewRow
+    dv.Table.Rows.Add(dr)
+    For i As Integer = bs.Count - 1 To 0 Step -1
+      If GetDataRow(i) Is dr Then
+        bs.Position = i
+        Exit For
+      End If
+    Next
   End Sub
 
   ''' <summary>

@@ -39,9 +39,12 @@ Public Class DocumentoTest
     frm.grvRighe.SetFocusedValue("VINO1")
     frm.grvRighe.FocusedColumn = frm.ec_quant
     frm.grvRighe.SetFocusedValue(12)
+    frm.grvRighe.NTSNuovo("")
+    frm.grvRighe.FocusedColumn = frm.ec_codart
+    frm.grvRighe.SetFocusedValue("VINO1")
     Assert.True(frm.Salva(False, False))
     Dim nNum As Integer = CInt(frm.oCleBoll.dttET.Rows(0)("et_numdoc"))
-    Assert.Equal(1L, CLng(amb.Valore("SELECT count(*) FROM movmag WHERE mm_tipork = 'B'")))
+    Assert.Equal(2L, CLng(amb.Valore("SELECT count(*) FROM movmag WHERE mm_tipork = 'B' AND mm_riga IN (1, 2)")))
     Assert.Equal("AB123CD", amb.Valore("SELECT tm_hhtrasportotarga FROM testhhdaa WHERE tm_hhtipork = 'B' AND tm_hhnumdoc = " & nNum))
 
     Dim frm2 As FROVEBOLL = amb.ApriBolla()
@@ -51,7 +54,7 @@ Public Class DocumentoTest
     Assert.Equal("AB123CD", frm2.oCleBoll.dttET.Rows(0)("xx_hhtrasportotarga"))
     Assert.Equal("AB123CD", frm2.cePageEAD.edxx_hhtrasportotarga.Text)
     Assert.Equal("DDT vini", frm2.oCleBoll.dttET.Rows(0)("xx_codhhtd"))
-    Assert.Equal(1, frm2.oCleBoll.dttEC.Rows.Count)
+    Assert.Equal(2, frm2.oCleBoll.dttEC.Rows.Count)
     Assert.Empty(amb.oApp.Messaggi)
 
     frm2.oCleBoll.dttET.Rows(0)("xx_hhnumeroarc") = "21ITABC0000000000001A"
