@@ -191,6 +191,10 @@ Namespace Global.DevExpress.XtraEditors
   Public Class SimpleButton
     Inherits Button
     Public Property ImageText As String = ""
+    ''' <summary>Raises Click as a user's click does, also on a form not shown (WinForms' asks for a window).</summary>
+    Public Shadows Sub PerformClick()
+      If Enabled Then OnClick(EventArgs.Empty)
+    End Sub
   End Class
 
   Public Class XtraUserControl
@@ -278,11 +282,17 @@ Namespace Global.DevExpress.XtraTab
       End Get
       Set(ByVal value As XtraTabPage)
         MyBase.SelectedTab = value
+        ' Without a window the WinForms tabs raise nothing: the page change is told here too.
+        PaginaCambiata()
       End Set
     End Property
 
     Protected Overrides Sub OnSelectedIndexChanged(ByVal e As EventArgs)
       MyBase.OnSelectedIndexChanged(e)
+      PaginaCambiata()
+    End Sub
+
+    Private Sub PaginaCambiata()
       If bSincronizza Then Return
       Dim oNuova As XtraTabPage = SelectedTabPage
       If oNuova Is Nothing OrElse oNuova Is oPaginaPrec Then Return

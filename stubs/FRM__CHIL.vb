@@ -265,14 +265,23 @@ Public Class NTSGridView
     Return GetFocusedDataRow()
   End Function
 
-  ''' <summary>Moves to a new row at the end of the data.</summary>
+  ''' <summary>
+  ''' Moves to a new row at the end of the data: the row is in the table when it gets the focus. On a
+  ''' new row still untouched (all its values the defaults) it stays there, as the grid has one new row.
+  ''' </summary>
   Public Sub NTSNuovo(ByVal strPar As String)
     Dim bs As BindingSource = BindingSource
     If bs Is Nothing OrElse Not NTSAllowInsert Then Return
     bs.EndEdit()
-    Dim drv As DataRowView = CType(bs.AddNew(), DataRowView)
-    bs.EndEdit()
-    bs.Position = bs.IndexOf(drv)
+    Dim drCorr As DataRow = GetFocusedDataRow()
+    If drCorr IsNot Nothing AndAlso drCorr.RowState = DataRowState.Added AndAlso
+       drCorr.Table.Columns.Cast(Of DataColumn).All(Function(c) Object.Equals(drCorr(c), c.DefaultValue)) Then Return
+    Dim dtt As DataTable = CType(bs.List, DataView).Table
+    Dim dr As DataRow = dtt.NewRow
+    dtt.Rows.Add(dr)
+    For i As Integer = 0 To bs.Count - 1
+      If CType(bs(i), DataRowView).Row Is dr Then bs.Position = i
+    Next
   End Sub
 
   ''' <summary>
