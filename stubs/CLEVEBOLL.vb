@@ -98,7 +98,7 @@ Public Class CLEMGDOCU
       Return
     End If
     If bNonValidare Then Return
-    Dim mi As MethodInfo = Metodo("BeforeColUpdate_" & e.Column.Table.TableName & "_" & e.Column.ColumnName)
+    Dim mi As MethodInfo = Metodo("BeforeColUpdate_" & TabellaHook(e.Column.Table) & "_" & e.Column.ColumnName)
     If mi Is Nothing Then Return
     Try
       Dim oRis As Object = mi.Invoke(Me, New Object() {sender, e})
@@ -116,7 +116,7 @@ Public Class CLEMGDOCU
     If lSaltaAfter.Remove(ChiaveCella(e)) Then Return
     If e.Row.RowState = DataRowState.Modified OrElse e.Row.RowState = DataRowState.Added Then RecordIsChanged = True
     If bNonValidare Then Return
-    For Each strNome As String In New String() {"AfterColUpdate_" & e.Column.Table.TableName & "_" & e.Column.ColumnName, "AfterColUpdate_" & e.Column.Table.TableName}
+    For Each strNome As String In New String() {"AfterColUpdate_" & TabellaHook(e.Column.Table) & "_" & e.Column.ColumnName, "AfterColUpdate_" & TabellaHook(e.Column.Table)}
       Dim mi As MethodInfo = Metodo(strNome)
       If mi Is Nothing Then Continue For
       Try
@@ -214,6 +214,10 @@ Public Class CLEMGDOCU
     Try
       RinominaTabella(ds.Tables("TESTMAG"), "TESTA", "tm_", "et_")
       RinominaTabella(ds.Tables("MOVMAG"), "CORPO", "mm_", "ec_")
+      ' The host's own row columns: lot code, size code and the row's background colour (ColoraCelle).
+      ds.Tables("CORPO").Columns.Add("xxo_lottox", GetType(String)).DefaultValue = ""
+      ds.Tables("CORPO").Columns.Add("xxo_codtagl", GetType(Integer)).DefaultValue = 0
+      ds.Tables("CORPO").Columns.Add("backcolor_row", GetType(Integer))
       Dim dttC As New DataTable("TESTAC")
       dttC.Columns.Add("codditt", GetType(String))
       For Each strCol As String In New String() {"tm_tipork", "tm_serie"}

@@ -141,6 +141,13 @@ Namespace Global.DevExpress.XtraEditors
         Text = If(value Is Nothing OrElse IsDBNull(value), "", value.ToString)
       End Set
     End Property
+    ''' <summary>Focused also as its form's active control: a form not shown has no window focus.</summary>
+    Public Overrides ReadOnly Property Focused As Boolean
+      Get
+        Dim frm As Form = FindForm()
+        Return MyBase.Focused OrElse (frm IsNot Nothing AndAlso frm.ActiveControl Is Me)
+      End Get
+    End Property
   End Class
 
   Public Class ButtonEdit

@@ -136,6 +136,7 @@ Public Class FRMVEBOLL
     For Each b As DevExpress.XtraBars.BarItem In New DevExpress.XtraBars.BarItem() {tlbNuovo, tlbApri, tlbSalva, tlbCancella, tlbDuplica, tlbZoom, tlbMnuRecord, tlbEsci}
       tlbMain.LinksPersistInfo.Add(New DevExpress.XtraBars.LinkPersistInfo(b))
     Next
+    InitializeComponentRighe()
 
     tsBoll = New NTSTabControl With {.Name = "tsBoll", .Dock = DockStyle.Fill}
     TabPage1 = New NTSTabPage With {.Name = "TabPage1", .Text = "&1 - Testata"}
@@ -214,6 +215,7 @@ Public Class FRMVEBOLL
 
   Public Overridable Sub InitControls_Corpo()
     grvRighe.NTSSetParam(oMenu, "Righe documento")
+    grvRighe.AddColumnBackColor("backcolor_row")
   End Sub
 
   ''' <summary>Binds the header fields to TESTA and the rows grid to CORPO of the entity's document.</summary>

@@ -178,10 +178,16 @@ Public Class FRM__CHIL
     ctl.Enabled = True
   End Sub
 
-  ''' <summary>The control F5 applies to: the last focused one.</summary>
+  ''' <summary>The control F5 applies to: the last focused one; the grid, whichever of its parts has the focus.</summary>
   Public Function NTSFindControlForZoom() As Control
-    If ActiveControl IsNot Nothing AndAlso Not TypeOf ActiveControl Is ContainerControl Then Return ActiveControl
-    Return NTSLastControlFocussed
+    Dim ctl As Control = NTSLastControlFocussed
+    If ActiveControl IsNot Nothing AndAlso Not TypeOf ActiveControl Is ContainerControl Then ctl = ActiveControl
+    Dim c As Control = If(ActiveControl, ctl)
+    Do While c IsNot Nothing
+      If TypeOf c Is DevExpress.XtraGrid.GridControl Then Return c
+      c = c.Parent
+    Loop
+    Return ctl
   End Function
 
   Public Sub SetFastZoom(ByRef strFast As String, ByRef keyPar As CLE__CLDP)
@@ -308,13 +314,13 @@ Public Class NTSGridView
     If GridControl IsNot Nothing Then GridControl.dgvRighe.Refresh()
   End Sub
 
-  ''' <summary>Deletes the current row; dtrVirtual gets a copy of it as it was.</summary>
+  ''' <summary>Deletes the current row, which leaves the table; dtrVirtual gets a copy of it as it was.</summary>
   Public Function NTSDeleteRigaCorrente(ByVal dc As BindingSource, ByVal bChiedi As Boolean, ByRef dtrVirtual As DataRow) As Boolean
     Dim dr As DataRow = GetFocusedDataRow()
     If dr Is Nothing OrElse Not NTSAllowDelete Then Return False
     dtrVirtual = dr.Table.NewRow
     dtrVirtual.ItemArray = dr.ItemArray
-    dr.Delete()
+    dr.Table.Rows.Remove(dr)
     Return True
   End Function
 End Class

@@ -10,8 +10,9 @@ Public Class NTSZOOM
   ''' <summary>
   ''' The codes (codice, descr) a zoom lists: ZOOMARTICO the articles, within the categories and
   ''' physical state of keyPar.strIntegr ("cat,cat|state"); ZOOMANAGRA the accounts of type
-  ''' keyPar.strTipo; ZOOMANALOTTI the lots of article keyPar.strTipo; ZOOMTABxxxx the codes of
-  ''' table TABxxxx.
+  ''' keyPar.strTipo; ZOOMANALOTTI the lots of article keyPar.strTipo; ZOOMTESTORD and ZOOMTESTMAG
+  ''' the numbers of the orders and documents of type keyPar.strTipo, year keyPar.nAnno, account
+  ''' keyPar.lContoCF when not 0; ZOOMTABxxxx the codes of table TABxxxx.
   ''' </summary>
   Public Shared Function ElencoCodici(ByVal strZoom As String, ByVal strDitta As String, ByVal keyPar As CLE__CLDP) As DataTable
     Dim cld As New CLDVEBOLL
@@ -30,6 +31,12 @@ Public Class NTSZOOM
       Case "ZOOMANALOTTI"
         strSQL = "SELECT lo_lotto AS codice, lo_descr AS descr FROM lotti"
         lWhere.Add("lo_codart = " & CLN__STD.CStrSQL(keyPar.strTipo))
+      Case "ZOOMTESTORD", "ZOOMTESTMAG"
+        Dim strP As String = If(strZoom.ToUpper = "ZOOMTESTORD", "td_", "tm_")
+        strSQL = String.Format("SELECT {0}{1} AS codice, {0}riferim AS descr FROM {2}", strP, If(strP = "td_", "numord", "numdoc"), strZoom.Substring(4).ToLower)
+        lWhere.Add(strP & "tipork = " & CLN__STD.CStrSQL(keyPar.strTipo))
+        lWhere.Add(strP & "anno = " & keyPar.nAnno)
+        If keyPar.lContoCF <> 0 Then lWhere.Add(strP & "conto = " & keyPar.lContoCF)
       Case Else
         Dim strTabella As String = strZoom.Substring(4)
         Dim strChiave As String = "", strDescr As String = ""

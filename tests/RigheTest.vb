@@ -18,7 +18,13 @@ Public Class RigheTest
         ('PROVA', 'SFUSO', 'Rosso sfuso', 'LT', 0, 0, 1, '02', '1', 13, 12.5, 13.5, 0.9950, 7),
         ('PROVA', 'BOTT', 'Rosso 0,75', 'CT', 4.5, 6, 1, '', '', 0, 12.5, 0, 0, 0),
         ('PROVA', 'ALTRO', 'Altra categoria', 'LT', 0, 0, 0, '07', '1', 0, 0, 0, 0, 0),
-        ('PROVA', 'MOSTO', 'Mosto', 'LT', 0, 0, 0, '03', '2', 0, 0, 0, 0, 0);")
+        ('PROVA', 'MOSTO', 'Mosto', 'LT', 0, 0, 0, '03', '2', 0, 0, 0, 0, 0);
+      INSERT INTO settings (codditt, se_programma, se_sezione, se_nome, se_valore) VALUES ('PROVA', 'BSVEBOLL', 'Opzioni', 'PDB_FamigliaConfezioni', 'CONF'),
+        ('PROVA', 'BSVEBOLL', 'Opzioni', 'PDB_ArticoloIVA04', 'IVA04'), ('PROVA', 'BSVEBOLL', 'Opzioni', 'PDB_ArticoloIVA10', 'IVA10'), ('PROVA', 'BSVEBOLL', 'Opzioni', 'PDB_ArticoloIVA22', 'IVA22');
+      INSERT INTO artico (codditt, ar_codart, ar_descr, ar_famprod, ar_codiva) VALUES ('PROVA', 'CESTO', 'Cesto regalo', 'CONF', 0), ('PROVA', 'OLIO', 'Olio', '', 1004),
+        ('PROVA', 'PASTA', 'Pasta', '', 1010), ('PROVA', 'IVA04', 'Quota IVA 4%', '', 1004), ('PROVA', 'IVA10', 'Quota IVA 10%', '', 1010), ('PROVA', 'IVA22', 'Quota IVA 22%', '', 1022);
+      INSERT INTO distbase (codditt, md_coddb, md_riga, md_codfigli, md_quant) VALUES ('PROVA', 'CESTO', 1, 'OLIO', 1), ('PROVA', 'CESTO', 2, 'PASTA', 2), ('PROVA', 'CESTO', 3, 'BOTT', 1);
+      INSERT INTO listini (codditt, lc_codart, lc_listino, lc_prezzo) VALUES ('PROVA', 'OLIO', 1, 5), ('PROVA', 'PASTA', 1, 2.5), ('PROVA', 'BOTT', 1, 10);")
     frm = amb.ApriBolla()
     frm.cbTipoDoc.SelectedValue = "B"
     frm.tlbNuovo.PerformClick()
@@ -46,6 +52,9 @@ Public Class RigheTest
     Assert.Equal(1, CInt(dr("ec_hhrifrigatpbf")))
     Assert.Equal("+", dr("xx_hhcalcolotpbf"))
     Assert.False(frm.tlbTotaliTPBF.Enabled)
+    frm.grvRighe.NTSNuovo("")
+    Cella(frm.ec_codart, "BOTT")
+    Assert.Equal(0.75D, CDec(frm.grvRighe.NTSGetCurrentDataRow("ec_hhcapacita")))
     Assert.Empty(amb.oApp.Messaggi)
   End Sub
 
@@ -130,5 +139,103 @@ Public Class RigheTest
     frm.cmdCambiaSequenzaTPBF.PerformClick()
     Assert.Equal("Travaso", frm.lbImpostazioniTPBF.Text)
     Assert.Equal(3, frm.oCleBoll.dttEC.Rows.Count)
+  End Sub
+
+  <Fact>
+  Public Sub ConfezioneRegaloConRigheIVA()
+    frm.grvRighe.NTSNuovo("")
+    Cella(frm.ec_codart, "CESTO")
+    Cella(frm.ec_quant, 2)
+    Cella(frm.ec_prezzo, 15)
+    Assert.True(frm.Salva(False, False))
+    Dim dtt As DataTable = frm.oCleBoll.dttEC
+    Assert.Equal(4, dtt.Rows.Count)
+    For Each r As String() In {New String() {"IVA04", "7.5"}, New String() {"IVA10", "7.5"}, New String() {"IVA22", "15"}}
+      Dim dr As DataRow = dtt.Select("ec_codart = '" & r(0) & "'")(0)
+      Assert.Equal(CDec(r(1)), CDec(dr("ec_prezzo")))
+      Assert.Equal(1D, CDec(dr("ec_misura1")))
+      Assert.Equal(Drawing.Color.OrangeRed.ToArgb, CInt(dr("backcolor_row")))
+    Next
+    Assert.Equal(0D, CDec(dtt.Select("ec_codart = 'CESTO'")(0)("ec_prezzo")))
+    Assert.Equal(30D, CDec(frm.oCleBoll.dttET.Rows(0)("et_totmerce")))
+    Assert.Equal(4L, CLng(amb.Valore("SELECT count(*) FROM movmag")))
+    Assert.Equal("ec_riga", frm.dcBollRighe.Sort)
+
+    frm.grvRighe.FocusedRowHandle = frm.dcBollRighe.Find("ec_codart", "CESTO")
+    frm.tlbCancellaRiga.PerformClick()
+    Assert.Equal(0, dtt.Rows.Count)
+    Assert.True(frm.Salva(False, False))
+    Assert.Equal(0L, CLng(amb.Valore("SELECT count(*) FROM movmag")))
+    Assert.Empty(amb.oApp.Messaggi)
+  End Sub
+
+  <Fact>
+  Public Sub ImportaOrdineERigheDiNota()
+    Dim nAnno As Integer = Today.Year
+    amb.Esegui(String.Format("INSERT INTO testord (codditt, td_tipork, td_anno, td_numord, td_conto, td_hhprogdis, td_hhseqdis, td_hhannodis) VALUES ('PROVA', 'R', {0}, 5, 1001, 12, 3, {0});
+      INSERT INTO movord (codditt, mo_tipork, mo_anno, mo_numord, mo_riga, mo_codart, mo_quant, mo_colli, mo_prezzo, mo_misura1, mo_prriga, mo_codhhcn, mo_hhfldisbase, mo_hhflrigaconf) VALUES
+        ('PROVA', 'R', {0}, 5, 1, 'CESTO', 1, 0, 0, 0, 0, 0, 'S', 'N'), ('PROVA', 'R', {0}, 5, 2, 'IVA04', 1, 0, 7.5, 1, 0, 0, 'N', 'S'),
+        ('PROVA', 'R', {0}, 5, 3, 'IVA22', 1, 0, 15, 1, 0, 0, 'N', 'S'), ('PROVA', 'R', {0}, 5, 4, 'BOTT', 12, 2, 6, 0, 0, 3, 'N', 'N'),
+        ('PROVA', 'R', {0}, 5, 5, 'SFUSO', 100, 0, 2, 0, 1, 0, 'N', 'N');
+      INSERT INTO testmag (codditt, tm_tipork, tm_anno, tm_numdoc, tm_conto) VALUES ('PROVA', 'W', {0}, 8, 1001);
+      INSERT INTO movmag (codditt, mm_tipork, mm_anno, mm_numdoc, mm_riga, mm_codart, mm_quant, mm_hhalcoleff, mm_hhvasca, mm_hhelencovasi, mm_codhhcn) VALUES ('PROVA', 'W', {0}, 8, 1, 'SFUSO', 50, 11, 12, ';12;', 3)", nAnno))
+    frm.grvRighe.NTSNuovo("")
+    Cella(frm.ec_codart, "SFUSO")
+    Cella(frm.ec_hhvasca, 12)
+    Cella(frm.ec_hhcalo, 2)
+    Assert.True(frm.Salva(False, False))
+
+    NTSZOOM.SceltaTest.Enqueue("5")
+    frm.tlbImportaOrdini.PerformClick()
+    Dim dttEC As DataTable = frm.oCleBoll.dttEC
+    Assert.Equal(6, dttEC.Rows.Count)
+    Assert.Equal({12, 3, nAnno}, {"et_hhprogdis", "et_hhseqdis", "et_hhannodis"}.Select(Function(c) CInt(frm.oCleBoll.dttET.Rows(0)(c))))
+    Dim drPacco As DataRow = dttEC.Select("ec_codart = 'CESTO'")(0)
+    Assert.Equal({2, 5, 1}, {"ec_riga", "ec_ornum", "ec_orriga"}.Select(Function(c) CInt(drPacco(c))))
+    Assert.Equal("S", drPacco("ec_hhdisbase"))
+    For Each dr As DataRow In dttEC.Select("ec_codart LIKE 'IVA*'")
+      Assert.Equal(2D, CDec(dr("ec_misura1")))
+      Assert.Equal("S", dr("ec_hhflrigaconf"))
+    Next
+    Assert.Equal(3, CInt(dttEC.Select("ec_codart = 'BOTT'")(0)("ec_codhhcn")))
+    Dim drSfuso As DataRow = dttEC.Select("ec_codart = 'SFUSO' AND ec_ornum = 5")(0)
+    Assert.Equal({"12", "2", "12.50"}, {"ec_hhvasca", "ec_hhcalo", "ec_hhalcoleff"}.Select(Function(c) drSfuso(c).ToString))
+
+    NTSZOOM.SceltaTest.Enqueue("8")
+    frm.tlbImportaDocumento.PerformClick()
+    Dim drNota As DataRow = dttEC.Rows(dttEC.Rows.Count - 1)
+    Assert.Equal({"SFUSO", "11.00", "12", ";12;", "3"}, {"ec_codart", "ec_hhalcoleff", "ec_hhvasca", "ec_hhelencovasi", "ec_codhhcn"}.Select(Function(c) drNota(c).ToString))
+    Assert.True(frm.Salva(False, False))
+    Assert.Equal(7L, CLng(amb.Valore("SELECT count(*) FROM movmag WHERE mm_tipork = 'B'")))
+    Assert.Empty(amb.oApp.Messaggi)
+  End Sub
+
+  <Fact>
+  Public Sub ZoomArticoloLottoECommittente()
+    amb.Esegui("INSERT INTO lotti (codditt, lo_codart, lo_lotto) VALUES ('PROVA', 'SFUSO', 'L1'), ('PROVA', 'SFUSO', 'L2');
+      INSERT INTO anagra (codditt, an_conto, an_descr1) VALUES ('PROVA', 2002, 'Cantina Bianchi')")
+    frm.edEt_tipobf.NTSTextDB = "40"
+    frm.grvRighe.NTSNuovo("")
+    frm.ActiveControl = frm.grRighe.dgvRighe
+    frm.grvRighe.FocusedColumn = frm.ec_codart
+    NTSZOOM.SceltaTest.Enqueue("ALTRO")
+    frm.tlbZoom.PerformClick()
+    Dim dr As DataRow = frm.grvRighe.NTSGetCurrentDataRow
+    Assert.Equal("", dr("ec_codart").ToString.Trim)
+    NTSZOOM.SceltaTest.Enqueue("SFUSO")
+    frm.tlbZoom.PerformClick()
+    Assert.Equal("SFUSO", dr("ec_codart"))
+    Assert.Equal(10, CInt(dr("ec_causale")))
+    frm.grvRighe.FocusedColumn = frm.xxo_lottox
+    NTSZOOM.SceltaTest.Enqueue("L2")
+    frm.tlbZoom.PerformClick()
+    Assert.Equal("L2", dr("xxo_lottox"))
+
+    frm.ActiveControl = frm.edEt_hhcontocommit
+    NTSZOOM.SceltaTest.Enqueue("2002")
+    frm.tlbZoom.PerformClick()
+    Assert.Equal(2002, CInt(frm.oCleBoll.dttET.Rows(0)("et_hhcontocommit")))
+    Assert.Equal("Cantina Bianchi", frm.oCleBoll.dttET.Rows(0)("xx_hhcontocommit"))
+    Assert.Empty(amb.oApp.Messaggi)
   End Sub
 End Class

@@ -78,6 +78,15 @@ ALTER TABLE movmag ADD COLUMN mm_codhhcn smallint NOT NULL DEFAULT 0,
   ADD COLUMN mm_hhalcoleff numeric(9,2) NOT NULL DEFAULT 0,
   ADD COLUMN mm_hhalcoltot numeric(9,2) NOT NULL DEFAULT 0;
 
+ALTER TABLE testord ADD COLUMN td_hhaggcontrop integer NOT NULL DEFAULT 0,
+  ADD COLUMN td_hhprogdis integer NOT NULL DEFAULT 0,
+  ADD COLUMN td_hhseqdis integer NOT NULL DEFAULT 0,
+  ADD COLUMN td_hhannodis integer NOT NULL DEFAULT 0;
+
+ALTER TABLE movord ADD COLUMN mo_codhhcn smallint NOT NULL DEFAULT 0,
+  ADD COLUMN mo_hhfldisbase char(1) NOT NULL DEFAULT 'N',
+  ADD COLUMN mo_hhflrigaconf char(1) NOT NULL DEFAULT 'N';
+
 -- The module's own tables
 CREATE TABLE testhhdaa (
   codditt varchar(12) NOT NULL, tm_coddibe integer NOT NULL DEFAULT 1, tm_hhconto integer NOT NULL DEFAULT 0,

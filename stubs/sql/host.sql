@@ -93,6 +93,23 @@ CREATE TABLE tabvett (
   tb_desvet2 varchar(50) NOT NULL DEFAULT '', tb_codforn integer NOT NULL DEFAULT 0,
   PRIMARY KEY (codditt, tb_codvett));
 
+CREATE TABLE testord (
+  codditt varchar(12) NOT NULL, td_tipork char(1) NOT NULL, td_anno integer NOT NULL,
+  td_serie char(1) NOT NULL DEFAULT ' ', td_numord integer NOT NULL, td_datord date,
+  td_conto integer NOT NULL DEFAULT 0, td_riferim varchar(50) NOT NULL DEFAULT '',
+  PRIMARY KEY (codditt, td_tipork, td_anno, td_serie, td_numord));
+
+CREATE TABLE movord (
+  codditt varchar(12) NOT NULL, mo_tipork char(1) NOT NULL, mo_anno integer NOT NULL,
+  mo_serie char(1) NOT NULL DEFAULT ' ', mo_numord integer NOT NULL, mo_riga integer NOT NULL,
+  mo_codart varchar(50) NOT NULL DEFAULT '', mo_descr varchar(80) NOT NULL DEFAULT '',
+  mo_unmis varchar(3) NOT NULL DEFAULT '', mo_colli numeric(18,6) NOT NULL DEFAULT 0,
+  mo_quant numeric(18,6) NOT NULL DEFAULT 0, mo_prezzo numeric(18,6) NOT NULL DEFAULT 0,
+  mo_scont1 numeric(9,3) NOT NULL DEFAULT 0, mo_scont2 numeric(9,3) NOT NULL DEFAULT 0,
+  mo_scont3 numeric(9,3) NOT NULL DEFAULT 0, mo_misura1 numeric(18,6) NOT NULL DEFAULT 0,
+  mo_prriga integer NOT NULL DEFAULT 0,
+  PRIMARY KEY (codditt, mo_tipork, mo_anno, mo_serie, mo_numord, mo_riga));
+
 CREATE TABLE testmag (
   codditt varchar(12) NOT NULL, tm_tipork char(1) NOT NULL, tm_anno integer NOT NULL,
   tm_serie char(1) NOT NULL DEFAULT ' ', tm_numdoc integer NOT NULL, tm_datdoc date,
