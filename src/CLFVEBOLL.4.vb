@@ -253,7 +253,7 @@ Partial Public Class CLFVEBOLL
         ' background.
         ColoraCelle = MyBase.ColoraCelle(dtrRow)
         Try
-            If NTSCStr(dtrRow("ec_hhflrigaconf")) = "S" Then dtrRow("backcolor_row") = Color.OrangeRed.ToArgb
+            If NTSCStr(dtrRow("ec_hhflrigaconf")) = "S" Then dtrRow("backcolor_ec_riga") = Color.OrangeRed.ToArgb
         Catch ex As Exception
             GestErr(ex, Me)
             Return False

@@ -141,6 +141,13 @@ Namespace Global.DevExpress.XtraEditors
         Text = If(value Is Nothing OrElse IsDBNull(value), "", value.ToString)
       End Set
     End Property
+    ''' <summary>Focused also as its form's active control: a form not shown has no window focus.</summary>
+    Public Overrides ReadOnly Property Focused As Boolean
+      Get
+        Dim frm As Form = FindForm()
+        Return MyBase.Focused OrElse (frm IsNot Nothing AndAlso frm.ActiveControl Is Me)
+      End Get
+    End Property
   End Class
 
   Public Class ButtonEdit
@@ -282,11 +289,17 @@ Namespace Global.DevExpress.XtraTab
       End Get
       Set(ByVal value As XtraTabPage)
         MyBase.SelectedTab = value
+        ' Without a window the WinForms tabs raise nothing: the page change is told here too.
+        PaginaCambiata()
       End Set
     End Property
 
     Protected Overrides Sub OnSelectedIndexChanged(ByVal e As EventArgs)
       MyBase.OnSelectedIndexChanged(e)
+      PaginaCambiata()
+    End Sub
+
+    Private Sub PaginaCambiata()
       If bSincronizza Then Return
       Dim oNuova As XtraTabPage = SelectedTabPage
       If oNuova Is Nothing OrElse oNuova Is oPaginaPrec Then Return

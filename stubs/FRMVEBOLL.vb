@@ -136,6 +136,7 @@ Public Class FRMVEBOLL
     For Each b As DevExpress.XtraBars.BarItem In New DevExpress.XtraBars.BarItem() {tlbNuovo, tlbApri, tlbSalva, tlbCancella, tlbDuplica, tlbZoom, tlbMnuRecord, tlbEsci}
       tlbMain.LinksPersistInfo.Add(New DevExpress.XtraBars.LinkPersistInfo(b))
     Next
+    InitializeComponentRighe()
 
     tsBoll = New NTSTabControl With {.Name = "tsBoll", .Dock = DockStyle.Fill}
     TabPage1 = New NTSTabPage With {.Name = "TabPage1", .Text = "&1 - Testata"}

@@ -178,10 +178,16 @@ Public Class FRM__CHIL
     ctl.Enabled = True
   End Sub
 
-  ''' <summary>The control F5 applies to: the last focused one.</summary>
+  ''' <summary>The control F5 applies to: the last focused one; the grid, whichever of its parts has the focus.</summary>
   Public Function NTSFindControlForZoom() As Control
-    If ActiveControl IsNot Nothing AndAlso Not TypeOf ActiveControl Is ContainerControl Then Return ActiveControl
-    Return NTSLastControlFocussed
+    Dim ctl As Control = NTSLastControlFocussed
+    If ActiveControl IsNot Nothing AndAlso Not TypeOf ActiveControl Is ContainerControl Then ctl = ActiveControl
+    Dim c As Control = If(ActiveControl, ctl)
+    Do While c IsNot Nothing
+      If TypeOf c Is DevExpress.XtraGrid.GridControl Then Return c
+      c = c.Parent
+    Loop
+    Return ctl
   End Function
 
   Public Sub SetFastZoom(ByRef strFast As String, ByRef keyPar As CLE__CLDP)
@@ -269,20 +275,22 @@ Public Class NTSGridView
     NTSNuovo("")
   End Sub
 
-  ''' <summary>Moves to a new row at the end of the data (a new row of the table, with its defaults).</summary>
+  ''' <summary>
+  ''' Moves to a new row at the end of the data: the row is in the table when it gets the focus. On a
+  ''' new row still untouched (all its values the defaults) it stays there, as the grid has one new row.
+  ''' </summary>
   Public Sub NTSNuovo(ByVal strPar As String)
     Dim bs As BindingSource = BindingSource
     If bs Is Nothing OrElse Not NTSAllowInsert Then Return
     bs.EndEdit()
-    Dim dv As DataView = TryCast(bs.List, DataView)
-    If dv Is Nothing Then Return
-    Dim dr As DataRow = dv.Table.NewRow
-    dv.Table.Rows.Add(dr)
-    For i As Integer = bs.Count - 1 To 0 Step -1
-      If GetDataRow(i) Is dr Then
-        bs.Position = i
-        Exit For
-      End If
+    Dim drCorr As DataRow = GetFocusedDataRow()
+    If drCorr IsNot Nothing AndAlso drCorr.RowState = DataRowState.Added AndAlso
+       drCorr.Table.Columns.Cast(Of DataColumn).All(Function(c) Object.Equals(drCorr(c), c.DefaultValue)) Then Return
+    Dim dtt As DataTable = CType(bs.List, DataView).Table
+    Dim dr As DataRow = dtt.NewRow
+    dtt.Rows.Add(dr)
+    For i As Integer = 0 To bs.Count - 1
+      If CType(bs(i), DataRowView).Row Is dr Then bs.Position = i
     Next
   End Sub
 
@@ -310,13 +318,13 @@ Public Class NTSGridView
     If GridControl IsNot Nothing Then GridControl.dgvRighe.Refresh()
   End Sub
 
-  ''' <summary>Deletes the current row; dtrVirtual gets a copy of it as it was.</summary>
+  ''' <summary>Deletes the current row, which leaves the table; dtrVirtual gets a copy of it as it was.</summary>
   Public Function NTSDeleteRigaCorrente(ByVal dc As BindingSource, ByVal bChiedi As Boolean, ByRef dtrVirtual As DataRow) As Boolean
     Dim dr As DataRow = GetFocusedDataRow()
     If dr Is Nothing OrElse Not NTSAllowDelete Then Return False
     dtrVirtual = dr.Table.NewRow
     dtrVirtual.ItemArray = dr.ItemArray
-    dr.Delete()
+    dr.Table.Rows.Remove(dr)
     Return True
   End Function
 End Class
