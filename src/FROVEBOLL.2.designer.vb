@@ -1136,9 +1136,15 @@ Partial Public Class FROVEBOLL
 
         Me.NtsBarManager1.Items.Add(Me.tlbTotaliTPBF)
         Me.NtsBarManager1.Items.Add(Me.tlbFrequenti)
+        Me.NtsBarManager1.Items.Add(Me.tlbMostoConcentrato)
+        Me.NtsBarManager1.Items.Add(Me.tlbRiclassificazione)
+        Me.NtsBarManager1.Items.Add(Me.tlbDichiarazioneSpum)
 
         Me.tlbMnuRecord.ItemLinks.Insert(0, Me.tlbTotaliTPBF)
         Me.tlbMnuRecord.ItemLinks.Insert(0, Me.tlbFrequenti)
+        Me.tlbMnuRecord.ItemLinks.Insert(0, Me.tlbMostoConcentrato)
+        Me.tlbMnuRecord.ItemLinks.Insert(0, Me.tlbRiclassificazione)
+        Me.tlbMnuRecord.ItemLinks.Insert(0, Me.tlbDichiarazioneSpum)
 
         'end codes
 
