@@ -127,8 +127,16 @@ Public Class CLEMGDOCU
     Next
   End Sub
 
+  ''' <summary>A new account or destination: its row and name (xx_conto, xx_coddest).</summary>
   Public Overridable Sub AfterColUpdate_TESTA(ByVal sender As Object, ByVal e As DataColumnChangeEventArgs)
-    If e.Column.ColumnName = "et_conto" Then CaricaCliente()
+    If e.Column.ColumnName = "et_conto" Then
+      CaricaCliente()
+      e.Row("xx_conto") = If(dttEt_conto.Rows.Count = 1, dttEt_conto.Rows(0)("an_descr1"), "")
+    ElseIf e.Column.ColumnName = "et_coddest" Then
+      Dim strNome As String = ""
+      oCldDocu.ValCodiceDb(CLN__STD.NTSCStr(e.Row("et_coddest")), strDittaCorrente, "DESTDIV", "N", strNome, Nothing, CLN__STD.NTSCStr(e.Row("et_conto")))
+      e.Row("xx_coddest") = strNome
+    End If
   End Sub
 
   ''' <summary>The document's account (ANAGRA row) in dttEt_conto.</summary>
