@@ -195,7 +195,7 @@ Partial Public Class FRMHHPROM
         Dim ret As Integer, res As Boolean = True
         Try
             Me.ValidaLastControl()
-            ret = Me.grvPromo.NTSSalvaRigaCorrente(Me.dcPromo, oCleBoll.RecordIsChanged, False)
+            ret = Me.grvPromo.NTSSalvaRigaCorrente(Me.dcPromo, oCleBoll.bPromoHasChanges, False)
             ' Yes validates and saves, No restores the current row, Cancel returns False. Abort
             ' does nothing and returns True.
             Select Case ret

@@ -573,7 +573,7 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
     End Sub
 
     ''' <summary>Index of the focused row in the BindingSource, InvalidRowHandle when there is none.</summary>
-    Public Property FocusedRowHandle As Integer
+    Public Overridable Property FocusedRowHandle As Integer
       Get
         Dim bs As BindingSource = BindingSource
         If bs Is Nothing OrElse bs.Count = 0 Then Return InvalidRowHandle

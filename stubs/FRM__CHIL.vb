@@ -276,19 +276,30 @@ Public Class NTSGridView
   End Sub
 
   ''' <summary>
-  ''' Confirms the edit of the current row: Yes when it changed and NTSBeforeRowUpdate allowed it,
-  ''' Abort when nothing changed, Cancel when refused.
+  ''' Ends the edit of the current row: Yes when the caller's record changed (bModificato), so the
+  ''' caller saves it; Abort when there is nothing to save.
   ''' </summary>
   Public Function NTSSalvaRigaCorrente(ByVal dc As BindingSource, ByVal bModificato As Boolean, ByVal bChiedi As Boolean) As Integer
-    Dim dr As DataRow = GetFocusedDataRow()
-    If dr Is Nothing Then Return DialogResult.Abort
+    If GetFocusedDataRow() Is Nothing Then Return DialogResult.Abort
     dc.EndEdit()
-    If Not bModificato AndAlso dr.RowState = DataRowState.Unchanged Then Return DialogResult.Abort
-    Dim e As New DevExpress.XtraGrid.Views.Base.RowAllowEventArgs(FocusedRowHandle)
-    RaiseEvent NTSBeforeRowUpdate(Me, e)
-    If Not e.Allow Then Return DialogResult.Cancel
-    Return DialogResult.Yes
+    Return If(bModificato, DialogResult.Yes, DialogResult.Abort)
   End Function
+
+  ''' <summary>Leaving an edited row raises NTSBeforeRowUpdate first: when refused, the row stays focused.</summary>
+  Public Overrides Property FocusedRowHandle As Integer
+    Get
+      Return MyBase.FocusedRowHandle
+    End Get
+    Set(ByVal value As Integer)
+      Dim dr As DataRow = GetFocusedDataRow()
+      If value <> MyBase.FocusedRowHandle AndAlso dr IsNot Nothing AndAlso dr.RowState <> DataRowState.Unchanged Then
+        Dim e As New DevExpress.XtraGrid.Views.Base.RowAllowEventArgs(MyBase.FocusedRowHandle)
+        RaiseEvent NTSBeforeRowUpdate(Me, e)
+        If Not e.Allow Then Return
+      End If
+      MyBase.FocusedRowHandle = value
+    End Set
+  End Property
 
   Public Function NTSRipristinaRigaCorrenteBefore(ByVal dc As BindingSource, ByVal bChiedi As Boolean) As Boolean
     dc.CancelEdit()
