@@ -294,8 +294,7 @@ Public Class CLDVEBOLL
   ''' <summary>
   ''' The document as TESTMAG (its header, or for a new one a row with the table's defaults) and
   ''' MOVMAG (its rows, in order), with the host's own columns: the account's and destination's
-  ''' names (xx_conto, xx_coddest), the rows' lot code (xxo_lottox). False when an existing
-  ''' document is not found.
+  ''' names (xx_conto, xx_coddest). False when an existing document is not found.
   ''' </summary>
   Public Overridable Function ApriDocumento(ByVal strDitta As String, ByVal bNew As Boolean, ByVal strTipoDoc As String, ByVal nAnno As Integer,
                                             ByVal strSerie As String, ByVal lNumdoc As Integer, ByRef ds As DataSet,
@@ -303,7 +302,7 @@ Public Class CLDVEBOLL
     ds = New DataSet
     OpenRecordset("SELECT testmag.*, an_descr1 AS xx_conto, dd_nomdest AS xx_coddest FROM testmag LEFT JOIN anagra ON anagra.codditt = testmag.codditt AND an_conto = tm_conto" &
                   " LEFT JOIN destdiv ON destdiv.codditt = testmag.codditt AND dd_conto = tm_conto AND dd_coddest = tm_coddest WHERE " & If(bNew, "1 = 0", "testmag." & WhereDoc("tm_", strDitta, strTipoDoc, nAnno, strSerie, lNumdoc)), , "TESTMAG", ds)
-    OpenRecordset("SELECT movmag.*, CAST('' AS varchar) AS xxo_lottox FROM movmag WHERE " & If(bNew, "1 = 0", WhereDoc("mm_", strDitta, strTipoDoc, nAnno, strSerie, lNumdoc) & " ORDER BY mm_riga"), , "MOVMAG", ds)
+    OpenRecordset("SELECT * FROM movmag WHERE " & If(bNew, "1 = 0", WhereDoc("mm_", strDitta, strTipoDoc, nAnno, strSerie, lNumdoc) & " ORDER BY mm_riga"), , "MOVMAG", ds)
     SetTableDefaultValueFromDB("TESTMAG", ds)
     SetTableDefaultValueFromDB("MOVMAG", ds)
     If bNew Then
