@@ -278,11 +278,17 @@ Namespace Global.DevExpress.XtraTab
       End Get
       Set(ByVal value As XtraTabPage)
         MyBase.SelectedTab = value
+        ' Without a window (form not shown) WinForms raises no change: the page change is told here.
+        If Not IsHandleCreated Then NotificaCambioPagina()
       End Set
     End Property
 
     Protected Overrides Sub OnSelectedIndexChanged(ByVal e As EventArgs)
       MyBase.OnSelectedIndexChanged(e)
+      NotificaCambioPagina()
+    End Sub
+
+    Private Sub NotificaCambioPagina()
       If bSincronizza Then Return
       Dim oNuova As XtraTabPage = SelectedTabPage
       If oNuova Is Nothing OrElse oNuova Is oPaginaPrec Then Return

@@ -251,7 +251,11 @@ Public Class FRMVEBOLL
   Public Overridable Sub grRighe_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles grRighe.Enter
   End Sub
 
+  ''' <summary>Leaving the rows page confirms the current row and computes the document's totals.</summary>
   Public Overridable Sub tsBoll_SelectedPageChanged(ByVal sender As Object, ByVal e As DevExpress.XtraTab.TabPageChangedEventArgs) Handles tsBoll.SelectedPageChanged
+    If e.PrevPage Is TabPage2 AndAlso e.Page IsNot TabPage2 AndAlso oCleBoll.dttET IsNot Nothing Then
+      If ConfermaRigaCorrente() Then oCleBoll.CalcolaTotali()
+    End If
   End Sub
 
   Public Overridable Sub grvRighe_NTSFocusedRowChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles grvRighe.NTSFocusedRowChanged
@@ -317,11 +321,12 @@ Public Class FRMVEBOLL
     Try
       NTSFormClearDataBinding(Me)
       Bindcontrols()
-      oCleBoll.CalcolaTotali()
       edNumDoc.Text = CLN__STD.NTSCStr(oCleBoll.dttET.Rows(0)("et_numdoc"))
     Finally
       bInLoadDoc = False
     End Try
+    ' Once loaded: the entity's events during the totals are handled (a replaced row goes).
+    oCleBoll.CalcolaTotali()
     SetStato(1, True)
   End Sub
 
@@ -343,18 +348,24 @@ Public Class FRMVEBOLL
   ''' </summary>
   Public Function Salva(ByVal bChiedi As Boolean, ByVal bChiudi As Boolean) As Boolean
     If oCleBoll.dttET Is Nothing Then Return False
+    If Not ConfermaRigaCorrente() Then Return False
+    oCleBoll.CalcolaTotali()
+    If Not oCleBoll.SalvaDocumento(If(oCleBoll.bNew, "N", "U")) Then Return False
+    MostraDocumento()
+    Return True
+  End Function
+
+  ''' <summary>Ends the pending edits (last field, current row); a new row is confirmed. False when refused.</summary>
+  Protected Function ConfermaRigaCorrente() As Boolean
     ValidaLastControl()
     dcBoll.EndEdit()
     dcBollRighe.EndEdit()
     If dcBollRighe.Position >= 0 AndAlso dcBollRighe.Position < oCleBoll.dttEC.Rows.Count Then
       Dim dr As DataRow = grvRighe.GetDataRow(dcBollRighe.Position)
       If dr IsNot Nothing AndAlso dr.RowState = DataRowState.Added AndAlso CLN__STD.NTSCInt(dr("ec_riga")) = 0 Then
-        If Not oCleBoll.RecordSalva(oCleBoll.dttEC.Rows.IndexOf(dr), False, Nothing) Then Return False
+        Return oCleBoll.RecordSalva(oCleBoll.dttEC.Rows.IndexOf(dr), False, Nothing)
       End If
     End If
-    oCleBoll.CalcolaTotali()
-    If Not oCleBoll.SalvaDocumento(If(oCleBoll.bNew, "N", "U")) Then Return False
-    MostraDocumento()
     Return True
   End Function
 

@@ -270,9 +270,13 @@ Public Class NTSGridView
     Dim bs As BindingSource = BindingSource
     If bs Is Nothing OrElse Not NTSAllowInsert Then Return
     bs.EndEdit()
-    Dim drv As DataRowView = CType(bs.AddNew(), DataRowView)
-    bs.EndEdit()
-    bs.Position = bs.IndexOf(drv)
+    ' The row is in the table before the grid moves to it, so the focused row is a real one.
+    Dim dtt As DataTable = CType(bs.List, DataView).Table
+    Dim dr As DataRow = dtt.NewRow
+    dtt.Rows.Add(dr)
+    For i As Integer = 0 To bs.Count - 1
+      If GetDataRow(i) Is dr Then bs.Position = i
+    Next
   End Sub
 
   ''' <summary>
@@ -305,7 +309,8 @@ Public Class NTSGridView
     If dr Is Nothing OrElse Not NTSAllowDelete Then Return False
     dtrVirtual = dr.Table.NewRow
     dtrVirtual.ItemArray = dr.ItemArray
-    dr.Delete()
+    ' The row leaves the table: the entity learns of it from dtrVirtual, the row as it was.
+    dr.Table.Rows.Remove(dr)
     Return True
   End Function
 End Class
