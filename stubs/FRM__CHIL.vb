@@ -335,6 +335,7 @@ Public Class NTSGridView
     If dr Is Nothing OrElse Not NTSAllowDelete Then Return False
     dtrVirtual = dr.Table.NewRow
     dtrVirtual.ItemArray = dr.ItemArray
+    ' The row leaves the table: the entity learns of it from dtrVirtual, the row as it was.
     dr.Table.Rows.Remove(dr)
     Return True
   End Function
