@@ -131,11 +131,17 @@ Public Class VuotiTest
     ' An invoice is its own invoice reference.
     Assert.Equal(String.Format("C BOTT 12.00 0.20 A{0}, C CASSA 2.00 5.00 A{0}, R CASSA 3.00 5.00 A{0}", nNum), Movimenti(nNum))
     Assert.Contains("INSERT INTO movhhvuo", IO.File.ReadAllText(IO.Path.Combine(amb.oApp.RptDir, "LogVuoti.txt")))
+    ' The saved movements are in the balance, and the document shown again takes its own out.
+    Assert.Equal(5D, CDec(amb.Valore("SELECT sv_consegnati_sto - sv_resi_sto + sv_consegnati - sv_resi FROM salhhvuo WHERE sv_codart = 'CASSA'")))
+    Dim rwC As DataRow = frm.oCleBoll.dttETC.Rows(0)
+    Dim nSlot As Integer = Enumerable.Range(1, 60).First(Function(i) CStr(rwC("tm_hhvuoto" & i)) = "CASSA")
+    Assert.Equal(6D, CDec(rwC("tm_hhprecvuoto" & nSlot)))
     Assert.Empty(amb.oApp.Messaggi)
 
     amb.oApp.RisposteTest.Enqueue(DialogResult.Yes)
     frm.tlbCancella.PerformClick()
     Assert.Equal(0L, CLng(amb.Valore("SELECT count(*) FROM movhhvuo")))
+    Assert.Equal(6D, CDec(amb.Valore("SELECT sv_consegnati_sto - sv_resi_sto + sv_consegnati - sv_resi FROM salhhvuo WHERE sv_codart = 'CASSA'")))
   End Sub
 
   <Fact>

@@ -180,3 +180,23 @@ CREATE TABLE tabhhdibe (
   tb_luogospedindirizzo varchar(65) NOT NULL DEFAULT '', tb_luogospednumerocivico varchar(11) NOT NULL DEFAULT '',
   tb_luogospedcap varchar(10) NOT NULL DEFAULT '', tb_luogospedlocalita varchar(50) NOT NULL DEFAULT '',
   PRIMARY KEY (codditt, tb_coddibe));
+
+-- The empties balance (salhhvuo) follows the empties movements: delivered ('C') and returned
+-- quantities of a customer's container are added when a movement is written, taken away when it
+-- is removed.
+CREATE FUNCTION movhhvuo_saldo() RETURNS trigger LANGUAGE plpgsql AS $$
+BEGIN
+  IF TG_OP IN ('UPDATE', 'DELETE') THEN
+    UPDATE salhhvuo SET sv_consegnati = sv_consegnati - CASE WHEN OLD.mvv_tipo = 'C' THEN OLD.mvv_quant ELSE 0 END,
+                        sv_resi = sv_resi - CASE WHEN OLD.mvv_tipo = 'C' THEN 0 ELSE OLD.mvv_quant END
+     WHERE codditt = OLD.codditt AND sv_conto = OLD.mvv_conto AND sv_codart = OLD.mvv_codart;
+  END IF;
+  IF TG_OP IN ('INSERT', 'UPDATE') THEN
+    INSERT INTO salhhvuo (codditt, sv_conto, sv_codart) VALUES (NEW.codditt, NEW.mvv_conto, NEW.mvv_codart) ON CONFLICT DO NOTHING;
+    UPDATE salhhvuo SET sv_consegnati = sv_consegnati + CASE WHEN NEW.mvv_tipo = 'C' THEN NEW.mvv_quant ELSE 0 END,
+                        sv_resi = sv_resi + CASE WHEN NEW.mvv_tipo = 'C' THEN 0 ELSE NEW.mvv_quant END
+     WHERE codditt = NEW.codditt AND sv_conto = NEW.mvv_conto AND sv_codart = NEW.mvv_codart;
+  END IF;
+  RETURN NULL;
+END $$;
+CREATE TRIGGER movhhvuo_saldo AFTER INSERT OR UPDATE OR DELETE ON movhhvuo FOR EACH ROW EXECUTE FUNCTION movhhvuo_saldo();
