@@ -30,13 +30,11 @@ Namespace Global.DevExpress.Utils
     Public Property UseTextOptions As Boolean
     Public Property UseBackColor As Boolean
     Public Property UseForeColor As Boolean
-    Public Property UseFont As Boolean
   End Class
 
   Public Class AppearanceObject
     Public Property BackColor As Color
     Public Property ForeColor As Color
-    Public Property Font As Font
     Public ReadOnly Property Options As New AppearanceOptions
     Public ReadOnly Property TextOptions As New TextOptions
   End Class
@@ -499,7 +497,6 @@ Namespace Global.DevExpress.XtraGrid.Columns
     Public ReadOnly Property OptionsColumn As New OptionsColumn
     Public ReadOnly Property OptionsFilter As New OptionsColumnFilter
     Public ReadOnly Property AppearanceCell As New DevExpress.Utils.AppearanceObject
-    Public ReadOnly Property AppearanceHeader As New DevExpress.Utils.AppearanceObject
     Private bVisible As Boolean = True
     Public Overridable Property Visible As Boolean
       Get
@@ -768,12 +765,6 @@ Namespace Global.DevExpress.XtraBars
     Right = 3
     Bottom = 4
   End Enum
-  Public Enum BarItemVisibility
-    Always = 0
-    Never = 1
-    OnlyInCustomizing = 2
-    OnlyInRuntime = 3
-  End Enum
 
   Public Class BarShortcut
     Public ReadOnly Property Key As Keys
@@ -799,7 +790,6 @@ Namespace Global.DevExpress.XtraBars
     Public Property Id As Integer
     Public Property Glyph As Image
     Public Property ItemShortcut As BarShortcut
-    Public Property Visibility As BarItemVisibility
     Public Property Enabled As Boolean = True
     Public Property Visible As Boolean = True
     Public Event ItemClick As ItemClickEventHandler

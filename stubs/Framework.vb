@@ -27,7 +27,6 @@ Public Delegate Sub NTSEventHandler(ByVal sender As Object, ByRef e As NTSEventA
 ''' <summary>Parameters a program or zoom passes to another.</summary>
 Public Class CLE__CLDP
   Public ctlPar1 As Object
-  Public ctlPar2 As Object
   Public oParam As Object
   Public strTipo As String = ""
   Public strIntegr As String = ""

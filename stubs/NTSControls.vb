@@ -192,10 +192,6 @@ Public Class NTSTextBoxData
   End Sub
 End Class
 
-Public Class NTSMemoBox
-  Inherits NTSTextBox
-End Class
-
 ''' <summary>A check box whose value ("S"/"N") lives in the text box NTSText, the one bound to the row.</summary>
 Public Class NTSCheckBox
   Inherits DevExpress.XtraEditors.CheckEdit
