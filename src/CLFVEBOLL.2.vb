@@ -24,8 +24,7 @@ Partial Public Class CLFVEBOLL
                             oCldDocu.ValCodiceDb(NTSCStr(dttClifor.Rows(0)("an_hhdestinead")), strDittaCorrente, "DESTDIV", "N", "", dttDestDiv, NTSCStr(e.Row("et_conto")), , "")
                         End If
                         ' Without a customer-level EAD place, the chosen destination itself is
-                        ' looked up as the place. The code and extra argument are passed in the
-                        ' opposite order from the lookups above.
+                        ' looked up as the place.
                         If NTSCInt(dttClifor.Rows(0)("an_hhluogodestead")) > 0 Then
                             oCldDocu.ValCodiceDb(NTSCStr(dttClifor.Rows(0)("an_hhluogodestead")), strDittaCorrente, "DESTDIV", "N", "", dttDestLuo, NTSCStr(e.Row("et_conto")), , "")
                         Else
@@ -350,10 +349,10 @@ Partial Public Class CLFVEBOLL
                     ThrowRemoteEvent(oEvent)
                 Else
 
-                    If PDB_AttivaCtrlQta Then
+                    If PDB_AttivaCtrlQta AndAlso Not bInImportRigheOrd Then
                         ' The container is still only proposed here, so ProposedValue is paired
-                        ' with the stored ec_colli. Unlike the ec_colli handler, bInImportRigheOrd
-                        ' is not tested.
+                        ' with the stored ec_colli. As in the ec_colli handler, imported order
+                        ' quantities are kept.
                         e.Row("ec_quant") = PDB_CalcolaQuant(NTSCShort(e.ProposedValue), NTSCDec(e.Row("ec_colli")))
                     End If
 
@@ -490,11 +489,12 @@ Partial Public Class CLFVEBOLL
             Try
 
                 If dttCorpo.TableName = "CORPO" Then
-                    ' Only the class-level TPBF row is checked here, not the line's
-                    ' ec_hhrifrigatpbf. With tbf_vasca = "S", a CORPO line cannot be saved while
-                    ' its tank list is blank.
+                    ' The line's own ec_hhrifrigatpbf, when set, takes precedence over the
+                    ' class-level TPBF row. With tbf_vasca = "S", a CORPO line cannot be saved
+                    ' while its tank list is blank.
                     If PDB_RigaImpostazioneTPBF > 0 Then
                         Dim nRigaImp As Integer = PDB_RigaImpostazioneTPBF
+                        If NTSCInt(dttCorpo.Rows(nRow)("ec_hhrifrigatpbf")) > 0 Then nRigaImp = NTSCInt(dttCorpo.Rows(nRow)("ec_hhrifrigatpbf"))
                         If dsImpostazioneTPBF IsNot Nothing AndAlso dsImpostazioneTPBF.Tables.Contains("TABHHTPBF") AndAlso dsImpostazioneTPBF.Tables("TABHHTPBF").Rows.Count >= nRigaImp Then
                             If NTSCStr(dsImpostazioneTPBF.Tables("TABHHTPBF").Rows(nRigaImp - 1)("tbf_vasca")) = "S" AndAlso NTSCStr(dttCorpo.Rows(nRow)("ec_hhelencovasi")).Trim = "" Then
                                 Dim oEvent As New NTSEventArgs("", oApp.Tr(Me, 12498118274569913, "Il registro telematico richiede l'indicazione della vasca."))

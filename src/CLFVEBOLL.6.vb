@@ -270,7 +270,9 @@ Partial Public Class CLFVEBOLL
             'ricostruisco i vuoti avuto dei clienti (vuoti consegnatio al cliente meno vuoti resitui dal cliente)
             Call PDB_LetturaSaldiVuoti()
             ' Saldi are read first, then this document's lines adjust the previous quantity. The
-            ' returned quantities are applied last, over the rebuilt slots.
+            ' returned quantities are applied last, over the rebuilt slots. The invoice
+            ' references start blank for each document.
+            mvv_tiporkfat = "" : mvv_annfat = 0 : mvv_alffat = "" : mvv_numfat = 0
             If DirectCast(oCldBoll, CLHVEBOLL).PDB_LetturaVuotiDocumento(strDittaCorrente, NTSCStr(dttET.Rows(0).Item("et_tipork")), NTSCInt(dttET.Rows(0).Item("et_anno")), NTSCStr(dttET.Rows(0).Item("et_serie")), NTSCInt(dttET.Rows(0).Item("et_numdoc")), dttVuo) Then
                 For Each drwTmp As DataRow In dttVuo.Rows
                     ' These invoice references are overwritten for every row, so after the loop

@@ -413,7 +413,7 @@ Partial Public Class CLFVEBOLL
             SalvaRifARC = oClhBoll.SalvaRifARC(strDittaCorrente, strTipoDoc, nAnno, strSerie, lNumdoc, strNumeroARC)
         Catch ex As Exception
             GestErr(ex, Me, "")
-            ' Any exception reports False. Otherwise the result is what oCldBoll returns.
+            ' Any exception reports False. Otherwise the result is what oClhBoll returns.
             SalvaRifARC = False
         End Try
     End Function

@@ -105,7 +105,7 @@ Partial Public Class CLFVEBOLL
   End Function
 
   ''' <summary>
-  ''' The result is the expanded list followed directly by tbf_codhhct, then "|" and tbf_codhhsf,
+  ''' The result is the expanded list and tbf_codhhct (joined by a comma), then "|" and tbf_codhhsf,
   ''' with all spaces removed. It is empty when the settings table is absent or the row is out of
   ''' range. rifRiga &gt; 0 overrides the default row.
   ''' </summary>
@@ -124,6 +124,7 @@ Partial Public Class CLFVEBOLL
 
       If dsImpostazioneTPBF.Tables("TABHHTPBF").Rows.Count >= nRiga Then
         ElencoCategorie = PDB_EspandiCategorie(NTSCStr(dsImpostazioneTPBF.Tables("TABHHTPBF").Rows(nRiga - 1)("tbf_elehhct")))
+        If ElencoCategorie <> "" AndAlso NTSCStr(dsImpostazioneTPBF.Tables("TABHHTPBF").Rows(nRiga - 1)("tbf_codhhct")) <> "" Then ElencoCategorie &= ","
         ElencoCategorie &= NTSCStr(dsImpostazioneTPBF.Tables("TABHHTPBF").Rows(nRiga - 1)("tbf_codhhct"))
         ElencoCategorie &= "|" & NTSCStr(dsImpostazioneTPBF.Tables("TABHHTPBF").Rows(nRiga - 1)("tbf_codhhsf"))
 

@@ -353,6 +353,7 @@ Public Class CLHVEBOLL
 
                     'gestione campi descrizione
                     If NTSCStr(dr.Item("xx_hhstatoaccisa")).Trim <> "" Then
+                        strCampo = ""
                         Me.ValCodiceDb(NTSCStr(dr.Item("xx_hhstatoaccisa")).ToString, strDitta, "TABSTAT", "S", strCampo, Nothing)
                         dr.Item("xx_hhdesstatoaccisa") = strCampo
                     Else
@@ -360,6 +361,7 @@ Public Class CLHVEBOLL
                     End If
 
                     If NTSCStr(dr.Item("xx_hhdeststato")).Trim <> "" Then
+                        strCampo = ""
                         Me.ValCodiceDb(NTSCStr(dr.Item("xx_hhdeststato")).ToString, strDitta, "TABSTAT", "S", strCampo, Nothing)
                         dr.Item("xx_hhdesdeststato") = strCampo
                     Else
@@ -367,6 +369,7 @@ Public Class CLHVEBOLL
                     End If
 
                     If NTSCStr(dr.Item("xx_hhluogodeststato")).Trim <> "" Then
+                        strCampo = ""
                         Me.ValCodiceDb(NTSCStr(dr.Item("xx_hhluogodeststato")).ToString, strDitta, "TABSTAT", "S", strCampo, Nothing)
                         dr.Item("xx_hhdesluogodeststato") = strCampo
                     Else
@@ -438,14 +441,14 @@ Public Class CLHVEBOLL
 
             dttVuoti = OpenRecordset(strSql)
             If PDB_LogControlloVuoti Then ScriviLogVuoti(strSql, 0)
-            Dim nNumDoc As Integer = 0
+            Dim strDoc As String = ""
             ' Select() returns an array copy, so removing rows while looping is allowed. Looping
             ' over Rows directly would throw.
             For Each dr As DataRow In dttVuoti.Select()
-                ' The first row, which is the newest by mvv_datdoc, fixes the document number
-                ' kept. Rows are compared by mvv_numdoc alone, without year or series.
-                If nNumDoc = 0 Then nNumDoc = NTSCInt(dr.Item("mvv_numdoc"))
-                If nNumDoc <> NTSCInt(dr.Item("mvv_numdoc")) Then
+                ' The first row, which is the newest by mvv_datdoc, fixes the document kept.
+                ' Rows are compared by year, series and number.
+                If strDoc = "" Then strDoc = NTSCInt(dr.Item("mvv_anno")) & "/" & NTSCStr(dr.Item("mvv_serie")) & "/" & NTSCInt(dr.Item("mvv_numdoc"))
+                If strDoc <> NTSCInt(dr.Item("mvv_anno")) & "/" & NTSCStr(dr.Item("mvv_serie")) & "/" & NTSCInt(dr.Item("mvv_numdoc")) Then
                     dttVuoti.Rows.Remove(dr)
                 End If
             Next
@@ -557,9 +560,8 @@ Public Class CLHVEBOLL
                     nNumfat = nNumdoc
                 Else
                     ' Otherwise the reference comes from the public mvv_* fields set by the
-                    ' caller. Those fields are never reset here, so a value set for one save is
-                    ' reused by later saves on the same instance. When mvv_tiporkfat is blank the
-                    ' reference stays "" and 0.
+                    ' caller from the document's own movements (blank for a document without
+                    ' them). When mvv_tiporkfat is blank the reference stays "" and 0.
                     If Not String.IsNullOrWhiteSpace(mvv_tiporkfat) Then
                         sTiporkfat = mvv_tiporkfat
                         nAnnfat = mvv_annfat
@@ -1036,14 +1038,15 @@ Public Class CLHVEBOLL
                         End Select
                     End If
                 End If
-                ' nNumDoc restarts at 1 for each new fr_codart. Rows whose count passes nDocumenti
-                ' are marked deleted.
+                ' nNumDoc restarts at 1 for each new fr_codart and counts its documents. Rows of
+                ' documents past nDocumenti are marked deleted.
                 If NTSCStr(dr.Item("fr_codart")) <> strCodArtPrec Then
                     strCodArtPrec = NTSCStr(dr.Item("fr_codart"))
                     strRifDocPrec = NTSCStr(dr.Item("fr_rifdoc"))
                     nNumDoc = 1
                 End If
                 If NTSCStr(dr.Item("fr_rifdoc")) <> strRifDocPrec Then
+                    strRifDocPrec = NTSCStr(dr.Item("fr_rifdoc"))
                     nNumDoc += 1
                     If nNumDoc > nDocumenti Then dr.Delete()
                 End If

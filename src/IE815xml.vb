@@ -210,9 +210,8 @@ Public Class IE815xml
 
                     writer.WriteStartElement("IE815M")
                     writer.WriteAttributeString("TIPOIMBALLAGGIO", oIE815C.IE815M.TIPOIMBALLAGGIO)
-                    ' "N0" rounds to a whole number and inserts the current culture's group
-                    ' separator. For example, 1234 is written as "1.234" under Italian settings.
-                    writer.WriteAttributeString("NUMIMBALLAGGI", oIE815C.IE815M.NUMIMBALLAGGI.ToString("N0"))
+                    ' The plain whole number, culture-free: 1234 is written as "1234".
+                    writer.WriteAttributeString("NUMIMBALLAGGI", oIE815C.IE815M.NUMIMBALLAGGI.ToString(Globalization.CultureInfo.InvariantCulture))
                     writer.WriteAttributeString("LINGUAINFOSIGILLI", oIE815C.IE815M.LINGUAINFOSIGILLI)
                     writer.WriteEndElement()
 
