@@ -55,12 +55,14 @@ Public Class DialoghiTest
   <Fact>
   Public Sub FrequentiDiventanoRighe()
     amb.Esegui("INSERT INTO destdiv (codditt, dd_conto, dd_coddest, dd_nomdest) VALUES ('PROVA', 1001, 2, 'Sede di Verona');
-      INSERT INTO settings (codditt, se_programma, se_sezione, se_nome, se_valore) VALUES ('PROVA', 'BSVEBOLL', 'RECENT', 'PDB_FiltroFrequentiDestinazione', '-1')")
+      INSERT INTO settings (codditt, se_programma, se_sezione, se_nome, se_valore) VALUES ('PROVA', 'BSVEBOLL', 'RECENT', 'PDB_FiltroFrequentiDestinazione', '-1'), ('PROVA', 'BSVEBOLL', 'Opzioni', 'PDB_DocumentiSelezioneFrequenti', '2')")
     For Each v In {(101, -10, 2, "VINO1", 6), (102, -20, 2, "VINO1", 3), (103, -15, 0, "VINO2", 12), (104, -100, 2, "VINO3", 1)}
       amb.Esegui(String.Format("INSERT INTO testmag (codditt, tm_tipork, tm_anno, tm_numdoc, tm_datdoc, tm_conto, tm_coddest) VALUES ('PROVA', 'B', 2000, {0}, '{1:yyyy-MM-dd}', 1001, {2});
         INSERT INTO movmag (codditt, mm_tipork, mm_anno, mm_numdoc, mm_riga, mm_codart, mm_quant, mm_causale) VALUES ('PROVA', 'B', 2000, {0}, 1, '{3}', {4}, 20);
         INSERT INTO keymag (codditt, km_tipork, km_anno, km_numdoc, km_riga, km_codart, km_conto, km_causale, km_aammgg) VALUES ('PROVA', 'B', 2000, {0}, 1, '{3}', 1001, 20, '{1:yyyy-MM-dd}')", v.Item1, Today.AddDays(v.Item2), v.Item3, v.Item4, v.Item5))
     Next
+    amb.Esegui(String.Format("INSERT INTO movmag (codditt, mm_tipork, mm_anno, mm_numdoc, mm_riga, mm_codart, mm_quant, mm_causale) VALUES ('PROVA', 'B', 2000, 102, 2, 'VINO1', 4, 20);
+      INSERT INTO keymag (codditt, km_tipork, km_anno, km_numdoc, km_riga, km_codart, km_conto, km_causale, km_aammgg) VALUES ('PROVA', 'B', 2000, 102, 2, 'VINO1', 1001, 20, '{0:yyyy-MM-dd}')", Today.AddDays(-20)))
     NuovaBolla()
     frm.edEt_coddest.NTSTextDB = "2"
     NelDialogo(Of FRMHHFREQ)("tlbFrequenti",
@@ -69,14 +71,15 @@ Public Class DialoghiTest
         Dim ck As NTSCheckBox = CType(dlg.Controls.Find("ckDestinazione", True).Single, NTSCheckBox)
         Assert.True(ck.Checked)
         Assert.Equal({"Enoteca Rossi", "Destinazione: Sede di Verona"}, {"lbCliente", "lbDestinazione"}.Select(Function(n) dlg.Controls.Find(n, True).Single.Text))
-        Assert.Equal({"VINO1|6"}, dtt.Rows.Cast(Of DataRow).Select(Function(r) Valori(r, "fr_codart", "fr_quant")))
+        ' the last two documents of each article, within 60 days, with all their rows
+        Assert.Equal({"VINO1|3", "VINO1|4", "VINO1|6"}, dtt.Rows.Cast(Of DataRow).Select(Function(r) Valori(r, "fr_codart", "fr_quant")).OrderBy(Function(s) s))
         ck.Checked = False
         dtt = dlg.ds.Tables("FREQUENTI")
-        ' the last document of each article, within 60 days
-        Assert.Equal({"VINO1|6", "VINO2|12"}, dtt.Rows.Cast(Of DataRow).Select(Function(r) Valori(r, "fr_codart", "fr_quant")))
+        Assert.Equal({"VINO1|6", "VINO2|12"}, {0, 3}.Select(Function(i) Valori(dtt.Rows(i), "fr_codart", "fr_quant")))
+        Assert.Equal(4, dtt.Rows.Count)
         dlg.grvFreq.FocusedColumn = dlg.fr_qtaric
         dlg.grvFreq.SetFocusedValue(24)
-        dlg.grvFreq.FocusedRowHandle = 1
+        dlg.grvFreq.FocusedRowHandle = 3
         dlg.grvFreq.FocusedColumn = dlg.fr_qtariccolli
         dlg.grvFreq.SetFocusedValue(2)
         dlg.tlbEsci.PerformClick()

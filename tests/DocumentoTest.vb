@@ -47,11 +47,13 @@ Public Class DocumentoTest
     Assert.Equal(2L, CLng(amb.Valore("SELECT count(*) FROM movmag WHERE mm_tipork = 'B' AND mm_riga IN (1, 2)")))
     Assert.Equal("AB123CD", amb.Valore("SELECT tm_hhtrasportotarga FROM testhhdaa WHERE tm_hhtipork = 'B' AND tm_hhnumdoc = " & nNum))
 
+    amb.Esegui("UPDATE testmag SET tm_hhcommittente = 'S', tm_hhcontocommit = 1001; UPDATE testhhdaa SET tm_hhstatoaccisa = 'XX'")
     Dim frm2 As FROVEBOLL = amb.ApriBolla()
     frm2.cbTipoDoc.SelectedValue = "B"
     frm2.edNumDoc.Text = nNum.ToString
     frm2.tlbApri.PerformClick()
     Assert.Equal("AB123CD", frm2.oCleBoll.dttET.Rows(0)("xx_hhtrasportotarga"))
+    Assert.Equal({"Enoteca Rossi", ""}, {"xx_hhcontocommit", "xx_hhdesstatoaccisa"}.Select(Function(c) frm2.oCleBoll.dttET.Rows(0)(c).ToString))
     Assert.Equal("AB123CD", frm2.cePageEAD.edxx_hhtrasportotarga.Text)
     Assert.Equal("DDT vini", frm2.oCleBoll.dttET.Rows(0)("xx_codhhtd"))
     Assert.Equal(2, frm2.oCleBoll.dttEC.Rows.Count)

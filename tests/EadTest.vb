@@ -105,6 +105,7 @@ Public Class EadTest
     BollaEAD()
     frm.oCleBoll.dttET.Rows(0)("et_coddest") = 3
     frm.oCleBoll.dttET.Rows(0)("et_hhdaa") = "7/26"
+    frm.oCleBoll.dttEC.Rows(0)("ec_quant") = 1200
     Assert.True(frm.Salva(False, False))
     amb.Esegui("INSERT INTO movmag (codditt, mm_tipork, mm_anno, mm_serie, mm_numdoc, mm_riga, mm_codart, mm_quant) VALUES ('PROVA', 'B', " & Today.Year & ", ' ', 1, 2, 'TAPPO', 5)")
     Dim frm2 As FROVEBOLL = amb.ApriBolla()
@@ -123,9 +124,9 @@ Public Class EadTest
     Assert.Equal("01234567890", CType(a.SelectSingleNode("CLIENTE"), XmlElement).GetAttribute("PIVA"))
     Dim c As XmlElement = CType(a.SelectSingleNode("IE815C"), XmlElement)
     Assert.Single(a.SelectNodes("IE815C"))
-    For Each kv In New Dictionary(Of String, String) From {{"CODICEART", "VINO1"}, {"CPA", "W200"}, {"NC", "220421"}, {"QUANTITA", "9"}, {"GRADOALCOLICO", "12.5"}, {"CAPACITA", "0.75"}}
+    For Each kv In New Dictionary(Of String, String) From {{"CODICEART", "VINO1"}, {"CPA", "W200"}, {"NC", "220421"}, {"QUANTITA", "900"}, {"GRADOALCOLICO", "12.5"}, {"CAPACITA", "0.75"}}
       Assert.Equal(kv.Value, c.GetAttribute(kv.Key))
     Next
-    Assert.Equal("12", CType(c.SelectSingleNode("IE815M"), XmlElement).GetAttribute("NUMIMBALLAGGI"))
+    Assert.Equal("1200", CType(c.SelectSingleNode("IE815M"), XmlElement).GetAttribute("NUMIMBALLAGGI"))
   End Sub
 End Class

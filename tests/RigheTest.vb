@@ -90,7 +90,7 @@ Public Class RigheTest
 
   <Fact>
   Public Sub RigheErrateRifiutate()
-    amb.Esegui("UPDATE tabhhtpbf SET tbf_vasca = 'S' WHERE tbf_riga = 1")
+    amb.Esegui("UPDATE tabhhtpbf SET tbf_vasca = 'S', tbf_codhhct = '12' WHERE tbf_riga = 1")
     frm.edEt_tipobf.NTSTextDB = "40"
     frm.grvRighe.NTSNuovo("")
     Dim dr As DataRow = frm.grvRighe.NTSGetCurrentDataRow
@@ -116,7 +116,7 @@ Public Class RigheTest
 
   <Fact>
   Public Sub ImpostazioniTPBFESequenza()
-    amb.Esegui("INSERT INTO tabhhtpbf (codditt, tbf_codtpbf, tbf_riga, tbf_descr, tbf_codcaum) VALUES ('PROVA', 40, 3, 'Travaso', 12)")
+    amb.Esegui("INSERT INTO tabhhtpbf (codditt, tbf_codtpbf, tbf_riga, tbf_descr, tbf_codcaum, tbf_vasca, tbf_tipoop) VALUES ('PROVA', 40, 3, 'Travaso', 12, 'S', '1')")
     frm.edEt_tipobf.NTSTextDB = "40"
     frm.tsBoll.SelectedTabPage = frm.TabPage2
     Assert.Equal("Scarico sfuso - Categorie: 1-3 - Stato fisico: 1 Sfuso", frm.lbImpostazioniTPBF.Text)
@@ -137,8 +137,15 @@ Public Class RigheTest
     frm.grvRighe.NTSNuovo("")
     Assert.Equal("Carico bottiglie - Più righe", frm.lbImpostazioniTPBF.Text)
     frm.cmdCambiaSequenzaTPBF.PerformClick()
-    Assert.Equal("Travaso", frm.lbImpostazioniTPBF.Text)
+    Assert.Equal("Travaso - Più righe - Vasca", frm.lbImpostazioniTPBF.Text)
     Assert.Equal(3, frm.oCleBoll.dttEC.Rows.Count)
+    ' The bottles' row, confirmed again, keeps its own setting, which asks no tank.
+    Cella(frm.ec_codart, "SFUSO")
+    frm.grvRighe.FocusedRowHandle = 1
+    Cella(frm.ec_quant, 6)
+    frm.grvRighe.FocusedRowHandle = 0
+    Assert.True(frm.Salva(False, False))
+    Assert.Single(amb.oApp.Messaggi)
   End Sub
 
   <Fact>
@@ -175,7 +182,7 @@ Public Class RigheTest
     amb.Esegui(String.Format("INSERT INTO testord (codditt, td_tipork, td_anno, td_numord, td_conto, td_hhprogdis, td_hhseqdis, td_hhannodis) VALUES ('PROVA', 'R', {0}, 5, 1001, 12, 3, {0});
       INSERT INTO movord (codditt, mo_tipork, mo_anno, mo_numord, mo_riga, mo_codart, mo_quant, mo_colli, mo_prezzo, mo_misura1, mo_prriga, mo_codhhcn, mo_hhfldisbase, mo_hhflrigaconf) VALUES
         ('PROVA', 'R', {0}, 5, 1, 'CESTO', 1, 0, 0, 0, 0, 0, 'S', 'N'), ('PROVA', 'R', {0}, 5, 2, 'IVA04', 1, 0, 7.5, 1, 0, 0, 'N', 'S'),
-        ('PROVA', 'R', {0}, 5, 3, 'IVA22', 1, 0, 15, 1, 0, 0, 'N', 'S'), ('PROVA', 'R', {0}, 5, 4, 'BOTT', 12, 2, 6, 0, 0, 3, 'N', 'N'),
+        ('PROVA', 'R', {0}, 5, 3, 'IVA22', 1, 0, 15, 1, 0, 0, 'N', 'S'), ('PROVA', 'R', {0}, 5, 4, 'BOTT', 10, 2, 6, 0, 0, 3, 'N', 'N'),
         ('PROVA', 'R', {0}, 5, 5, 'SFUSO', 100, 0, 2, 0, 1, 0, 'N', 'N');
       INSERT INTO testmag (codditt, tm_tipork, tm_anno, tm_numdoc, tm_conto) VALUES ('PROVA', 'W', {0}, 8, 1001);
       INSERT INTO movmag (codditt, mm_tipork, mm_anno, mm_numdoc, mm_riga, mm_codart, mm_quant, mm_hhalcoleff, mm_hhvasca, mm_hhelencovasi, mm_codhhcn) VALUES ('PROVA', 'W', {0}, 8, 1, 'SFUSO', 50, 11, 12, ';12;', 3)", nAnno))
@@ -197,7 +204,7 @@ Public Class RigheTest
       Assert.Equal(2D, CDec(dr("ec_misura1")))
       Assert.Equal("S", dr("ec_hhflrigaconf"))
     Next
-    Assert.Equal(3, CInt(dttEC.Select("ec_codart = 'BOTT'")(0)("ec_codhhcn")))
+    Assert.Equal({"3", "10"}, {"ec_codhhcn", "ec_quant"}.Select(Function(c) CInt(dttEC.Select("ec_codart = 'BOTT'")(0)(c)).ToString))
     Dim drSfuso As DataRow = dttEC.Select("ec_codart = 'SFUSO' AND ec_ornum = 5")(0)
     Assert.Equal({"12", "2", "12.50"}, {"ec_hhvasca", "ec_hhcalo", "ec_hhalcoleff"}.Select(Function(c) drSfuso(c).ToString))
 

@@ -118,7 +118,7 @@ Public Class VuotiTest
   End Sub
 
   Private Function Movimenti(ByVal nNumdoc As Integer) As String
-    Return CStr(amb.Valore("SELECT coalesce(string_agg(mvv_tipo || ' ' || mvv_codart || ' ' || mvv_quant::numeric(9,2) || ' ' || mvv_prezzo::numeric(9,2) || ' ' || mvv_tiporkfat || mvv_numfat, ', ' ORDER BY mvv_tipo, mvv_codart), '') FROM movhhvuo WHERE mvv_numdoc = " & nNumdoc))
+    Return CStr(amb.Valore("SELECT coalesce(string_agg(mvv_tipo || ' ' || mvv_codart || ' ' || mvv_quant::numeric(9,2) || ' ' || mvv_prezzo::numeric(9,2) || ' ' || mvv_tiporkfat || mvv_numfat, ', ' ORDER BY mvv_tipo, mvv_codart), '') FROM movhhvuo WHERE mvv_anno = " & Today.Year & " AND mvv_numdoc = " & nNumdoc))
   End Function
 
   <Fact>
@@ -142,6 +142,11 @@ Public Class VuotiTest
     frm.tlbCancella.PerformClick()
     Assert.Equal(0L, CLng(amb.Valore("SELECT count(*) FROM movhhvuo")))
     Assert.Equal(6D, CDec(amb.Valore("SELECT sv_consegnati_sto - sv_resi_sto + sv_consegnati - sv_resi FROM salhhvuo WHERE sv_codart = 'CASSA'")))
+
+    ' A new delivery note on the same form: its movements are open, not the invoice's.
+    NuovoDocumentoSuVuoti("B")
+    Assert.True(frm.Salva(False, False))
+    Assert.Equal("C BOTT 12.00 0.20 0, C CASSA 2.00 5.00 0", Movimenti(CInt(frm.oCleBoll.dttET.Rows(0)("et_numdoc"))))
   End Sub
 
   <Fact>
@@ -150,6 +155,8 @@ Public Class VuotiTest
     Assert.True(frm.Salva(False, False))
     Dim nPrec As Integer = CInt(frm.oCleBoll.dttET.Rows(0)("et_numdoc"))
     Assert.Equal(0D, CDec(frm.oCleBoll.dttET.Rows(0)("et_bolli")))
+    ' An older open movement of last year's document of the same number is not charged.
+    amb.Esegui(String.Format("INSERT INTO movhhvuo (codditt, mvv_tipork, mvv_anno, mvv_numdoc, mvv_tipo, mvv_codart, mvv_conto, mvv_datdoc, mvv_quant, mvv_prezzo) VALUES ('PROVA', 'B', {0}, {1}, 'C', 'CASSA', 1001, '{0}-01-01', 5, 5)", Today.Year - 1, nPrec))
 
     frm = amb.ApriBolla()
     NuovoDocumentoSuVuoti("B", "2")
