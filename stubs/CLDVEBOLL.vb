@@ -77,10 +77,19 @@ Public Class CLDVEBOLL
     End Using
   End Function
 
-  Private Function LeggiTabella(ByVal strSQL As String, ByVal nDbTipo As CLE__APP.DBTIPO, ByVal dbConn As DbConnection) As DataTable
+  ''' <summary>A command of strSQL on conn, with vPar as its parameters @p0, @p1 ...</summary>
+  Private Shared Function Comando(ByVal strSQL As String, ByVal conn As NpgsqlConnection, ByVal vPar() As Object) As NpgsqlCommand
+    Dim cmd As New NpgsqlCommand(AdattaSQL(strSQL), conn)
+    For i As Integer = 0 To If(vPar Is Nothing, -1, vPar.Length - 1)
+      cmd.Parameters.AddWithValue("p" & i, If(vPar(i), ""))
+    Next
+    Return cmd
+  End Function
+
+  Private Function LeggiTabella(ByVal strSQL As String, ByVal nDbTipo As CLE__APP.DBTIPO, ByVal dbConn As DbConnection, ByVal ParamArray vPar() As Object) As DataTable
     Return Esegui(dbConn, nDbTipo, Function(conn)
                                      Dim dtt As New DataTable
-                                     Using da As New NpgsqlDataAdapter(AdattaSQL(strSQL), conn)
+                                     Using da As New NpgsqlDataAdapter(Comando(strSQL, conn, vPar))
                                        da.Fill(dtt)
                                      End Using
                                      Return dtt
@@ -104,9 +113,14 @@ Public Class CLDVEBOLL
 
   ''' <summary>Rows affected, -1 when the statement failed.</summary>
   Public Function Execute(ByVal strSQL As String, Optional ByVal nDbTipo As CLE__APP.DBTIPO = CLE__APP.DBTIPO.DBAZIENDA, Optional ByVal dbConn As DbConnection = Nothing) As Integer
+    Return EseguiSQL(strSQL, nDbTipo, dbConn)
+  End Function
+
+  ''' <summary>Execute, with vPar as the parameters @p0, @p1 ... of strSQL.</summary>
+  Private Function EseguiSQL(ByVal strSQL As String, ByVal nDbTipo As CLE__APP.DBTIPO, ByVal dbConn As DbConnection, ByVal ParamArray vPar() As Object) As Integer
     Try
       Return Esegui(dbConn, nDbTipo, Function(conn)
-                                       Using cmd As New NpgsqlCommand(AdattaSQL(strSQL), conn)
+                                       Using cmd As NpgsqlCommand = Comando(strSQL, conn, vPar)
                                          Return cmd.ExecuteNonQuery()
                                        End Using
                                      End Function)
@@ -124,7 +138,7 @@ Public Class CLDVEBOLL
     SyncLock dicColonne
       If Not dicColonne.ContainsKey(strChiave) Then
         Dim l As New List(Of String)
-        For Each dr As DataRow In OpenRecordset("SELECT column_name FROM information_schema.columns WHERE table_schema = current_schema() AND table_name = " & CLN__STD.CStrSQL(strTabella.ToLower) & " ORDER BY ordinal_position").Rows
+        For Each dr As DataRow In LeggiTabella("SELECT column_name FROM information_schema.columns WHERE table_schema = current_schema() AND table_name = @p0 ORDER BY ordinal_position", CLE__APP.DBTIPO.DBAZIENDA, Nothing, strTabella.ToLower).Rows
           l.Add(CStr(dr(0)))
         Next
         dicColonne(strChiave) = l
@@ -148,9 +162,11 @@ Public Class CLDVEBOLL
     End Select
   End Sub
 
-  Private Function FiltroDitta(ByVal strTabella As String, ByVal strDitta As String) As String
-    If ColonneTabella(strTabella).Contains("codditt") Then Return "codditt = " & CLN__STD.CStrSQL(strDitta)
-    Return ""
+  ''' <summary>The company's filter when the table has codditt (strDitta goes into lPar as its parameter), else "".</summary>
+  Private Function FiltroDitta(ByVal strTabella As String, ByVal strDitta As String, ByVal lPar As List(Of Object)) As String
+    If Not ColonneTabella(strTabella).Contains("codditt") Then Return ""
+    lPar.Add(strDitta)
+    Return "codditt = @p" & (lPar.Count - 1)
   End Function
 
   ''' <summary>
@@ -162,12 +178,12 @@ Public Class CLDVEBOLL
                               Optional ByVal strPar1 As String = "", Optional ByVal strPar2 As String = "", Optional ByVal strPar3 As String = "") As Boolean
     Dim strChiave As String = "", strColDescr As String = ""
     ColonneCodice(strTabella, strChiave, strColDescr)
-    Dim strValore As String = If(strTipo = "N", CLN__STD.NTSCDec(strCodice).ToString(Globalization.CultureInfo.InvariantCulture), CLN__STD.CStrSQL(strCodice))
-    Dim lWhere As New List(Of String) From {strChiave & " = " & strValore}
-    Dim strDitta1 As String = FiltroDitta(strTabella, strDitta)
+    Dim lPar As New List(Of Object) From {If(strTipo = "N", CObj(CLN__STD.NTSCDec(strCodice)), CLN__STD.NTSCStr(strCodice))}
+    Dim lWhere As New List(Of String) From {strChiave & " = @p0"}
+    Dim strDitta1 As String = FiltroDitta(strTabella, strDitta, lPar)
     If strDitta1 <> "" Then lWhere.Add(strDitta1)
-    If strTabella.ToUpper = "DESTDIV" Then lWhere.Add("dd_conto = " & CLN__STD.NTSCInt(strPar1))
-    dtt = OpenRecordset("SELECT * FROM " & strTabella.ToLower & " WHERE " & String.Join(" AND ", lWhere))
+    If strTabella.ToUpper = "DESTDIV" Then lWhere.Add("dd_conto = @p" & lPar.Count) : lPar.Add(CLN__STD.NTSCInt(strPar1))
+    dtt = LeggiTabella("SELECT * FROM " & strTabella.ToLower & " WHERE " & String.Join(" AND ", lWhere), CLE__APP.DBTIPO.DBAZIENDA, Nothing, lPar.ToArray)
     dtt.TableName = strTabella.ToUpper
     If dtt.Rows.Count = 0 Then Return False
     If dtt.Columns.Contains(strColDescr) Then strDescr = CLN__STD.NTSCStr(dtt.Rows(0)(strColDescr))
@@ -176,21 +192,23 @@ Public Class CLDVEBOLL
 
   ''' <summary>
   ''' Reads strTabella's rows of the company that meet strWhere, in strOrder, into a new table of
-  ''' ds named after it (ds is created when Nothing). False when the read failed.
+  ''' ds named after it (ds is created when Nothing). False when the read failed. vPar: the
+  ''' parameters @p0, @p1 ... of strWhere.
   ''' </summary>
   Public Function LeggiTabellaSemplice(ByVal strDitta As String, ByVal strTabella As String, ByRef ds As DataSet, ByVal bFlag As Boolean,
                                        Optional ByVal strWhere As String = "", Optional ByVal strOrder As String = "",
-                                       Optional ByVal dbConn As DbConnection = Nothing) As Boolean
+                                       Optional ByVal dbConn As DbConnection = Nothing, Optional ByVal vPar() As Object = Nothing) As Boolean
     Try
       If ds Is Nothing Then ds = New DataSet
       Dim lWhere As New List(Of String)
-      Dim strDitta1 As String = FiltroDitta(strTabella, strDitta)
+      Dim lPar As New List(Of Object)(If(vPar, New Object() {}))
+      Dim strDitta1 As String = FiltroDitta(strTabella, strDitta, lPar)
       If strDitta1 <> "" Then lWhere.Add(strDitta1)
       If strWhere.Trim <> "" Then lWhere.Add("(" & strWhere & ")")
       Dim strSQL As String = "SELECT * FROM " & strTabella.ToLower
       If lWhere.Count > 0 Then strSQL &= " WHERE " & String.Join(" AND ", lWhere)
       If strOrder.Trim <> "" Then strSQL &= " ORDER BY " & strOrder
-      Dim dtt As DataTable = LeggiTabella(strSQL, CLE__APP.DBTIPO.DBAZIENDA, dbConn)
+      Dim dtt As DataTable = LeggiTabella(strSQL, CLE__APP.DBTIPO.DBAZIENDA, dbConn, lPar.ToArray)
       dtt.TableName = strTabella.ToUpper
       If ds.Tables.Contains(dtt.TableName) Then ds.Tables.Remove(dtt.TableName)
       ds.Tables.Add(dtt)
@@ -205,7 +223,7 @@ Public Class CLDVEBOLL
   ''' <summary>Gives the columns of ds's table strTabella the default values of the database table.</summary>
   Public Sub SetTableDefaultValueFromDB(ByVal strTabella As String, ByVal ds As DataSet)
     Dim dtt As DataTable = ds.Tables(strTabella)
-    Dim dttDef As DataTable = OpenRecordset("SELECT column_name, column_default FROM information_schema.columns WHERE table_schema = current_schema() AND table_name = " & CLN__STD.CStrSQL(strTabella.ToLower) & " AND column_default IS NOT NULL")
+    Dim dttDef As DataTable = LeggiTabella("SELECT column_name, column_default FROM information_schema.columns WHERE table_schema = current_schema() AND table_name = @p0 AND column_default IS NOT NULL", CLE__APP.DBTIPO.DBAZIENDA, Nothing, strTabella.ToLower)
     For Each dr As DataRow In dttDef.Rows
       If Not dtt.Columns.Contains(CStr(dr(0))) Then Continue For
       Dim col As DataColumn = dtt.Columns(CStr(dr(0)))
@@ -233,10 +251,11 @@ Public Class CLDVEBOLL
 #End Region
 
 #Region "Numerazioni e impostazioni"
+  Private Const WHERE_NUMA As String = "codditt = @p0 AND tb_numtipo = CAST(@p1 AS char(1)) AND tb_numserie = CAST(@p2 AS char(1)) AND tb_numanno = @p3"
+
   ''' <summary>The next number of a numbering (type, series, year), without taking it.</summary>
   Public Function LegNuma(ByVal strDitta As String, ByVal strTipo As String, ByVal strSerie As String, ByVal nAnno As Integer, ByVal bFlag As Boolean) As Integer
-    Dim dtt As DataTable = OpenRecordset(String.Format("SELECT tb_numprog FROM tabnuma WHERE codditt = {0} AND tb_numtipo = {1} AND tb_numserie = {2} AND tb_numanno = {3}",
-                                                       CLN__STD.CStrSQL(strDitta), CLN__STD.CStrSQL(strTipo), CLN__STD.CStrSQL(strSerie), nAnno))
+    Dim dtt As DataTable = LeggiTabella("SELECT tb_numprog FROM tabnuma WHERE " & WHERE_NUMA, CLE__APP.DBTIPO.DBAZIENDA, Nothing, strDitta, strTipo, strSerie, nAnno)
     If dtt.Rows.Count = 0 Then Return 1
     Return CLN__STD.NTSCInt(dtt.Rows(0)(0)) + 1
   End Function
@@ -245,12 +264,10 @@ Public Class CLDVEBOLL
   Public Function AggNuma(ByVal strDitta As String, ByVal strTipo As String, ByVal strSerie As String, ByVal nAnno As Integer, ByVal nNumero As Integer,
                           ByVal bFlag1 As Boolean, ByVal bFlag2 As Boolean, ByRef strMaxNum As String, ByVal dbConn As DbConnection) As Integer
     If nNumero <= 0 Then nNumero = LegNuma(strDitta, strTipo, strSerie, nAnno, True)
-    Dim strWhere As String = String.Format("codditt = {0} AND tb_numtipo = {1} AND tb_numserie = {2} AND tb_numanno = {3}",
-                                           CLN__STD.CStrSQL(strDitta), CLN__STD.CStrSQL(strTipo), CLN__STD.CStrSQL(strSerie), nAnno)
-    Dim n As Integer = Execute(String.Format("UPDATE tabnuma SET tb_numprog = {0} WHERE {1} AND tb_numprog < {0}", nNumero, strWhere), , dbConn)
-    If n = 0 AndAlso OpenRecordset("SELECT 1 FROM tabnuma WHERE " & strWhere).Rows.Count = 0 Then
-      n = Execute(String.Format("INSERT INTO tabnuma (codditt, tb_numtipo, tb_numserie, tb_numanno, tb_numprog) VALUES ({0}, {1}, {2}, {3}, {4})",
-                                CLN__STD.CStrSQL(strDitta), CLN__STD.CStrSQL(strTipo), CLN__STD.CStrSQL(strSerie), nAnno, nNumero), , dbConn)
+    Dim vNuma() As Object = {strDitta, strTipo, strSerie, nAnno, nNumero}
+    Dim n As Integer = EseguiSQL("UPDATE tabnuma SET tb_numprog = @p4 WHERE " & WHERE_NUMA & " AND tb_numprog < @p4", CLE__APP.DBTIPO.DBAZIENDA, dbConn, vNuma)
+    If n = 0 AndAlso LeggiTabella("SELECT 1 FROM tabnuma WHERE " & WHERE_NUMA, CLE__APP.DBTIPO.DBAZIENDA, Nothing, vNuma).Rows.Count = 0 Then
+      n = EseguiSQL("INSERT INTO tabnuma (codditt, tb_numtipo, tb_numserie, tb_numanno, tb_numprog) VALUES (@p0, @p1, @p2, @p3, @p4)", CLE__APP.DBTIPO.DBAZIENDA, dbConn, vNuma)
     End If
     If n = -1 Then Return 0
     strMaxNum = nNumero.ToString
@@ -262,8 +279,8 @@ Public Class CLDVEBOLL
                                       ByVal strNome As String, ByVal strTipoDoc As String, ByVal strValoreMancante As String) As String
     Dim cld As New CLDVEBOLL
     cld.Init(oApp)
-    Dim dtt As DataTable = cld.OpenRecordset(String.Format("SELECT se_valore FROM settings WHERE codditt = {0} AND se_programma = {1} AND se_sezione = {2} AND se_sottosez = {3} AND se_nome = {4} AND se_tipodoc IN ({5}, ' ') ORDER BY se_tipodoc DESC",
-                                                           CLN__STD.CStrSQL(strDitta), CLN__STD.CStrSQL(strProgramma), CLN__STD.CStrSQL(strSezione), CLN__STD.CStrSQL(strSottosezione), CLN__STD.CStrSQL(strNome), CLN__STD.CStrSQL(If(strTipoDoc, " "))))
+    Dim dtt As DataTable = cld.LeggiTabella("SELECT se_valore FROM settings WHERE codditt = @p0 AND se_programma = @p1 AND se_sezione = @p2 AND se_sottosez = @p3 AND se_nome = @p4 AND se_tipodoc IN (CAST(@p5 AS char(1)), ' ') ORDER BY se_tipodoc DESC",
+                                            CLE__APP.DBTIPO.DBAZIENDA, Nothing, strDitta, strProgramma, strSezione, strSottosezione, strNome, If(strTipoDoc, " "))
     If dtt.Rows.Count = 0 Then Return strValoreMancante
     Return CLN__STD.NTSCStr(dtt.Rows(0)(0))
   End Function
@@ -272,11 +289,9 @@ Public Class CLDVEBOLL
                                   ByVal strNome As String, ByVal strTipoDoc As String, ByVal strValore As String)
     Dim cld As New CLDVEBOLL
     cld.Init(oApp)
-    Dim strWhere As String = String.Format("codditt = {0} AND se_programma = {1} AND se_sezione = {2} AND se_sottosez = {3} AND se_nome = {4} AND se_tipodoc = {5}",
-                                           CLN__STD.CStrSQL(strDitta), CLN__STD.CStrSQL(strProgramma), CLN__STD.CStrSQL(strSezione), CLN__STD.CStrSQL(strSottosezione), CLN__STD.CStrSQL(strNome), CLN__STD.CStrSQL(If(strTipoDoc, " ")))
-    cld.Execute("DELETE FROM settings WHERE " & strWhere)
-    cld.Execute(String.Format("INSERT INTO settings (codditt, se_programma, se_sezione, se_sottosez, se_nome, se_tipodoc, se_valore) VALUES ({0}, {1}, {2}, {3}, {4}, {5}, {6})",
-                              CLN__STD.CStrSQL(strDitta), CLN__STD.CStrSQL(strProgramma), CLN__STD.CStrSQL(strSezione), CLN__STD.CStrSQL(strSottosezione), CLN__STD.CStrSQL(strNome), CLN__STD.CStrSQL(If(strTipoDoc, " ")), CLN__STD.CStrSQL(strValore)))
+    Dim vSetting() As Object = {strDitta, strProgramma, strSezione, strSottosezione, strNome, If(strTipoDoc, " "), strValore}
+    cld.EseguiSQL("DELETE FROM settings WHERE codditt = @p0 AND se_programma = @p1 AND se_sezione = @p2 AND se_sottosez = @p3 AND se_nome = @p4 AND se_tipodoc = CAST(@p5 AS char(1))", CLE__APP.DBTIPO.DBAZIENDA, Nothing, vSetting)
+    cld.EseguiSQL("INSERT INTO settings (codditt, se_programma, se_sezione, se_sottosez, se_nome, se_tipodoc, se_valore) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6)", CLE__APP.DBTIPO.DBAZIENDA, Nothing, vSetting)
   End Sub
 
   Public Function GetSettingBusDitt(ByVal strDitta As String, ByVal strProgramma As String, ByVal strSezione As String, ByVal strSottosezione As String,
@@ -286,9 +301,9 @@ Public Class CLDVEBOLL
 #End Region
 
 #Region "Documento"
-  Private Shared Function WhereDoc(ByVal strPrefisso As String, ByVal strDitta As String, ByVal strTipoDoc As String, ByVal nAnno As Integer, ByVal strSerie As String, ByVal lNumdoc As Integer) As String
-    Return String.Format("codditt = {0} AND {1}tipork = {2} AND {1}anno = {3} AND {1}serie = {4} AND {1}numdoc = {5}",
-                         CLN__STD.CStrSQL(strDitta), strPrefisso, CLN__STD.CStrSQL(strTipoDoc), nAnno, CLN__STD.CStrSQL(strSerie), lNumdoc)
+  ''' <summary>The filter of a document: company, type, year, series and number are the parameters @p0 to @p4.</summary>
+  Private Shared Function WhereDoc(ByVal strPrefisso As String) As String
+    Return String.Format("codditt = @p0 AND {0}tipork = CAST(@p1 AS char(1)) AND {0}anno = @p2 AND {0}serie = CAST(@p3 AS char(1)) AND {0}numdoc = @p4", strPrefisso)
   End Function
 
   ''' <summary>
@@ -300,9 +315,13 @@ Public Class CLDVEBOLL
                                             ByVal strSerie As String, ByVal lNumdoc As Integer, ByRef ds As DataSet,
                                             ByVal bModTCO As Boolean, ByVal bModPM As Boolean, ByVal nOrdrig As Integer) As Boolean
     ds = New DataSet
-    OpenRecordset("SELECT testmag.*, an_descr1 AS xx_conto, dd_nomdest AS xx_coddest FROM testmag LEFT JOIN anagra ON anagra.codditt = testmag.codditt AND an_conto = tm_conto" &
-                  " LEFT JOIN destdiv ON destdiv.codditt = testmag.codditt AND dd_conto = tm_conto AND dd_coddest = tm_coddest WHERE " & If(bNew, "1 = 0", "testmag." & WhereDoc("tm_", strDitta, strTipoDoc, nAnno, strSerie, lNumdoc)), , "TESTMAG", ds)
-    OpenRecordset("SELECT * FROM movmag WHERE " & If(bNew, "1 = 0", WhereDoc("mm_", strDitta, strTipoDoc, nAnno, strSerie, lNumdoc) & " ORDER BY mm_riga"), , "MOVMAG", ds)
+    Dim vDoc() As Object = {strDitta, strTipoDoc, nAnno, strSerie, lNumdoc}
+    Dim dttTestmag As DataTable = LeggiTabella("SELECT testmag.*, an_descr1 AS xx_conto, dd_nomdest AS xx_coddest FROM testmag LEFT JOIN anagra ON anagra.codditt = testmag.codditt AND an_conto = tm_conto" &
+                  " LEFT JOIN destdiv ON destdiv.codditt = testmag.codditt AND dd_conto = tm_conto AND dd_coddest = tm_coddest WHERE " & If(bNew, "1 = 0", "testmag." & WhereDoc("tm_")), CLE__APP.DBTIPO.DBAZIENDA, Nothing, vDoc)
+    Dim dttMovmag As DataTable = LeggiTabella("SELECT * FROM movmag WHERE " & If(bNew, "1 = 0", WhereDoc("mm_") & " ORDER BY mm_riga"), CLE__APP.DBTIPO.DBAZIENDA, Nothing, vDoc)
+    dttTestmag.TableName = "TESTMAG"
+    dttMovmag.TableName = "MOVMAG"
+    ds.Tables.AddRange({dttTestmag, dttMovmag})
     SetTableDefaultValueFromDB("TESTMAG", ds)
     SetTableDefaultValueFromDB("MOVMAG", ds)
     If bNew Then
@@ -330,11 +349,10 @@ Public Class CLDVEBOLL
   Public Overridable Function DeleteDoc(ByVal strState As String, ByRef ds As DataSet, ByRef dbConn As DbConnection, ByVal bModPM As Boolean, ByVal bModTCO As Boolean, ByVal dtInizEser As DateTime, ByVal bCarichiProdDaAvmg As Boolean, ByVal bNuovoDaImportExport As Boolean, ByVal bCa2 As Boolean, ByVal bModSQ As Boolean, ByVal bTerzista As Boolean, ByVal strNetProDB As String, ByVal bFlagRielabFattDiffSuVariazioneDDT As Boolean, ByVal bModDII As Boolean,
                                         ByVal bCollegaMG_DI As Boolean, ByVal bModCS As Boolean, ByVal bClavMan As Boolean, ByVal bNes As Boolean, ByVal nMagNesting As Integer, ByRef bDatiFiscaliCambiati As Boolean) As Boolean
     With ds.Tables("TESTA").Rows(0)
-      Dim strDitta As String = CLN__STD.NTSCStr(.Item("codditt")), strTipo As String = CLN__STD.NTSCStr(.Item("et_tipork")), strSerie As String = CLN__STD.NTSCStr(.Item("et_serie"))
-      Dim nAnno As Integer = CLN__STD.NTSCInt(.Item("et_anno")), lNumdoc As Integer = CLN__STD.NTSCInt(.Item("et_numdoc"))
-      If Execute("DELETE FROM keymag WHERE " & WhereDoc("km_", strDitta, strTipo, nAnno, strSerie, lNumdoc), , dbConn) = -1 Then Return False
-      If Execute("DELETE FROM movmag WHERE " & WhereDoc("mm_", strDitta, strTipo, nAnno, strSerie, lNumdoc), , dbConn) = -1 Then Return False
-      If Execute("DELETE FROM testmag WHERE " & WhereDoc("tm_", strDitta, strTipo, nAnno, strSerie, lNumdoc), , dbConn) = -1 Then Return False
+      Dim vDoc() As Object = {CLN__STD.NTSCStr(.Item("codditt")), CLN__STD.NTSCStr(.Item("et_tipork")), CLN__STD.NTSCInt(.Item("et_anno")), CLN__STD.NTSCStr(.Item("et_serie")), CLN__STD.NTSCInt(.Item("et_numdoc"))}
+      If EseguiSQL("DELETE FROM keymag WHERE " & WhereDoc("km_"), CLE__APP.DBTIPO.DBAZIENDA, dbConn, vDoc) = -1 Then Return False
+      If EseguiSQL("DELETE FROM movmag WHERE " & WhereDoc("mm_"), CLE__APP.DBTIPO.DBAZIENDA, dbConn, vDoc) = -1 Then Return False
+      If EseguiSQL("DELETE FROM testmag WHERE " & WhereDoc("tm_"), CLE__APP.DBTIPO.DBAZIENDA, dbConn, vDoc) = -1 Then Return False
     End With
     Return True
   End Function
@@ -347,10 +365,9 @@ Public Class CLDVEBOLL
     Dim nConto As Integer = 0
     For Each dr As DataRow In dttCorpo.Rows
       If dr.RowState = DataRowState.Deleted Then Continue For
-      Dim strSQL As String = String.Format("INSERT INTO keymag (codditt, km_tipork, km_anno, km_serie, km_numdoc, km_riga, km_magaz, km_codart, km_conto, km_causale, km_aammgg) VALUES ({0}, {1}, {2}, {3}, {4}, {5}, {6}, {7}, {8}, {9}, {10})",
-                                           CLN__STD.CStrSQL(strDitta), CLN__STD.CStrSQL(strTipork), nAnno, CLN__STD.CStrSQL(strSerie), lNumdoc, CLN__STD.NTSCInt(dr("ec_riga")), CLN__STD.NTSCInt(dr("ec_magaz")),
-                                           CLN__STD.CStrSQL(dr("ec_codart")), CLN__STD.NTSCInt(dr.Table.DataSet.Tables("TESTA").Rows(0)("et_conto")), CLN__STD.NTSCInt(dr("ec_causale")), CLN__STD.CDataSQL(strDatdoc))
-      If Execute(strSQL, , dbConn) = -1 Then Return False
+      Dim strSQL As String = "INSERT INTO keymag (codditt, km_tipork, km_anno, km_serie, km_numdoc, km_riga, km_magaz, km_codart, km_conto, km_causale, km_aammgg) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10)"
+      If EseguiSQL(strSQL, CLE__APP.DBTIPO.DBAZIENDA, dbConn, strDitta, strTipork, nAnno, strSerie, lNumdoc, CLN__STD.NTSCInt(dr("ec_riga")), CLN__STD.NTSCInt(dr("ec_magaz")),
+                   CLN__STD.NTSCStr(dr("ec_codart")), CLN__STD.NTSCInt(dr.Table.DataSet.Tables("TESTA").Rows(0)("et_conto")), CLN__STD.NTSCInt(dr("ec_causale")), CLN__STD.NTSCDate(strDatdoc)) = -1 Then Return False
     Next
     Return True
   End Function
@@ -360,20 +377,19 @@ Public Class CLDVEBOLL
     Dim lColDb As List(Of String) = ColonneTabella(strTabellaDb)
     For Each dr As DataRow In dtt.Rows
       If dr.RowState = DataRowState.Deleted Then Continue For
-      Dim lCol As New List(Of String), lVal As New List(Of String)
+      Dim lCol As New List(Of String), lVal As New List(Of String), lPar As New List(Of Object)
       For Each col As DataColumn In dtt.Columns
         Dim strColDb As String = col.ColumnName.ToLower
         If strColDb.StartsWith(strPrefEnt) Then strColDb = strPrefDb & strColDb.Substring(strPrefEnt.Length)
         If Not lColDb.Contains(strColDb) OrElse IsDBNull(dr(col)) Then Continue For
         lCol.Add(strColDb)
+        lVal.Add("@p" & lPar.Count)
         Select Case Type.GetTypeCode(col.DataType)
-          Case TypeCode.String : lVal.Add(CLN__STD.CStrSQL(dr(col)))
-          Case TypeCode.DateTime : lVal.Add(CLN__STD.CDataSQL(dr(col)))
-          Case TypeCode.Boolean : lVal.Add(If(CBool(dr(col)), "TRUE", "FALSE"))
-          Case Else : lVal.Add(CLN__STD.CDblSQL(dr(col)))
+          Case TypeCode.String, TypeCode.DateTime, TypeCode.Boolean : lPar.Add(dr(col))
+          Case Else : lPar.Add(CLN__STD.NTSCDec(dr(col)))
         End Select
       Next
-      If Execute("INSERT INTO " & strTabellaDb & " (" & String.Join(", ", lCol) & ") VALUES (" & String.Join(", ", lVal) & ")", , dbConn) = -1 Then Return False
+      If EseguiSQL("INSERT INTO " & strTabellaDb & " (" & String.Join(", ", lCol) & ") VALUES (" & String.Join(", ", lVal) & ")", CLE__APP.DBTIPO.DBAZIENDA, dbConn, lPar.ToArray) = -1 Then Return False
     Next
     Return True
   End Function

@@ -3,6 +3,7 @@
 ' row is made in the import table CORPOIMP, whose column hooks are CORPO's, then goes into CORPO and
 ' is confirmed (RecordSalva); the customisation's overrides run on the way. Written from the calls
 ' in src/.
+Imports Npgsql
 
 Partial Public Class CLEMGDOCU
   ''' <summary>The host's columns an imported row takes from its source row (mo_ or mm_ of the same name).</summary>
@@ -11,6 +12,18 @@ Partial Public Class CLEMGDOCU
   ''' <summary>The import table's rows run CORPO's column hooks.</summary>
   Private Shared Function TabellaHook(ByVal dtt As DataTable) As String
     Return If(dtt.TableName = "CORPOIMP", "CORPO", dtt.TableName)
+  End Function
+
+  ''' <summary>The rows of strSQL, with vPar as its parameters @p0, @p1 ...</summary>
+  Private Function LeggiImport(ByVal strSQL As String, ByVal ParamArray vPar() As Object) As DataTable
+    Using conn As NpgsqlConnection = CType(oCldDocu.ApriDB(), NpgsqlConnection), cmd As New NpgsqlCommand(strSQL, conn), da As New NpgsqlDataAdapter(cmd)
+      For i As Integer = 0 To vPar.Length - 1
+        cmd.Parameters.AddWithValue("p" & i, If(vPar(i), ""))
+      Next
+      Dim dtt As New DataTable
+      da.Fill(dtt)
+      Return dtt
+    End Using
   End Function
 
   Private Function NuovaTabellaImport() As DataTable
@@ -56,11 +69,11 @@ Partial Public Class CLEMGDOCU
   ''' </summary>
   Public Function ImportaOrdine(ByVal strTipork As String, ByVal nAnno As Integer, ByVal strSerie As String, ByVal lNumord As Integer) As Boolean
     Try
-      Dim strWhere As String = String.Format("codditt = {0} AND td_tipork = {1} AND td_anno = {2} AND td_serie = {3} AND td_numord = {4}",
-                                             CLN__STD.CStrSQL(strDittaCorrente), CLN__STD.CStrSQL(strTipork), nAnno, CLN__STD.CStrSQL(strSerie), lNumord)
-      Dim dttTd As DataTable = oCldDocu.OpenRecordset("SELECT * FROM testord WHERE " & strWhere)
+      Dim strWhere As String = "codditt = @p0 AND td_tipork = CAST(@p1 AS char(1)) AND td_anno = @p2 AND td_serie = CAST(@p3 AS char(1)) AND td_numord = @p4"
+      Dim vOrd() As Object = {strDittaCorrente, strTipork, nAnno, strSerie, lNumord}
+      Dim dttTd As DataTable = LeggiImport("SELECT * FROM testord WHERE " & strWhere, vOrd)
       If dttTd.Rows.Count = 0 Then Return False
-      Dim dttMo As DataTable = oCldDocu.OpenRecordset("SELECT * FROM movord WHERE " & strWhere.Replace("td_", "mo_") & " ORDER BY mo_riga")
+      Dim dttMo As DataTable = LeggiImport("SELECT * FROM movord WHERE " & strWhere.Replace("td_", "mo_") & " ORDER BY mo_riga", vOrd)
       bInImportRigheOrd = True
       If dttEC.Select("ec_ornum > 0").Length = 0 AndAlso Not ImportaOrdini_ImportaPrimaTestata_Pers(dttTd.Rows(0)) Then Return False
       Dim dttImp As DataTable = NuovaTabellaImport()
@@ -82,10 +95,10 @@ Partial Public Class CLEMGDOCU
   ''' </summary>
   Public Function ImportaDocumento(ByVal strTipork As String, ByVal nAnno As Integer, ByVal strSerie As String, ByVal lNumdoc As Integer) As Boolean
     Try
-      Dim strWhere As String = String.Format("codditt = {0} AND tm_tipork = {1} AND tm_anno = {2} AND tm_serie = {3} AND tm_numdoc = {4}",
-                                             CLN__STD.CStrSQL(strDittaCorrente), CLN__STD.CStrSQL(strTipork), nAnno, CLN__STD.CStrSQL(strSerie), lNumdoc)
-      If oCldDocu.OpenRecordset("SELECT 1 FROM testmag WHERE " & strWhere).Rows.Count = 0 Then Return False
-      Dim dttMm As DataTable = oCldDocu.OpenRecordset("SELECT * FROM movmag WHERE " & strWhere.Replace("tm_", "mm_") & " ORDER BY mm_riga")
+      Dim strWhere As String = "codditt = @p0 AND tm_tipork = CAST(@p1 AS char(1)) AND tm_anno = @p2 AND tm_serie = CAST(@p3 AS char(1)) AND tm_numdoc = @p4"
+      Dim vDoc() As Object = {strDittaCorrente, strTipork, nAnno, strSerie, lNumdoc}
+      If LeggiImport("SELECT 1 FROM testmag WHERE " & strWhere, vDoc).Rows.Count = 0 Then Return False
+      Dim dttMm As DataTable = LeggiImport("SELECT * FROM movmag WHERE " & strWhere.Replace("tm_", "mm_") & " ORDER BY mm_riga", vDoc)
       dttMm.TableName = "MOVMAG"
       dsImpe.Tables.Add(dttMm)
       Dim dttImp As DataTable = NuovaTabellaImport()

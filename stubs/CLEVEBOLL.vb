@@ -4,6 +4,7 @@
 ' events and the log. Written from the calls in src/.
 Imports System.IO
 Imports System.Reflection
+Imports Npgsql
 
 Public Class CLEMGDOCU
   Public Enum StatoDocumento
@@ -142,7 +143,7 @@ Public Class CLEMGDOCU
   ''' <summary>The document's account (ANAGRA row) in dttEt_conto.</summary>
   Protected Sub CaricaCliente()
     Dim ds As DataSet = Nothing
-    oCldDocu.LeggiTabellaSemplice(strDittaCorrente, "ANAGRA", ds, False, "an_conto = " & CLN__STD.NTSCInt(dttET.Rows(0)("et_conto")))
+    oCldDocu.LeggiTabellaSemplice(strDittaCorrente, "ANAGRA", ds, False, "an_conto = @p0", , , {CLN__STD.NTSCInt(dttET.Rows(0)("et_conto"))})
     dttEt_conto = ds.Tables(0)
     lContoCF = CLN__STD.NTSCInt(dttET.Rows(0)("et_conto"))
   End Sub
@@ -178,7 +179,7 @@ Public Class CLEMGDOCU
   ''' <summary>A new article fills the row's description, unit and price from ARTICO and the price list.</summary>
   Public Overridable Function AfterColUpdate_CORPO_ec_codart(ByVal sender As Object, ByVal e As DataColumnChangeEventArgs) As Boolean
     Dim ds As DataSet = Nothing
-    oCldDocu.LeggiTabellaSemplice(strDittaCorrente, "ARTICO", ds, False, "ar_codart = " & CLN__STD.CStrSQL(e.ProposedValue))
+    oCldDocu.LeggiTabellaSemplice(strDittaCorrente, "ARTICO", ds, False, "ar_codart = @p0", , , {CLN__STD.NTSCStr(e.ProposedValue)})
     If ds.Tables(0).Rows.Count <> 1 Then Return True
     Dim drArt As DataRow = ds.Tables(0).Rows(0)
     e.Row("ec_descr") = drArt("ar_descr")
@@ -388,7 +389,7 @@ Public Class CLEMGDOCU
       dTotMerce += dValore
       Dim dPesoArt As Decimal = 0
       Dim ds As DataSet = Nothing
-      oCldDocu.LeggiTabellaSemplice(strDittaCorrente, "ARTICO", ds, False, "ar_codart = " & CLN__STD.CStrSQL(dr("ec_codart")))
+      oCldDocu.LeggiTabellaSemplice(strDittaCorrente, "ARTICO", ds, False, "ar_codart = @p0", , , {CLN__STD.NTSCStr(dr("ec_codart"))})
       If ds.Tables(0).Rows.Count = 1 Then dPesoArt = CLN__STD.NTSCDec(ds.Tables(0).Rows(0)("ar_pesolor"))
       dPeso += dPesoArt * CLN__STD.NTSCDec(dr("ec_quant"))
     Next
@@ -609,20 +610,30 @@ Public Class CLELBMENU
     oCld = cld
   End Sub
 
+  ''' <summary>The rows of strSQL, with vPar as its parameters @p0, @p1 ...</summary>
+  Private Function Leggi(ByVal strSQL As String, ByVal ParamArray vPar() As Object) As DataTable
+    Using conn As NpgsqlConnection = CType(oCld.ApriDB(), NpgsqlConnection), cmd As New NpgsqlCommand(strSQL, conn), da As New NpgsqlDataAdapter(cmd)
+      For i As Integer = 0 To vPar.Length - 1
+        cmd.Parameters.AddWithValue("p" & i, If(vPar(i), ""))
+      Next
+      Dim dtt As New DataTable
+      da.Fill(dtt)
+      Return dtt
+    End Using
+  End Function
+
   ''' <summary>
   ''' The article's price in the price list of the input and the account's discounts on it
   ''' (table listini, sconti); False when the article has no price there.
   ''' </summary>
   Public Function CercaCondCommerciali(ByVal oCond As NTSCondCommerciali) As Boolean
     With oCond.Input
-      Dim dtt As DataTable = oCld.OpenRecordset(String.Format("SELECT lc_prezzo FROM listini WHERE codditt = {0} AND lc_codart = {1} AND lc_listino = {2}",
-                                                              CLN__STD.CStrSQL(.strDitta), CLN__STD.CStrSQL(.strCodart), .nListino))
+      Dim dtt As DataTable = Leggi("SELECT lc_prezzo FROM listini WHERE codditt = @p0 AND lc_codart = @p1 AND lc_listino = @p2", .strDitta, .strCodart, .nListino)
       oCond.OutputPrezzo.dPrezzo = 0
       oCond.OutputSconti = New NTSCondCommerciali.CondSconti
       If dtt.Rows.Count = 0 Then Return False
       oCond.OutputPrezzo.dPrezzo = CLN__STD.NTSCDec(dtt.Rows(0)(0)) / If(.dDivisorePrezzo = 0, 1, .dDivisorePrezzo)
-      Dim dttSc As DataTable = oCld.OpenRecordset(String.Format("SELECT so_scont1, so_scont2, so_scont3 FROM sconti WHERE codditt = {0} AND so_conto = {1} AND so_codart IN ({2}, ' ') ORDER BY so_codart DESC",
-                                                                CLN__STD.CStrSQL(.strDitta), .lConto, CLN__STD.CStrSQL(.strCodart)))
+      Dim dttSc As DataTable = Leggi("SELECT so_scont1, so_scont2, so_scont3 FROM sconti WHERE codditt = @p0 AND so_conto = @p1 AND so_codart IN (@p2, ' ') ORDER BY so_codart DESC", .strDitta, .lConto, .strCodart)
       If dttSc.Rows.Count > 0 Then
         oCond.OutputSconti.dSconto1 = CLN__STD.NTSCDec(dttSc.Rows(0)(0))
         oCond.OutputSconti.dSconto2 = CLN__STD.NTSCDec(dttSc.Rows(0)(1))
@@ -644,8 +655,7 @@ Public Class CLELBMENU
                                              ByVal p27 As Object, ByVal p28 As Object, ByVal p29 As Object, ByVal p30 As Object, ByVal p31 As Object,
                                              ByVal p32 As Object, ByVal p33 As Object, ByVal p34 As Object, ByVal p35 As Object, ByVal p36 As Object, ByVal p37 As Object, ByVal p38 As Object, ByVal p39 As Object, ByVal p40 As Object, ByVal p41 As Object, ByVal p42 As Object, ByVal p43 As Object, ByVal nCodStab As Integer) As Boolean
     Dim strDistinta As String = If(oCldComm.strPDBDibaVuotiForn <> "", oCldComm.strPDBDibaVuotiForn, strCodart)
-    dtbFigli = oCld.OpenRecordset(String.Format("SELECT md_codfigli, md_quant * {2} AS md_quant FROM distbase WHERE codditt = {0} AND md_coddb = {1} ORDER BY md_riga",
-                                                CLN__STD.CStrSQL(strDitta), CLN__STD.CStrSQL(strDistinta), CLN__STD.CDblSQL(dQta)))
+    dtbFigli = Leggi("SELECT md_codfigli, md_quant * @p2 AS md_quant FROM distbase WHERE codditt = @p0 AND md_coddb = @p1 ORDER BY md_riga", strDitta, strDistinta, dQta)
     dtbFiglieCollegate = New DataTable
     nLivelli = If(dtbFigli.Rows.Count > 0, 1, 0)
     Return dtbFigli.Rows.Count > 0

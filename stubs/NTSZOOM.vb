@@ -1,5 +1,6 @@
 ' Stand-in for the host ERP's zoom (NTSZOOM): a plain list of a table's codes, filtered as the
 ' caller asks through CLE__CLDP; strIn is the code going in and the chosen code coming out.
+Imports Npgsql
 
 Public Class NTSZOOM
   Public Shared strIn As String = ""
@@ -17,26 +18,28 @@ Public Class NTSZOOM
   Public Shared Function ElencoCodici(ByVal strZoom As String, ByVal strDitta As String, ByVal keyPar As CLE__CLDP) As DataTable
     Dim cld As New CLDVEBOLL
     cld.Init(oApp)
-    Dim lWhere As New List(Of String) From {"codditt = " & CLN__STD.CStrSQL(strDitta)}
+    Dim cmd As New NpgsqlCommand
+    Dim Parametro As Func(Of Object, String) = Function(o) "@" & cmd.Parameters.AddWithValue("p" & cmd.Parameters.Count, If(o, "")).ParameterName
+    Dim lWhere As New List(Of String) From {"codditt = " & Parametro(strDitta)}
     Dim strSQL As String
     Select Case strZoom.ToUpper
       Case "ZOOMARTICO"
         strSQL = "SELECT ar_codart AS codice, ar_descr AS descr FROM artico"
         Dim vFiltro() As String = If(keyPar.strIntegr, "").Split("|"c)
-        If vFiltro(0).Trim <> "" Then lWhere.Add("ar_hhcodcategoria IN (" & String.Join(", ", vFiltro(0).Split(","c).Select(Function(c) CLN__STD.CStrSQL(c.Trim))) & ")")
-        If vFiltro.Length > 1 AndAlso vFiltro(1).Trim <> "" Then lWhere.Add("ar_hhcodstatofisico = " & CLN__STD.CStrSQL(vFiltro(1).Trim))
+        If vFiltro(0).Trim <> "" Then lWhere.Add("ar_hhcodcategoria IN (" & String.Join(", ", vFiltro(0).Split(","c).Select(Function(c) Parametro(c.Trim))) & ")")
+        If vFiltro.Length > 1 AndAlso vFiltro(1).Trim <> "" Then lWhere.Add("ar_hhcodstatofisico = " & Parametro(vFiltro(1).Trim))
       Case "ZOOMANAGRA"
         strSQL = "SELECT an_conto AS codice, an_descr1 AS descr FROM anagra"
-        If If(keyPar.strTipo, "").Trim <> "" Then lWhere.Add("an_tipo = " & CLN__STD.CStrSQL(keyPar.strTipo))
+        If If(keyPar.strTipo, "").Trim <> "" Then lWhere.Add("an_tipo = CAST(" & Parametro(keyPar.strTipo) & " AS char(1))")
       Case "ZOOMANALOTTI"
         strSQL = "SELECT lo_lotto AS codice, lo_descr AS descr FROM lotti"
-        lWhere.Add("lo_codart = " & CLN__STD.CStrSQL(keyPar.strTipo))
+        lWhere.Add("lo_codart = " & Parametro(keyPar.strTipo))
       Case "ZOOMTESTORD", "ZOOMTESTMAG"
         Dim strP As String = If(strZoom.ToUpper = "ZOOMTESTORD", "td_", "tm_")
         strSQL = String.Format("SELECT {0}{1} AS codice, {0}riferim AS descr FROM {2}", strP, If(strP = "td_", "numord", "numdoc"), strZoom.Substring(4).ToLower)
-        lWhere.Add(strP & "tipork = " & CLN__STD.CStrSQL(keyPar.strTipo))
-        lWhere.Add(strP & "anno = " & keyPar.nAnno)
-        If keyPar.lContoCF <> 0 Then lWhere.Add(strP & "conto = " & keyPar.lContoCF)
+        lWhere.Add(strP & "tipork = CAST(" & Parametro(keyPar.strTipo) & " AS char(1))")
+        lWhere.Add(strP & "anno = " & Parametro(keyPar.nAnno))
+        If keyPar.lContoCF <> 0 Then lWhere.Add(strP & "conto = " & Parametro(keyPar.lContoCF))
       Case Else
         Dim strTabella As String = strZoom.Substring(4)
         Dim strChiave As String = "", strDescr As String = ""
@@ -45,7 +48,13 @@ Public Class NTSZOOM
         If Not cld.ColonneTabella(strTabella).Contains("codditt") Then lWhere.Clear()
     End Select
     If lWhere.Count > 0 Then strSQL &= " WHERE " & String.Join(" AND ", lWhere)
-    Return cld.OpenRecordset(strSQL & " ORDER BY 1")
+    Using conn As NpgsqlConnection = CType(cld.ApriDB(), NpgsqlConnection), da As New NpgsqlDataAdapter(cmd)
+      cmd.CommandText = strSQL & " ORDER BY 1"
+      cmd.Connection = conn
+      Dim dtt As New DataTable
+      da.Fill(dtt)
+      Return dtt
+    End Using
   End Function
 
   ''' <summary>Lets the user pick one of the zoom's codes: strIn becomes it, and stays as it was when none is picked.</summary>
