@@ -303,11 +303,14 @@ Partial Public Class FRMHHRICA
             End If
             If ok Then
                 dlgRes = oApp.MsgBoxInfoYesNo_DefYes(oApp.Tr(Me, 128550728308294536, "Procedere con la scrittura dei movimenti?"))
-                ' Only Yes keeps ok True. Any other answer makes Salva return False and the form
-                ' stays open.
+                ' Yes writes the rows: the principal wine, and the secondary one when given, are
+                ' unloaded, the obtained wine is loaded, all without a tank. A row the entity
+                ' refuses, or any other answer, makes Salva return False and the form stays open.
                 Select Case dlgRes
                     Case Windows.Forms.DialogResult.Yes
-
+                        ok = oCleBoll.AggiungeProdottoSpum(CStr(NTSCStr(edCodVinoPrincipale.Text)), edLottoVinoPrincipale.Text, 0, NTSCShort(edCausaleScarico.Text), NTSCDec(Me.edQtaVinoPrincipale.Text))
+                        If ok AndAlso NTSCStr(edCodVinoSecondario.Text) <> "" Then ok = oCleBoll.AggiungeProdottoSpum(CStr(NTSCStr(edCodVinoSecondario.Text)), edLottoVinoSecondario.Text, 0, NTSCShort(edCausaleScarico.Text), NTSCDec(Me.edQtaVinoSecondario.Text))
+                        If ok Then ok = oCleBoll.AggiungeProdottoSpum(CStr(NTSCStr(edCodVinoOttenuto.Text)), edLottoVinoOttenuto.Text, 0, NTSCShort(edCausaleCarico.Text), NTSCDec(Me.edQtaVinoOttenuto.Text))
                     Case Windows.Forms.DialogResult.No
                         ok = False
                     Case Windows.Forms.DialogResult.Cancel

@@ -111,20 +111,30 @@ Public Class DialoghiTest
   End Sub
 
   <Fact>
-  Public Sub RiclassificazioneControllaEChiedeConferma()
+  Public Sub RiclassificazioneConfermataScriveIMovimenti()
+    amb.Esegui("INSERT INTO tabhhtpbf (codditt, tbf_codtpbf, tbf_riga, tbf_descr, tbf_vasca) VALUES ('PROVA', 40, 1, 'Con vasca', 'S')")
     NuovaBolla()
+    frm.edEt_tipobf.NTSTextDB = "40"
     NelDialogo(Of FRMHHRICA)("tlbRiclassificazione",
       Sub(dlg)
-        dlg.edCodVinoPrincipale.NTSTextDB = "mf"
-        dlg.edCodVinoOttenuto.NTSTextDB = "MC"
-        dlg.edQtaVinoPrincipale.NTSTextDB = "100"
-        dlg.edQtaVinoOttenuto.NTSTextDB = "100"
+        For Each v In {(dlg.edCodVinoPrincipale, "mf"), (dlg.edLottoVinoPrincipale, "7"), (dlg.edQtaVinoPrincipale, "100"), (dlg.edCodVinoSecondario, "VB"), (dlg.edLottoVinoSecondario, "8"),
+                       (dlg.edQtaVinoSecondario, "20"), (dlg.edCodVinoOttenuto, "MC"), (dlg.edLottoVinoOttenuto, "9"), (dlg.edQtaVinoOttenuto, "120")}
+          v.Item1.NTSTextDB = v.Item2
+        Next
+        ' The document's TPBF setting asks a tank, which the dialog has not: the row is refused.
+        dlg.tlbSalva.PerformClick()
+        Assert.True(dlg.Visible)
+        Assert.Empty(frm.oCleBoll.dttEC.Rows)
+        frm.edEt_tipobf.NTSTextDB = "0"
         dlg.tlbSalva.PerformClick()
         Assert.False(dlg.Visible)
         Assert.Equal("Mosto fermo", dlg.xxCodVinoPrincipale.Text)
       End Sub)
-    Assert.Equal({"Procedere con la scrittura dei movimenti?"}, amb.oApp.Messaggi)
-    Assert.Empty(frm.oCleBoll.dttEC.Rows)
+    Dim strProcedere As String = "Procedere con la scrittura dei movimenti?"
+    Assert.Equal({strProcedere, "Il registro telematico richiede l'indicazione della vasca.", strProcedere}, amb.oApp.Messaggi)
+    Assert.Equal({"MF|100|20|7", "VB|20|20|8", "MC|120|10|9"}, frm.oCleBoll.dttEC.Rows.Cast(Of DataRow).Select(Function(r) Valori(r, "ec_codart", "ec_quant", "ec_causale", "xxo_lottox")))
+    Assert.True(frm.Salva(False, False))
+    Assert.Equal("MF|20|100 VB|20|20 MC|10|120", amb.Valore("SELECT string_agg(mm_codart || '|' || mm_causale || '|' || mm_quant::int, ' ' ORDER BY mm_riga) FROM movmag"))
   End Sub
 
   <Fact>
