@@ -288,6 +288,7 @@ Public Class CLEMGDOCU
     dsShared.AcceptChanges()
     bNew = False
     RecordIsChanged = False
+    bHasChangesET = False
     CaricaCliente()
     Return True
   End Function
@@ -433,6 +434,7 @@ Public Class CLEMGDOCU
     dsShared.AcceptChanges()
     bNew = False
     RecordIsChanged = False
+    bHasChangesET = False
     If strState <> "D" AndAlso bRiapriDocSuSalva Then
       With dttET.Rows(0)
         Return ApriDocumento(strDittaCorrente, CLN__STD.NTSCStr(.Item("et_tipork")), CLN__STD.NTSCInt(.Item("et_anno")), CLN__STD.NTSCStr(.Item("et_serie")), CLN__STD.NTSCInt(.Item("et_numdoc")))

@@ -350,6 +350,8 @@ Public Class FRMVEBOLL
   Public Function Salva(ByVal bChiedi As Boolean, ByVal bChiudi As Boolean) As Boolean
     If oCleBoll.dttET Is Nothing Then Return False
     If Not ConfermaRigaCorrente() Then Return False
+    ' A saved document with no change in its header, rows or empties slots is not written again.
+    If Not oCleBoll.bNew AndAlso Not oCleBoll.RecordIsChanged AndAlso Not oCleBoll.bHasChangesET Then Return True
     oCleBoll.CalcolaTotali()
     If Not oCleBoll.SalvaDocumento(If(oCleBoll.bNew, "N", "U")) Then Return False
     MostraDocumento()

@@ -57,6 +57,9 @@ Public Class EadTest
     frm.cePageEAD.cmdInvioEADReale.PerformClick()
     Dim strARC As String = Today.ToString("yy") & "ITB0000000001000001"
     Assert.Contains("Numero ARC assegnato alla spedizione: " & strARC, Log())
+    ' The reserve copy printed after the send keeps the ARC stored.
+    frm.cePageEAD.cmdEADRiserva.PerformClick()
+    Assert.Equal(strARC, amb.Valore("SELECT tm_hhnumeroarc FROM testhhdaa"))
     Assert.Equal(Today, amb.Valore("SELECT tm_hhdataemissione FROM testhhdaa"))
     Dim frm2 As FROVEBOLL = amb.ApriBolla()
     frm2.cbTipoDoc.SelectedValue = "B"
