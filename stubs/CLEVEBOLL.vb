@@ -116,6 +116,8 @@ Public Class CLEMGDOCU
     If bInCaricamento OrElse e.Row.RowState = DataRowState.Detached Then Return
     If lSaltaAfter.Remove(ChiaveCella(e)) Then Return
     If e.Row.RowState = DataRowState.Modified OrElse e.Row.RowState = DataRowState.Added Then RecordIsChanged = True
+    ' A row's value follows its quantity, price and discounts.
+    If TabellaHook(e.Column.Table) = "CORPO" AndAlso (e.Column.ColumnName = "ec_quant" OrElse e.Column.ColumnName = "ec_prezzo" OrElse e.Column.ColumnName.StartsWith("ec_scont")) Then e.Row("ec_valore") = ValoreRiga(e.Row)
     If bNonValidare Then Return
     For Each strNome As String In New String() {"AfterColUpdate_" & TabellaHook(e.Column.Table) & "_" & e.Column.ColumnName, "AfterColUpdate_" & TabellaHook(e.Column.Table)}
       Dim mi As MethodInfo = Metodo(strNome)
@@ -376,16 +378,21 @@ Public Class CLEMGDOCU
     Return True
   End Function
 
+  ''' <summary>A row's value: quantity x price less its discounts, to the cent.</summary>
+  Private Shared Function ValoreRiga(ByVal dr As DataRow) As Decimal
+    Dim dValore As Decimal = CLN__STD.NTSCDec(dr("ec_quant")) * CLN__STD.NTSCDec(dr("ec_prezzo"))
+    For i As Integer = 1 To 6
+      dValore *= 1 - CLN__STD.NTSCDec(dr("ec_scont" & i)) / 100
+    Next
+    Return ArrDbl(dValore, 2)
+  End Function
+
   ''' <summary>Row values (quantity x price less discounts), goods total and weight of the document.</summary>
   Public Overridable Function CalcolaTotali(ByRef oTestata As CLELBMENU.OutTestata) As Boolean
     Dim dTotMerce As Decimal = 0, dPeso As Decimal = 0
     For Each dr As DataRow In dttEC.Rows
       If dr.RowState = DataRowState.Deleted Then Continue For
-      Dim dValore As Decimal = CLN__STD.NTSCDec(dr("ec_quant")) * CLN__STD.NTSCDec(dr("ec_prezzo"))
-      For i As Integer = 1 To 6
-        dValore *= 1 - CLN__STD.NTSCDec(dr("ec_scont" & i)) / 100
-      Next
-      dValore = ArrDbl(dValore, 2)
+      Dim dValore As Decimal = ValoreRiga(dr)
       If CLN__STD.NTSCDec(dr("ec_valore")) <> dValore Then dr("ec_valore") = dValore
       dTotMerce += dValore
       Dim dPesoArt As Decimal = 0

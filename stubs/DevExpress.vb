@@ -647,6 +647,7 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
     Public Property RowHeight As Integer
     Private oFocusedColumn As DevExpress.XtraGrid.Columns.GridColumn
     Private nPrevRow As Integer = InvalidRowHandle
+    Private drPrev As DataRow
     Public Event FocusedRowChanged As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventHandler
     Public Event FocusedColumnChanged As DevExpress.XtraGrid.Views.Base.FocusedColumnChangedEventHandler
 
@@ -667,13 +668,17 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
       RemoveHandler bs.PositionChanged, AddressOf bs_PositionChanged
       AddHandler bs.PositionChanged, AddressOf bs_PositionChanged
       nPrevRow = bs.Position
+      drPrev = GetDataRow(nPrevRow)
     End Sub
 
     Private Sub bs_PositionChanged(ByVal sender As Object, ByVal e As EventArgs)
       Dim nNew As Integer = FocusedRowHandle
       If nNew = nPrevRow Then Return
-      Dim nOld As Integer = nPrevRow
+      Dim nOld As Integer = nPrevRow, drOld As DataRow = drPrev
       nPrevRow = nNew
+      drPrev = GetDataRow(nNew)
+      ' A record that only changed place, as after a sort, is still the focused one.
+      If drPrev IsNot Nothing AndAlso drPrev Is drOld Then Return
       OnFocusedRowChanged(New DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs(nOld, nNew))
     End Sub
 

@@ -392,7 +392,10 @@ Public Class FRMVEBOLL
 
   ''' <summary>Puts the rows in the order of their number.</summary>
   Public Overridable Sub tlbRiordinarighe_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles tlbRiordinarighe.ItemClick
+    Dim dr As DataRow = grvRighe.GetFocusedDataRow()
     dcBollRighe.Sort = "ec_riga"
+    ' The focused record stays focused, in its new place.
+    If dr IsNot Nothing Then dcBollRighe.Position = dcBollRighe.List.Cast(Of DataRowView).ToList.FindIndex(Function(v) v.Row Is dr)
   End Sub
 
   Public Overridable Sub tlbEsci_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles tlbEsci.ItemClick

@@ -249,6 +249,8 @@ Public Class NTSComboBox
 
   Public Sub New()
     DropDownStyle = ComboBoxStyle.DropDownList
+    ' Its own position in its list, also when another combo shows the same table.
+    BindingContext = New BindingContext
   End Sub
 
   Public Sub NTSSetParam(ByVal strCaption As String)

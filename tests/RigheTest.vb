@@ -154,25 +154,29 @@ Public Class RigheTest
     Cella(frm.ec_codart, "CESTO")
     Cella(frm.ec_quant, 2)
     Cella(frm.ec_prezzo, 15)
+    ' A new row after the pack is a new row: the pack is confirmed, split and the rows reordered.
+    frm.grvRighe.NTSNuovo("")
+    Cella(frm.ec_codart, "OLIO")
     Assert.True(frm.Salva(False, False))
     Dim dtt As DataTable = frm.oCleBoll.dttEC
-    Assert.Equal(4, dtt.Rows.Count)
+    Assert.Equal({"CESTO", "IVA04", "IVA10", "IVA22", "OLIO"}, dtt.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("ec_codart"))).OrderBy(Function(c) c))
     For Each r As String() In {New String() {"IVA04", "7.5"}, New String() {"IVA10", "7.5"}, New String() {"IVA22", "15"}}
       Dim dr As DataRow = dtt.Select("ec_codart = '" & r(0) & "'")(0)
       Assert.Equal(CDec(r(1)), CDec(dr("ec_prezzo")))
       Assert.Equal(1D, CDec(dr("ec_misura1")))
       Assert.Equal(Drawing.Color.OrangeRed.ToArgb, CInt(dr("backcolor_ec_riga")))
     Next
-    Assert.Equal(0D, CDec(dtt.Select("ec_codart = 'CESTO'")(0)("ec_prezzo")))
+    ' The pack's price and value (2 x 15) move to ec_misura2 and ec_misura3.
+    Assert.Equal({0D, 15D, 30D}, {"ec_prezzo", "ec_misura2", "ec_misura3"}.Select(Function(c) CDec(dtt.Select("ec_codart = 'CESTO'")(0)(c))))
     Assert.Equal(30D, CDec(frm.oCleBoll.dttET.Rows(0)("et_totmerce")))
-    Assert.Equal(4L, CLng(amb.Valore("SELECT count(*) FROM movmag")))
+    Assert.Equal(5L, CLng(amb.Valore("SELECT count(*) FROM movmag")))
     Assert.Equal("ec_riga", frm.dcBollRighe.Sort)
 
     frm.grvRighe.FocusedRowHandle = frm.dcBollRighe.Find("ec_codart", "CESTO")
     frm.tlbCancellaRiga.PerformClick()
-    Assert.Equal(0, dtt.Rows.Count)
+    Assert.Equal("OLIO", Assert.Single(dtt.Rows.Cast(Of DataRow))("ec_codart"))
     Assert.True(frm.Salva(False, False))
-    Assert.Equal(0L, CLng(amb.Valore("SELECT count(*) FROM movmag")))
+    Assert.Equal(1L, CLng(amb.Valore("SELECT count(*) FROM movmag")))
     Assert.Empty(amb.oApp.Messaggi)
   End Sub
 

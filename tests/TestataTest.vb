@@ -36,6 +36,8 @@ Public Class TestataTest
     frm.edEt_conto.NTSTextDB = "1001"
     Assert.Equal("1|2|ESENZ-7|DE000123|D|Germania|DE00000000002|Deposito fiscale Huber|Lagerweg 5|80999|Muenchen|D|de|DE00000000001|Weinhaus Huber|Muenchen|D|de", DatiEAD(dr))
     Assert.Equal("Deposito fiscale Huber", frm.cePageEAD.edDestinatarioDenominazione.Text)
+    dr("xx_hhdestlingua") = "es"
+    Assert.Equal({"Italiano", "Spagnolo", "Tedesco"}, {frm.cePageEAD.cbxx_hhtrasportolingua.Text, frm.cePageEAD.cbDestinatarioLinguaDescrizioni.Text, frm.cePageEAD.cbLuogoDestinazioneLinguaDescrizioni.Text})
 
     ' The destination is the place of delivery; the destinee stays the customer's EAD destination.
     frm.edEt_coddest.NTSTextDB = "3"
