@@ -86,7 +86,7 @@ Public Class CLDVEBOLL
     Return cmd
   End Function
 
-  Private Function LeggiTabella(ByVal strSQL As String, ByVal nDbTipo As CLE__APP.DBTIPO, ByVal dbConn As DbConnection, ByVal ParamArray vPar() As Object) As DataTable
+  Friend Function LeggiTabella(ByVal strSQL As String, ByVal nDbTipo As CLE__APP.DBTIPO, ByVal dbConn As DbConnection, ByVal ParamArray vPar() As Object) As DataTable
     Return Esegui(dbConn, nDbTipo, Function(conn)
                                      Dim dtt As New DataTable
                                      Using da As New NpgsqlDataAdapter(Comando(strSQL, conn, vPar))

@@ -3,7 +3,6 @@
 ' row is made in the import table CORPOIMP, whose column hooks are CORPO's, then goes into CORPO and
 ' is confirmed (RecordSalva); the customisation's overrides run on the way. Written from the calls
 ' in src/.
-Imports Npgsql
 
 Partial Public Class CLEMGDOCU
   ''' <summary>The host's columns an imported row takes from its source row (mo_ or mm_ of the same name).</summary>
@@ -12,18 +11,6 @@ Partial Public Class CLEMGDOCU
   ''' <summary>The import table's rows run CORPO's column hooks.</summary>
   Private Shared Function TabellaHook(ByVal dtt As DataTable) As String
     Return If(dtt.TableName = "CORPOIMP", "CORPO", dtt.TableName)
-  End Function
-
-  ''' <summary>The rows of strSQL, with vPar as its parameters @p0, @p1 ...</summary>
-  Private Function LeggiImport(ByVal strSQL As String, ByVal ParamArray vPar() As Object) As DataTable
-    Using conn As NpgsqlConnection = CType(oCldDocu.ApriDB(), NpgsqlConnection), cmd As New NpgsqlCommand(strSQL, conn), da As New NpgsqlDataAdapter(cmd)
-      For i As Integer = 0 To vPar.Length - 1
-        cmd.Parameters.AddWithValue("p" & i, If(vPar(i), ""))
-      Next
-      Dim dtt As New DataTable
-      da.Fill(dtt)
-      Return dtt
-    End Using
   End Function
 
   Private Function NuovaTabellaImport() As DataTable
@@ -71,9 +58,9 @@ Partial Public Class CLEMGDOCU
     Try
       Dim strWhere As String = "codditt = @p0 AND td_tipork = CAST(@p1 AS char(1)) AND td_anno = @p2 AND td_serie = CAST(@p3 AS char(1)) AND td_numord = @p4"
       Dim vOrd() As Object = {strDittaCorrente, strTipork, nAnno, strSerie, lNumord}
-      Dim dttTd As DataTable = LeggiImport("SELECT * FROM testord WHERE " & strWhere, vOrd)
+      Dim dttTd As DataTable = oCldDocu.LeggiTabella("SELECT * FROM testord WHERE " & strWhere, CLE__APP.DBTIPO.DBAZIENDA, Nothing, vOrd)
       If dttTd.Rows.Count = 0 Then Return False
-      Dim dttMo As DataTable = LeggiImport("SELECT * FROM movord WHERE " & strWhere.Replace("td_", "mo_") & " ORDER BY mo_riga", vOrd)
+      Dim dttMo As DataTable = oCldDocu.LeggiTabella("SELECT * FROM movord WHERE " & strWhere.Replace("td_", "mo_") & " ORDER BY mo_riga", CLE__APP.DBTIPO.DBAZIENDA, Nothing, vOrd)
       bInImportRigheOrd = True
       If dttEC.Select("ec_ornum > 0").Length = 0 AndAlso Not ImportaOrdini_ImportaPrimaTestata_Pers(dttTd.Rows(0)) Then Return False
       Dim dttImp As DataTable = NuovaTabellaImport()
@@ -97,8 +84,8 @@ Partial Public Class CLEMGDOCU
     Try
       Dim strWhere As String = "codditt = @p0 AND tm_tipork = CAST(@p1 AS char(1)) AND tm_anno = @p2 AND tm_serie = CAST(@p3 AS char(1)) AND tm_numdoc = @p4"
       Dim vDoc() As Object = {strDittaCorrente, strTipork, nAnno, strSerie, lNumdoc}
-      If LeggiImport("SELECT 1 FROM testmag WHERE " & strWhere, vDoc).Rows.Count = 0 Then Return False
-      Dim dttMm As DataTable = LeggiImport("SELECT * FROM movmag WHERE " & strWhere.Replace("tm_", "mm_") & " ORDER BY mm_riga", vDoc)
+      If oCldDocu.LeggiTabella("SELECT 1 FROM testmag WHERE " & strWhere, CLE__APP.DBTIPO.DBAZIENDA, Nothing, vDoc).Rows.Count = 0 Then Return False
+      Dim dttMm As DataTable = oCldDocu.LeggiTabella("SELECT * FROM movmag WHERE " & strWhere.Replace("tm_", "mm_") & " ORDER BY mm_riga", CLE__APP.DBTIPO.DBAZIENDA, Nothing, vDoc)
       dttMm.TableName = "MOVMAG"
       dsImpe.Tables.Add(dttMm)
       Dim dttImp As DataTable = NuovaTabellaImport()

@@ -4,7 +4,6 @@
 ' events and the log. Written from the calls in src/.
 Imports System.IO
 Imports System.Reflection
-Imports Npgsql
 
 Public Class CLEMGDOCU
   Public Enum StatoDocumento
@@ -619,30 +618,18 @@ Public Class CLELBMENU
     oCld = cld
   End Sub
 
-  ''' <summary>The rows of strSQL, with vPar as its parameters @p0, @p1 ...</summary>
-  Private Function Leggi(ByVal strSQL As String, ByVal ParamArray vPar() As Object) As DataTable
-    Using conn As NpgsqlConnection = CType(oCld.ApriDB(), NpgsqlConnection), cmd As New NpgsqlCommand(strSQL, conn), da As New NpgsqlDataAdapter(cmd)
-      For i As Integer = 0 To vPar.Length - 1
-        cmd.Parameters.AddWithValue("p" & i, If(vPar(i), ""))
-      Next
-      Dim dtt As New DataTable
-      da.Fill(dtt)
-      Return dtt
-    End Using
-  End Function
-
   ''' <summary>
   ''' The article's price in the price list of the input and the account's discounts on it
   ''' (table listini, sconti); False when the article has no price there.
   ''' </summary>
   Public Function CercaCondCommerciali(ByVal oCond As NTSCondCommerciali) As Boolean
     With oCond.Input
-      Dim dtt As DataTable = Leggi("SELECT lc_prezzo FROM listini WHERE codditt = @p0 AND lc_codart = @p1 AND lc_listino = @p2", .strDitta, .strCodart, .nListino)
+      Dim dtt As DataTable = oCld.LeggiTabella("SELECT lc_prezzo FROM listini WHERE codditt = @p0 AND lc_codart = @p1 AND lc_listino = @p2", CLE__APP.DBTIPO.DBAZIENDA, Nothing, .strDitta, .strCodart, .nListino)
       oCond.OutputPrezzo.dPrezzo = 0
       oCond.OutputSconti = New NTSCondCommerciali.CondSconti
       If dtt.Rows.Count = 0 Then Return False
       oCond.OutputPrezzo.dPrezzo = CLN__STD.NTSCDec(dtt.Rows(0)(0)) / If(.dDivisorePrezzo = 0, 1, .dDivisorePrezzo)
-      Dim dttSc As DataTable = Leggi("SELECT so_scont1, so_scont2, so_scont3 FROM sconti WHERE codditt = @p0 AND so_conto = @p1 AND so_codart IN (@p2, ' ') ORDER BY so_codart DESC", .strDitta, .lConto, .strCodart)
+      Dim dttSc As DataTable = oCld.LeggiTabella("SELECT so_scont1, so_scont2, so_scont3 FROM sconti WHERE codditt = @p0 AND so_conto = @p1 AND so_codart IN (@p2, ' ') ORDER BY so_codart DESC", CLE__APP.DBTIPO.DBAZIENDA, Nothing, .strDitta, .lConto, .strCodart)
       If dttSc.Rows.Count > 0 Then
         oCond.OutputSconti.dSconto1 = CLN__STD.NTSCDec(dttSc.Rows(0)(0))
         oCond.OutputSconti.dSconto2 = CLN__STD.NTSCDec(dttSc.Rows(0)(1))
@@ -664,7 +651,7 @@ Public Class CLELBMENU
                                              ByVal p27 As Object, ByVal p28 As Object, ByVal p29 As Object, ByVal p30 As Object, ByVal p31 As Object,
                                              ByVal p32 As Object, ByVal p33 As Object, ByVal p34 As Object, ByVal p35 As Object, ByVal p36 As Object, ByVal p37 As Object, ByVal p38 As Object, ByVal p39 As Object, ByVal p40 As Object, ByVal p41 As Object, ByVal p42 As Object, ByVal p43 As Object, ByVal nCodStab As Integer) As Boolean
     Dim strDistinta As String = If(oCldComm.strPDBDibaVuotiForn <> "", oCldComm.strPDBDibaVuotiForn, strCodart)
-    dtbFigli = Leggi("SELECT md_codfigli, md_quant * @p2 AS md_quant FROM distbase WHERE codditt = @p0 AND md_coddb = @p1 ORDER BY md_riga", strDitta, strDistinta, dQta)
+    dtbFigli = oCld.LeggiTabella("SELECT md_codfigli, md_quant * @p2 AS md_quant FROM distbase WHERE codditt = @p0 AND md_coddb = @p1 ORDER BY md_riga", CLE__APP.DBTIPO.DBAZIENDA, Nothing, strDitta, strDistinta, dQta)
     dtbFiglieCollegate = New DataTable
     nLivelli = If(dtbFigli.Rows.Count > 0, 1, 0)
     Return dtbFigli.Rows.Count > 0
