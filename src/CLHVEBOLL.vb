@@ -1048,8 +1048,8 @@ Public Class CLHVEBOLL
                 If NTSCStr(dr.Item("fr_rifdoc")) <> strRifDocPrec Then
                     strRifDocPrec = NTSCStr(dr.Item("fr_rifdoc"))
                     nNumDoc += 1
-                    If nNumDoc > nDocumenti Then dr.Delete()
                 End If
+                If nNumDoc > nDocumenti Then dr.Delete()
             Next
 
             ' Rows marked by Delete in the loop are removed here.

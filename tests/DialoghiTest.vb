@@ -87,6 +87,14 @@ Public Class DialoghiTest
     Assert.Equal({"VINO1|24|0", "VINO2|0|2"}, frm.oCleBoll.dttEC.Rows.Cast(Of DataRow).Select(Function(r) Valori(r, "ec_codart", "ec_quant", "ec_colli")))
     Assert.Equal("0", amb.Valore("SELECT se_valore FROM settings WHERE se_nome = 'PDB_FiltroFrequentiDestinazione'"))
     Assert.Empty(amb.oApp.Messaggi)
+
+    ' the module's default, one document per article: no row of the older document of VINO1
+    amb.Esegui("DELETE FROM settings WHERE se_nome = 'PDB_DocumentiSelezioneFrequenti'")
+    amb.oApp.RisposteTest.Enqueue(DialogResult.Yes)
+    frm.tlbCancella.PerformClick()
+    NuovaBolla()
+    NelDialogo(Of FRMHHFREQ)("tlbFrequenti",
+      Sub(dlg) Assert.Equal({"VINO1|6", "VINO2|12"}, dlg.ds.Tables("FREQUENTI").Rows.Cast(Of DataRow).Select(Function(r) Valori(r, "fr_codart", "fr_quant")).OrderBy(Function(s) s)))
   End Sub
 
   <Fact>
