@@ -114,7 +114,8 @@ Public Class CLEMGDOCU
   Private Sub Tabella_ColumnChanged(ByVal sender As Object, ByVal e As DataColumnChangeEventArgs)
     If bInCaricamento OrElse e.Row.RowState = DataRowState.Detached Then Return
     If lSaltaAfter.Remove(ChiaveCella(e)) Then Return
-    If e.Row.RowState = DataRowState.Modified OrElse e.Row.RowState = DataRowState.Added Then RecordIsChanged = True
+    ' The row is still in its edit here, so its state tells nothing: every value that goes in is a change.
+    RecordIsChanged = True
     ' A row's value follows its quantity, price and discounts.
     If TabellaHook(e.Column.Table) = "CORPO" AndAlso (e.Column.ColumnName = "ec_quant" OrElse e.Column.ColumnName = "ec_prezzo" OrElse e.Column.ColumnName.StartsWith("ec_scont")) Then e.Row("ec_valore") = ValoreRiga(e.Row)
     If bNonValidare Then Return

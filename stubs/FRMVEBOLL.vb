@@ -326,8 +326,11 @@ Public Class FRMVEBOLL
     Finally
       bInLoadDoc = False
     End Try
-    ' Once loaded: the entity's events during the totals are handled (a replaced row goes).
+    ' Once loaded: the entity's events during the totals are handled (a replaced row goes); what
+    ' the totals derive is no change of the document.
+    Dim bCambiato As Boolean = oCleBoll.RecordIsChanged
     oCleBoll.CalcolaTotali()
+    oCleBoll.RecordIsChanged = bCambiato
     SetStato(1, True)
   End Sub
 

@@ -58,6 +58,12 @@ Public Class DocumentoTest
     Assert.Equal("DDT vini", frm2.oCleBoll.dttET.Rows(0)("xx_codhhtd"))
     Assert.Equal(2, frm2.oCleBoll.dttEC.Rows.Count)
     Assert.Empty(amb.oApp.Messaggi)
+    ' the only change, one row's quantity, is written
+    frm2.grvRighe.FocusedRowHandle = 0
+    frm2.grvRighe.FocusedColumn = frm2.ec_quant
+    frm2.grvRighe.SetFocusedValue(11)
+    Assert.True(frm2.Salva(False, False))
+    Assert.Equal(11D, CDec(amb.Valore("SELECT mm_quant FROM movmag WHERE mm_riga = 1 AND mm_numdoc = " & nNum)))
 
     frm2.oCleBoll.dttET.Rows(0)("xx_hhnumeroarc") = "21ITABC0000000000001A"
     frm2.oCleBoll.dttET.Rows(0)("et_hhdaa") = "7/26"

@@ -41,31 +41,49 @@ Public Class EadTest
     frm.grvRighe.SetFocusedValue(12)
   End Sub
 
-  Private Function Log() As String
-    Return File.ReadAllText(frm.oCleBoll.LogFileName)
+  Private Function Log(Optional ByVal f As FROVEBOLL = Nothing) As String
+    Return File.ReadAllText(If(f, frm).oCleBoll.LogFileName)
+  End Function
+
+  ''' <summary>The saved note 1 opened in a new BNVEBOLL.</summary>
+  Private Function Riapri() As FROVEBOLL
+    Dim frm2 As FROVEBOLL = amb.ApriBolla()
+    frm2.cbTipoDoc.SelectedValue = "B"
+    frm2.edNumDoc.Text = "1"
+    frm2.tlbApri.PerformClick()
+    Return frm2
   End Function
 
   <Fact>
   Public Sub InvioProvaERealeRegistraLaRispostaEMemorizzaLARC()
     BollaEAD()
+    frm.grvRighe.NTSNuovo("")
+    frm.grvRighe.FocusedColumn = frm.ec_codart
+    frm.grvRighe.SetFocusedValue("VINO1")
+    frm.grvRighe.FocusedColumn = frm.ec_quant
+    frm.grvRighe.SetFocusedValue(6)
     frm.cePageEAD.cmdInvioEADProva.PerformClick()
     Assert.Equal("1/" & Today.ToString("yy"), amb.Valore("SELECT tm_hhdaa FROM testmag WHERE tm_tipork = 'B' AND tm_numdoc = 1"))
-    Assert.Contains("Esito prova: documento B/" & Today.Year & "//1, draft 1/" & Today.ToString("yy") & ", 1 record", Log())
+    Assert.Contains("Esito prova: documento B/" & Today.Year & "//1, draft 1/" & Today.ToString("yy") & ", 2 record", Log())
     Assert.Equal("", amb.Valore("SELECT tm_hhnumeroarc FROM testhhdaa"))
     Assert.All(amb.oApp.Messaggi, Sub(m) Assert.StartsWith("NTSProcessStart: notepad ", m))
 
-    frm.cePageEAD.cmdInvioEADReale.PerformClick()
+    ' the note opened again, its second row's grade cleared: saved before the real send
+    Dim frm2 As FROVEBOLL = Riapri()
+    frm2.oCleBoll.dttEC.Rows(1)("ec_hhalcoleff") = 0
+    frm2.cePageEAD.cmdInvioEADReale.PerformClick()
+    Assert.Contains("Progressivo record: 3, Tipo record: C, Campo: 18, Errore: 2", Log(frm2))
+    Assert.Equal("", amb.Valore("SELECT tm_hhnumeroarc FROM testhhdaa"))
+
+    frm2.oCleBoll.dttEC.Rows(1)("ec_hhalcoleff") = 12.5D
+    frm2.cePageEAD.cmdInvioEADReale.PerformClick()
     Dim strARC As String = Today.ToString("yy") & "ITB0000000001000001"
-    Assert.Contains("Numero ARC assegnato alla spedizione: " & strARC, Log())
+    Assert.Contains("Numero ARC assegnato alla spedizione: " & strARC, Log(frm2))
     ' The reserve copy printed after the send keeps the ARC stored.
-    frm.cePageEAD.cmdEADRiserva.PerformClick()
+    frm2.cePageEAD.cmdEADRiserva.PerformClick()
     Assert.Equal(strARC, amb.Valore("SELECT tm_hhnumeroarc FROM testhhdaa"))
     Assert.Equal(Today, amb.Valore("SELECT tm_hhdataemissione FROM testhhdaa"))
-    Dim frm2 As FROVEBOLL = amb.ApriBolla()
-    frm2.cbTipoDoc.SelectedValue = "B"
-    frm2.edNumDoc.Text = "1"
-    frm2.tlbApri.PerformClick()
-    Assert.Equal(strARC, frm2.cePageEAD.edxx_hhnumeroarc.Text)
+    Assert.Equal(strARC, Riapri().cePageEAD.edxx_hhnumeroarc.Text)
   End Sub
 
   <Fact>
@@ -111,10 +129,7 @@ Public Class EadTest
     frm.oCleBoll.dttEC.Rows(0)("ec_quant") = 1200
     Assert.True(frm.Salva(False, False))
     amb.Esegui("INSERT INTO movmag (codditt, mm_tipork, mm_anno, mm_serie, mm_numdoc, mm_riga, mm_codart, mm_quant) VALUES ('PROVA', 'B', " & Today.Year & ", ' ', 1, 2, 'TAPPO', 5)")
-    Dim frm2 As FROVEBOLL = amb.ApriBolla()
-    frm2.cbTipoDoc.SelectedValue = "B"
-    frm2.edNumDoc.Text = "1"
-    frm2.tlbApri.PerformClick()
+    Dim frm2 As FROVEBOLL = Riapri()
     Assert.Equal(2, frm2.oCleBoll.dttEC.Rows.Count)
     Assert.True(CType(frm2.oCleBoll, CLFVEBOLL).TrasmissioneEAD())
     Dim xml As New XmlDocument

@@ -130,7 +130,11 @@ Public Class VuotiTest
     Dim nNum As Integer = CInt(frm.oCleBoll.dttET.Rows(0)("et_numdoc"))
     ' An invoice is its own invoice reference.
     Assert.Equal(String.Format("C BOTT 12.00 0.20 A{0}, C CASSA 2.00 5.00 A{0}, R CASSA 3.00 5.00 A{0}", nNum), Movimenti(nNum))
-    Assert.Contains("INSERT INTO movhhvuo", IO.File.ReadAllText(IO.Path.Combine(amb.oApp.RptDir, "LogVuoti.txt")))
+    Dim strLog As String = IO.File.ReadAllText(IO.Path.Combine(amb.oApp.RptDir, "LogVuoti.txt"))
+    Assert.Contains("INSERT INTO movhhvuo", strLog)
+    ' The empties rebuilt when the saved document is shown again are no change: not written again.
+    Assert.True(frm.Salva(False, False))
+    Assert.Equal(strLog, IO.File.ReadAllText(IO.Path.Combine(amb.oApp.RptDir, "LogVuoti.txt")))
     ' The saved movements are in the balance, and the document shown again takes its own out.
     Assert.Equal(5D, CDec(amb.Valore("SELECT sv_consegnati_sto - sv_resi_sto + sv_consegnati - sv_resi FROM salhhvuo WHERE sv_codart = 'CASSA'")))
     Dim rwC As DataRow = frm.oCleBoll.dttETC.Rows(0)
