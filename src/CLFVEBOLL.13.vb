@@ -264,6 +264,8 @@ Partial Public Class CLFVEBOLL
             dsPromoShared.Tables("MOVHHPROMO").Select(strFilter)(nRow).RejectChanges()
             bRet = True
         Catch Ex As System.Exception
+            GestErr(Ex, Me, "")
+            bRet = False
         End Try
 
         Return bRet
