@@ -338,8 +338,8 @@ Partial Public Class CLFVEBOLL
     Public Overridable Function BeforeColUpdate_CORPO_ec_codhhcn(ByVal sender As Object, ByVal e As System.Data.DataColumnChangeEventArgs) As Boolean
         Dim bRet As Boolean = True
 
-        ' Starting from the stored description means code "0" skips the lookup and writes the same
-        ' description back.
+        ' Starting from the stored description keeps it when a lookup is rejected. Code "0" skips the
+        ' lookup and clears the description.
         Dim strDescrizione As String = NTSCStr(e.Row("ec_hhdescont"))
         Try
             If e.ProposedValue.ToString <> "0" Then
@@ -357,6 +357,8 @@ Partial Public Class CLFVEBOLL
                     End If
 
                 End If
+            Else
+                strDescrizione = ""
             End If
             e.Row("ec_hhdescont") = strDescrizione
             bRet = True

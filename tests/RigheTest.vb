@@ -72,6 +72,8 @@ Public Class RigheTest
     Assert.True(frm.Salva(False, False))
     Assert.Equal(24D + 4 * 1.5D, CDec(frm.oCleBoll.dttET.Rows(0)("et_peso")))
     Assert.Equal(30D, CDec(amb.Valore("SELECT tm_peso FROM testmag")))
+    Cella(frm.ec_codhhcn, 0)
+    Assert.Equal("", dr("ec_hhdescont"))
     Assert.Empty(amb.oApp.Messaggi)
   End Sub
 
