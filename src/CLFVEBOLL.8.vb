@@ -375,6 +375,7 @@ Partial Public Class CLFVEBOLL
           End If
         End If
       Catch ex As Exception
+        bRitorno = False
         GestErr(ex, Me, "")
       End Try
     End If
