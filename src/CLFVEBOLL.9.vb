@@ -113,12 +113,12 @@ Partial Public Class CLFVEBOLL
 												Riga += "Identificativo registro: Tipo registro"
 											Case 7	 '     7	 -	 C7  1		   	X	  4	 	Identificativo registro: Codice Ufficio
 												Riga += "Identificativo registro: Codice Ufficio"
-											Case 8	 '     8	 - 	 C8  1		   	X	  4	 	Case Identificativo registro: Anno protocollo
-												Riga += "Case Identificativo registro: Anno protocollo"
+											Case 8	 '     8	 - 	 C8  1		   	X	  4	 	Identificativo registro: Anno protocollo
+												Riga += "Identificativo registro: Anno protocollo"
 											Case 9	 '     9 	 - 	 C9  1		   	X	  6	 	Identificativo registro: Numero protocollo
 												Riga += "Identificativo registro: Numero protocollo"
-											Case 10	 '    10	 - 	 C10 1		   	X	  7	 	Case Identificativo registro: Numero progressivo record
-												Riga += "Case Identificativo registro: Numero progressivo record"
+											Case 10	 '    10	 - 	 C10 1		   	X	  7	 	Identificativo registro: Numero progressivo record
+												Riga += "Identificativo registro: Numero progressivo record"
 											Case 11	 '    11  1   C11 1		107	X	  3	 	Codice prodotto
 												Riga += "Codice prodotto"
 											Case 12	 '    12  2	 C12 1      64        17      107   X   17     Quantità In chilogrammi
