@@ -315,12 +315,12 @@ Partial Public Class FRMHHMOCO
                    NTSCShort(edCausaleScarico.Text) = 0 OrElse _
             NTSCDec(edPercentualeProduzione.Text) = 0 OrElse _
              NTSCDec(edMassaVolMC.Text) = 0 OrElse _
+             NTSCDec(edMassaVolMF.Text) = 0 OrElse _
               NTSCDec(edQtaProdotta.Text) = 0 OrElse _
                NTSCDec(edZucceheriConcentrato.Text) = 0 OrElse _
                     NTSCDec(edZucceheriMostoFermo.Text) = 0 Then
                 ' This is reached when a must code is empty or any reason, the percentage, MC
-                ' density, quantity or either sugar value is zero. edMassaVolMF is not part of
-                ' this check, so zero is passed on as entered.
+                ' or MF density, quantity or either sugar value is zero.
                 oApp.MsgBoxInfo("Compilare tutti i campi prima di procedere.")
                 Return False
             End If

@@ -105,15 +105,18 @@ Public Class DialoghiTest
         Assert.Equal({"10", "Carico", "20", "Scarico", "95"}, {dlg.edCausaleCarico.Text, dlg.xxCausaleCarico.Text, dlg.edCausaleScarico.Text, dlg.xxCausaleScarico.Text, dlg.edPercentualeProduzione.Text})
         dlg.edMostoFermo.NTSTextDB = "mf"
         dlg.edMostoConcentrato.NTSTextDB = "MC"
-        dlg.edMassaVolMF.NTSTextDB = "1"
         dlg.edMassaVolMC.NTSTextDB = "2"
         dlg.edQtaProdotta.NTSTextDB = "100"
         dlg.edZucceheriConcentrato.NTSTextDB = "60"
         dlg.edZucceheriMostoFermo.NTSTextDB = "20"
+        ' the still must's density is still 0
+        dlg.tlbSalva.PerformClick()
+        Assert.True(dlg.Visible)
+        dlg.edMassaVolMF.NTSTextDB = "1"
         dlg.tlbSalva.PerformClick()
         Assert.False(dlg.Visible)
       End Sub)
-    Assert.Equal({"Procedere con la scrittura dei movimenti?"}, amb.oApp.Messaggi)
+    Assert.Equal({"Compilare tutti i campi prima di procedere.", "Procedere con la scrittura dei movimenti?"}, amb.oApp.Messaggi)
     ' 100 x 60 / 20 = 300 of concentrate needed, at 95% of production: 316 of still must
     Assert.Equal({"MF|316|20|1", "MC|100|10|2"}, frm.oCleBoll.dttEC.Rows.Cast(Of DataRow).Select(Function(r) Valori(r, "ec_codart", "ec_quant", "ec_causale", "ec_hhmassavol")))
   End Sub
