@@ -279,7 +279,7 @@ Partial Class FRMHHPROM
         Me.mpr_punti.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.mpr_punti.OptionsFilter.AllowFilter = False
         Me.mpr_punti.Visible = True
-        Me.mpr_punti.VisibleIndex = 3
+        Me.mpr_punti.VisibleIndex = 4
         Me.mpr_punti.Width = 70
         '
         'lbDocumento
