@@ -536,8 +536,10 @@ Partial Public Class FRMHHSPUM
 
             ' The total only ever grows here and is not rebuilt from the document. After
             ' Ripristina it counts only the Adds made since the reset.
-            edLitriTotale.Text = (NTSCDec(edLitriTotale.Text) + NTSCDec(Me.edQtaVinoPrincipale.Text)).ToString(oApp.FormatQta)
-            EseguiCalcolo()
+            If rc Then
+                edLitriTotale.Text = (NTSCDec(edLitriTotale.Text) + NTSCDec(Me.edQtaVinoPrincipale.Text)).ToString(oApp.FormatQta)
+                EseguiCalcolo()
+            End If
         Catch ex As Exception
             GestErr(ex, Me)
         End Try

@@ -227,15 +227,23 @@ Public Class DialoghiTest
         dlg.tlbSalva.PerformClick()
         Assert.True(dlg.Visible)
       End Sub)
+    amb.Esegui("INSERT INTO tabhhtpbf (codditt, tbf_codtpbf, tbf_riga, tbf_descr, tbf_vasca) VALUES ('PROVA', 40, 1, 'Con vasca', 'S')")
+    frm.edEt_tipobf.NTSTextDB = "40"
     NelDialogo(Of FRMHHSPUM)("tlbDichiarazioneSpum",
       Sub(dlg)
         dlg.edVascaVinoPrincipale.NTSTextDB = "99"
         Assert.Equal("0", dlg.edVascaVinoPrincipale.Text)
         dlg.tlbSalva.PerformClick()
         Assert.True(dlg.Visible)
+        ' a base wine without the tank that the document's TPBF setting asks is not added, nor counted
+        dlg.edCodVinoPrincipale.NTSTextDB = "VB"
+        dlg.edQtaVinoPrincipale.NTSTextDB = "1000"
+        dlg.cmdAggiungiProdotto.PerformClick()
+        Assert.Empty(frm.oCleBoll.dttEC.Rows)
+        Assert.Equal(0D, CLN__STD.NTSCDec(dlg.edLitriTotale.Text))
       End Sub)
     Dim strCompila As String = "Compilare tutti i campi prima di procedere."
-    Assert.Equal({"Codice articolo non corretto", "Codice causale magazzino non corretto", strCompila, strCompila, "Codice vasca non corretto", strCompila}, amb.oApp.Messaggi)
+    Assert.Equal({"Codice articolo non corretto", "Codice causale magazzino non corretto", strCompila, strCompila, "Codice vasca non corretto", strCompila, "Il registro telematico richiede l'indicazione della vasca."}, amb.oApp.Messaggi)
     Assert.Empty(frm.oCleBoll.dttEC.Rows)
   End Sub
 End Class
