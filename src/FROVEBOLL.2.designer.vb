@@ -200,7 +200,7 @@ Partial Public Class FROVEBOLL
         Me.fm15Gradi.Name = "fm15Gradi"
         Me.fm15Gradi.ShowCaption = True
         Me.fm15Gradi.Text = "15 Gradi"
-        Me.fm15Gradi.Size = New System.Drawing.Size(456, 120)
+        Me.fm15Gradi.Size = New System.Drawing.Size(456, 168)
         Me.fm15Gradi.TabIndex = 14
         Me.fm15Gradi.Tile = True
         Me.fm15Gradi.TileIndex = 8
