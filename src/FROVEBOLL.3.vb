@@ -266,9 +266,9 @@ Partial Public Class FROVEBOLL
                 keyPar.lContoCF = CType(oCleBoll, CLEMGDOCU).lContoCF
                 keyPar.bTipoProposto = False
                 If grvRighe.FocusedRowHandle >= 0 Then
-                    ' The grid row handle is used directly as the row index in dttEC. The allowed
+                    ' The data row behind the focused grid line is read. The allowed
                     ' categories come from the TPBF setting row stored on that line.
-                    keyPar.strIntegr = CType(oCleBoll, CLFVEBOLL).PDB_CategorieAmmesse(NTSCInt(CType(oCleBoll, CLEMGDOCU).dttEC.Rows(grvRighe.FocusedRowHandle)("ec_hhrifrigatpbf")))
+                    keyPar.strIntegr = CType(oCleBoll, CLFVEBOLL).PDB_CategorieAmmesse(NTSCInt(grvRighe.NTSGetCurrentDataRow()("ec_hhrifrigatpbf")))
                 Else
                     ' A line not yet in the table uses the current TPBF setting row, and falls
                     ' back to -1 when no setting row is chosen.
@@ -305,6 +305,7 @@ Partial Public Class FROVEBOLL
                                 ' The focused line is saved before the extra rows are appended. If
                                 ' that save fails, none of the other selections are added.
                                 If Not CType(oCleBoll, CLEMGDOCU).RecordSalva(dcBollRighe.Position, False, Nothing) Then
+                                    CType(oCleBoll, CLEMGDOCU).bInInsertArticoDaZoom = False
                                     Exit Sub
                                 End If
 
@@ -366,11 +367,11 @@ Partial Public Class FROVEBOLL
 
         ElseIf edEt_hhcontocommit.Focused Then
             'cliente
-            strFast = edEt_conto.Text
+            strFast = edEt_hhcontocommit.Text
 
             SetFastZoom(strFast, keyPar)
 
-            edEt_conto.Text = strFast
+            edEt_hhcontocommit.Text = strFast
 
             'lanciamo lo zoom
             NTSZOOM.strIn = edEt_hhcontocommit.Text
