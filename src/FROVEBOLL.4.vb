@@ -53,6 +53,7 @@ Partial Public Class FROVEBOLL
                             frmHHPromo.InitEntity(oCleBoll)
                             frmHHPromo.TipoDoc = cbTipoDoc.Text
                             frmHHPromo.ShowDialog()
+                            frmHHPromo.Dispose()
 
                         Case "RIORDRIGHE"
                             ' Riordina le righe
