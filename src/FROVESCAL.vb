@@ -44,8 +44,8 @@ Partial Public Class FROVESCAL
 
             ' Alcohol strengths accept 0 to 100 with two decimals.
             ec_hhalcolpot.NTSSetParamNUM(oMenu, oApp.Tr(Me, 129048476271921479, "Grado alcol pot."), "##0.00", 6, 0, 100)
-            ec_hhalcoleff.NTSSetParamNUM(oMenu, oApp.Tr(Me, 129048476271921479, "Grado alcol eff."), "##0.00", 6, 0, 100)
-            ec_hhalcoltot.NTSSetParamNUM(oMenu, oApp.Tr(Me, 129048476271921479, "Grado alcol tot."), "##0.00", 6, 0, 100)
+            ec_hhalcoleff.NTSSetParamNUM(oMenu, oApp.Tr(Me, 129048476271921480, "Grado alcol eff."), "##0.00", 6, 0, 100)
+            ec_hhalcoltot.NTSSetParamNUM(oMenu, oApp.Tr(Me, 129048476271921481, "Grado alcol tot."), "##0.00", 6, 0, 100)
 
         Catch Ex As Exception
             ' Errors are reported here rather than thrown, so end-init below still runs.
