@@ -1,36 +1,36 @@
 Partial Class NTSHHCEAD
-  Inherits SOLNONEXUserControl
+  Inherits NTSUserControl
 
-  Public WithEvents edDestinatarioNumeroCivico As SOLNONEXTextBoxStr
-  Public WithEvents cbDestinatarioLinguaDescrizioni As SOLNONEXComboBox
-  Public WithEvents edDestinatarioCitta As SOLNONEXTextBoxStr
-  Public WithEvents edDestinatarioCap As SOLNONEXTextBoxStr
-  Public WithEvents edDestinatarioIndirizzo As SOLNONEXTextBoxStr
-  Public WithEvents lbDestinatarioCitta As SOLNONEXLabel
-  Public WithEvents lbDestinatarioNumeroCivico As SOLNONEXLabel
-  Public WithEvents lbDestinatarioLinguaDescrizioni As SOLNONEXLabel
-  Public WithEvents lbDestinatarioCap As SOLNONEXLabel
-  Public WithEvents lbDestinatarioIndirizzo As SOLNONEXLabel
-  Public WithEvents edDestinatarioDenominazione As SOLNONEXTextBoxStr
-  Public WithEvents lbDestinatarioDenominazione As SOLNONEXLabel
-  Public WithEvents cbLuogoDestinazioneLinguaDescrizioni As SOLNONEXComboBox
-  Public WithEvents edLuogoDestinazioneCitta As SOLNONEXTextBoxStr
-  Public WithEvents edLuogoDestinazioneCap As SOLNONEXTextBoxStr
-  Public WithEvents edLuogoDestinazioneNumeroCivico As SOLNONEXTextBoxStr
-  Public WithEvents edLuogoDestinazioneIndirizzo As SOLNONEXTextBoxStr
-  Public WithEvents lbLuogoDestinazioneCitta As SOLNONEXLabel
-  Public WithEvents lbLuogoDestinazioneNumeroCivico As SOLNONEXLabel
-  Public WithEvents lbLuogoDestinazioneLinguaDescrizioni As SOLNONEXLabel
-  Public WithEvents lbLuogoDestinazioneCap As SOLNONEXLabel
-  Public WithEvents lbLuogoDestinazioneIndirizzo As SOLNONEXLabel
-  Public WithEvents edLuogoDestinazioneDenominazione As SOLNONEXTextBoxStr
-  Public WithEvents lbLuogoDestinazioneDenominazione As SOLNONEXLabel
-  Public WithEvents lbDestinatarioStato As SOLNONEXLabel
-  Public WithEvents edDestinatarioStato As SOLNONEXTextBoxStr
-  Public WithEvents lbxx_DestinatarioStato As SOLNONEXLabel
-  Public WithEvents lbLuogoDestinazioneStato As SOLNONEXLabel
-  Public WithEvents edLuogoDestinazioneStato As SOLNONEXTextBoxStr
-  Public WithEvents lbxx_LuogoDestinazioneStato As SOLNONEXLabel
-  Public WithEvents edxx_hhnumfat As SOLNONEXTextBoxStr
+  Public WithEvents edDestinatarioNumeroCivico As NTSTextBoxStr
+  Public WithEvents cbDestinatarioLinguaDescrizioni As NTSComboBox
+  Public WithEvents edDestinatarioCitta As NTSTextBoxStr
+  Public WithEvents edDestinatarioCap As NTSTextBoxStr
+  Public WithEvents edDestinatarioIndirizzo As NTSTextBoxStr
+  Public WithEvents lbDestinatarioCitta As NTSLabel
+  Public WithEvents lbDestinatarioNumeroCivico As NTSLabel
+  Public WithEvents lbDestinatarioLinguaDescrizioni As NTSLabel
+  Public WithEvents lbDestinatarioCap As NTSLabel
+  Public WithEvents lbDestinatarioIndirizzo As NTSLabel
+  Public WithEvents edDestinatarioDenominazione As NTSTextBoxStr
+  Public WithEvents lbDestinatarioDenominazione As NTSLabel
+  Public WithEvents cbLuogoDestinazioneLinguaDescrizioni As NTSComboBox
+  Public WithEvents edLuogoDestinazioneCitta As NTSTextBoxStr
+  Public WithEvents edLuogoDestinazioneCap As NTSTextBoxStr
+  Public WithEvents edLuogoDestinazioneNumeroCivico As NTSTextBoxStr
+  Public WithEvents edLuogoDestinazioneIndirizzo As NTSTextBoxStr
+  Public WithEvents lbLuogoDestinazioneCitta As NTSLabel
+  Public WithEvents lbLuogoDestinazioneNumeroCivico As NTSLabel
+  Public WithEvents lbLuogoDestinazioneLinguaDescrizioni As NTSLabel
+  Public WithEvents lbLuogoDestinazioneCap As NTSLabel
+  Public WithEvents lbLuogoDestinazioneIndirizzo As NTSLabel
+  Public WithEvents edLuogoDestinazioneDenominazione As NTSTextBoxStr
+  Public WithEvents lbLuogoDestinazioneDenominazione As NTSLabel
+  Public WithEvents lbDestinatarioStato As NTSLabel
+  Public WithEvents edDestinatarioStato As NTSTextBoxStr
+  Public WithEvents lbxx_DestinatarioStato As NTSLabel
+  Public WithEvents lbLuogoDestinazioneStato As NTSLabel
+  Public WithEvents edLuogoDestinazioneStato As NTSTextBoxStr
+  Public WithEvents lbxx_LuogoDestinazioneStato As NTSLabel
+  Public WithEvents edxx_hhnumfat As NTSTextBoxStr
 
 End Class

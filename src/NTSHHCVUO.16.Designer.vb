@@ -1,5 +1,5 @@
 Partial Class NTSHHCVUO
-  Inherits SOLNONEXUserControl
+  Inherits NTSUserControl
 
   'NOTA: la procedura che segue è richiesta da Progettazione Windows Form
   'Può essere modificata solo in Progettazione Windows Form.  
