@@ -1,4 +1,4 @@
-' J1, J2: the programs as the start opens them.
+' The programs as the start opens them.
 Public Class AvvioTest
   <Fact>
   Public Sub BollaSenzaChiaveMostraIlMessaggioESiChiude()

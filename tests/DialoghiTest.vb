@@ -1,4 +1,4 @@
-' J23-J27: the dialogs FROVEBOLL opens from its toolbar (frequent items, must concentrate,
+' The dialogs FROVEBOLL opens from its toolbar (frequent items, must concentrate,
 ' reclassification, sparkling-wine declaration) and after a save (promotion points).
 Imports System.IO
 

@@ -1,4 +1,4 @@
-' J3, J4, J8: new, save, open, duplicate and delete a document through FROVEBOLL, CLFVEBOLL and
+' New, save, open, duplicate and delete a document through FROVEBOLL, CLFVEBOLL and
 ' CLHVEBOLL; the host's column hooks.
 Public Class DocumentoTest
   Private ReadOnly amb As New Ambiente

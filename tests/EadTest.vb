@@ -1,4 +1,4 @@
-' J20, J21, J22: the EAD page's buttons (check, draft number, send in test and real mode, ARC
+' The EAD page's buttons (check, draft number, send in test and real mode, ARC
 ' stored, reserve copy printed) and the IE815 XML of CLFVEBOLL.TrasmissioneEAD.
 Imports System.IO
 Imports System.Xml

@@ -1,4 +1,4 @@
-' J9-J15: the document rows in FROVEBOLL's grid: wine data, containers, tanks, TPBF settings,
+' The document rows in FROVEBOLL's grid: wine data, containers, tanks, TPBF settings,
 ' gift packs, order import and zooms.
 Public Class RigheTest
   Private ReadOnly amb As New Ambiente

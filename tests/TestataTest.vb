@@ -1,4 +1,4 @@
-' J5, J6, J7: the header typed in FROVEBOLL: customer and destination give the e-AD data, the
+' The header typed in FROVEBOLL: customer and destination give the e-AD data, the
 ' module's checks accept or refuse codes, the committente flag and the pages follow the document.
 Public Class TestataTest
   Private ReadOnly amb As New Ambiente

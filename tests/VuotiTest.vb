@@ -1,4 +1,4 @@
-' J16-J19: the empties slots built at totals and shown on the Vuoti page, returned empties typed
+' The empties slots built at totals and shown on the Vuoti page, returned empties typed
 ' there, the deposit, the empties movements; through FROVEBOLL, NTSHHCVUO, CLFVEBOLL, CLHVEBOLL.
 Public Class VuotiTest
   Private ReadOnly amb As New Ambiente
