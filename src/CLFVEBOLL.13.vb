@@ -274,15 +274,9 @@ Partial Public Class CLFVEBOLL
     ' Salva i dati della tabella MOVHHPROMO relativo al cliente corrente
     '---------------------------------------------------------------------------------------
     Public Overridable Function PromoSalva(ByVal bDelete As Boolean) As Boolean
-        Dim dr() As DataRow
-        Dim i As Integer = 0
-
         PromoSalva = True
         Try
 
-            dr = dsPromoShared.Tables("MOVHHPROMO").Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
-            For i = 0 To dr.Length - 1
-            Next
             ' After this call no row counts as modified. RejectChanges in PromoRipristina can no
             ' longer restore the values that were loaded in PromoApri.
             dsPromoShared.Tables("MOVHHPROMO").AcceptChanges()
@@ -586,7 +580,7 @@ Partial Public Class CLFVEBOLL
         Dim nDestinazione As Integer = -1
 
         Try
-            If NTSCStr(NTSCStr(dttET.Rows(0)("et_tipork"))) Like "[LMJ]" Then strRegistro = "[LM]"
+            If NTSCStr(dttET.Rows(0)("et_tipork")) Like "[LMJ]" Then strRegistro = "[LM]"
 
             If SelDestinazione Then
                 nDestinazione = NTSCInt(dttET.Rows(0)("et_coddest"))

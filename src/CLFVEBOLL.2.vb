@@ -66,7 +66,7 @@ Partial Public Class CLFVEBOLL
                 End If
 
                 If NTSCStr(e.ProposedValue) <> "" Then
-                    If oCldBoll.ValCodiceDb(NTSCStr(e.ProposedValue).ToString, strDittaCorrente, "TABSTAT", "S", strDescrizione) Then
+                    If oCldBoll.ValCodiceDb(NTSCStr(e.ProposedValue), strDittaCorrente, "TABSTAT", "S", strDescrizione) Then
                         bFind = True
                     End If
                 End If
@@ -105,7 +105,7 @@ Partial Public Class CLFVEBOLL
                 End If
 
                 If NTSCStr(e.ProposedValue) <> "" Then
-                    If oCldBoll.ValCodiceDb(NTSCStr(e.ProposedValue).ToString, strDittaCorrente, "TABSTAT", "S", strDescrizione) Then
+                    If oCldBoll.ValCodiceDb(NTSCStr(e.ProposedValue), strDittaCorrente, "TABSTAT", "S", strDescrizione) Then
                         bFind = True
                     End If
                 End If
@@ -143,7 +143,7 @@ Partial Public Class CLFVEBOLL
                 End If
 
                 If NTSCStr(e.ProposedValue) <> "" Then
-                    If oCldBoll.ValCodiceDb(NTSCStr(e.ProposedValue).ToString, strDittaCorrente, "TABSTAT", "S", strDescrizione) Then
+                    If oCldBoll.ValCodiceDb(NTSCStr(e.ProposedValue), strDittaCorrente, "TABSTAT", "S", strDescrizione) Then
                         bFind = True
                     End If
                 End If

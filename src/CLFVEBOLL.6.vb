@@ -414,8 +414,6 @@ Partial Public Class CLFVEBOLL
     Public Overridable Sub PDB_TrovaVuoto(ByVal strCodart As String, ByVal dQtaArt As Decimal, ByVal bStorna As Boolean, ByVal intContenitore As Integer, ByVal dColli As Decimal)
         Try
             'nel caso di articolo con distinta base cerco il vuoto nell'ultimo articolo della distinta senza vuoto
-            Dim dQuant As Decimal = dQtaArt
-            'attenzione che per la ricerca del vuoto devo usare una variabile differente altrimenti vado in errore (in quanto dColli è by reference)
 
             'se l'articolo ha il vuoto lo inserisco in vuoti altrimenti tento di cercarlo nell'ultimo prodotto FIGLIO della distinta base base che non abbia il vuoto
             Dim strHaVuoto As String = "" : PDB_vCampo(strDittaCorrente, "ARTICO", "ar_hhvuoto", "ar_codart=" & CStrSQL(strCodart), strHaVuoto)
@@ -423,9 +421,9 @@ Partial Public Class CLFVEBOLL
             ' An article flagged ar_hhvuoto = "S" is put in the slots itself; otherwise its bill
             ' of materials is searched.
             If strHaVuoto = "S" Then
-                Call PDB_InserVuotoCastelletto(strCodart, dQuant, bStorna)
+                Call PDB_InserVuotoCastelletto(strCodart, dQtaArt, bStorna)
             Else
-                Call PDB_ScorreDistintaBase(strCodart, dQuant, bStorna)
+                Call PDB_ScorreDistintaBase(strCodart, dQtaArt, bStorna)
             End If
 
             'se presente come parametro il contenitore lo carico in automatico come vuoto

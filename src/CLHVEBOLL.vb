@@ -354,7 +354,7 @@ Public Class CLHVEBOLL
                     'gestione campi descrizione
                     If NTSCStr(dr.Item("xx_hhstatoaccisa")).Trim <> "" Then
                         strCampo = ""
-                        Me.ValCodiceDb(NTSCStr(dr.Item("xx_hhstatoaccisa")).ToString, strDitta, "TABSTAT", "S", strCampo, Nothing)
+                        Me.ValCodiceDb(NTSCStr(dr.Item("xx_hhstatoaccisa")), strDitta, "TABSTAT", "S", strCampo, Nothing)
                         dr.Item("xx_hhdesstatoaccisa") = strCampo
                     Else
                         dr.Item("xx_hhdesstatoaccisa") = ""
@@ -362,7 +362,7 @@ Public Class CLHVEBOLL
 
                     If NTSCStr(dr.Item("xx_hhdeststato")).Trim <> "" Then
                         strCampo = ""
-                        Me.ValCodiceDb(NTSCStr(dr.Item("xx_hhdeststato")).ToString, strDitta, "TABSTAT", "S", strCampo, Nothing)
+                        Me.ValCodiceDb(NTSCStr(dr.Item("xx_hhdeststato")), strDitta, "TABSTAT", "S", strCampo, Nothing)
                         dr.Item("xx_hhdesdeststato") = strCampo
                     Else
                         dr.Item("xx_hhdesdeststato") = ""
@@ -370,7 +370,7 @@ Public Class CLHVEBOLL
 
                     If NTSCStr(dr.Item("xx_hhluogodeststato")).Trim <> "" Then
                         strCampo = ""
-                        Me.ValCodiceDb(NTSCStr(dr.Item("xx_hhluogodeststato")).ToString, strDitta, "TABSTAT", "S", strCampo, Nothing)
+                        Me.ValCodiceDb(NTSCStr(dr.Item("xx_hhluogodeststato")), strDitta, "TABSTAT", "S", strCampo, Nothing)
                         dr.Item("xx_hhdesluogodeststato") = strCampo
                     Else
                         dr.Item("xx_hhdesluogodeststato") = ""

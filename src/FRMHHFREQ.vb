@@ -15,7 +15,7 @@ Public Class FRMHHFREQ
         'SALVO IN PUBLIC OGGETTO DI MENU E OGGETTO APPLICATIVO
         oMenu = Menu : oApp = oMenu.App
         'SALVO PARAMETRI DI CHIAMATA
-        oCallParams = CType(Param, CLE__CLDP)
+        oCallParams = Param
 
         'RIPRESA VALORE DITTA CORRENTE.
         If Ditta <> "" Then

@@ -39,7 +39,6 @@ Partial Public Class FRMHHPROM
         AddHandler oCleBoll.RemoteEvent, AddressOf GestisciEventiEntity
     End Sub
     Public Overridable Overloads Sub InitControls()
-        Dim Script As String
         ''----BeginInit()
         ''----
         InitControlsBeginEndInit(Me, False)
@@ -76,8 +75,7 @@ Partial Public Class FRMHHPROM
             ''-- Disabilita i campi readonly
             Me.edImponibile.Enabled = False
             Me.edPunti.Enabled = False
-            Script = "InitControls"
-            Me.NTSScriptExec(Script, Me, Nothing)
+            Me.NTSScriptExec("InitControls", Me, Nothing)
         Catch ex As Exception
             GestErr(ex, Me, "")
         End Try

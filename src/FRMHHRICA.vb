@@ -308,9 +308,9 @@ Partial Public Class FRMHHRICA
                 ' refuses, or any other answer, makes Salva return False and the form stays open.
                 Select Case dlgRes
                     Case Windows.Forms.DialogResult.Yes
-                        ok = oCleBoll.AggiungeProdottoSpum(CStr(NTSCStr(edCodVinoPrincipale.Text)), edLottoVinoPrincipale.Text, 0, NTSCShort(edCausaleScarico.Text), NTSCDec(Me.edQtaVinoPrincipale.Text))
-                        If ok AndAlso NTSCStr(edCodVinoSecondario.Text) <> "" Then ok = oCleBoll.AggiungeProdottoSpum(CStr(NTSCStr(edCodVinoSecondario.Text)), edLottoVinoSecondario.Text, 0, NTSCShort(edCausaleScarico.Text), NTSCDec(Me.edQtaVinoSecondario.Text))
-                        If ok Then ok = oCleBoll.AggiungeProdottoSpum(CStr(NTSCStr(edCodVinoOttenuto.Text)), edLottoVinoOttenuto.Text, 0, NTSCShort(edCausaleCarico.Text), NTSCDec(Me.edQtaVinoOttenuto.Text))
+                        ok = oCleBoll.AggiungeProdottoSpum(NTSCStr(edCodVinoPrincipale.Text), edLottoVinoPrincipale.Text, 0, NTSCShort(edCausaleScarico.Text), NTSCDec(Me.edQtaVinoPrincipale.Text))
+                        If ok AndAlso NTSCStr(edCodVinoSecondario.Text) <> "" Then ok = oCleBoll.AggiungeProdottoSpum(NTSCStr(edCodVinoSecondario.Text), edLottoVinoSecondario.Text, 0, NTSCShort(edCausaleScarico.Text), NTSCDec(Me.edQtaVinoSecondario.Text))
+                        If ok Then ok = oCleBoll.AggiungeProdottoSpum(NTSCStr(edCodVinoOttenuto.Text), edLottoVinoOttenuto.Text, 0, NTSCShort(edCausaleCarico.Text), NTSCDec(Me.edQtaVinoOttenuto.Text))
                     Case Windows.Forms.DialogResult.No
                         ok = False
                     Case Windows.Forms.DialogResult.Cancel

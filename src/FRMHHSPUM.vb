@@ -122,8 +122,6 @@ Partial Public Class FRMHHSPUM
     End Sub
 
     Public Overridable Sub FRMHHMOCO_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim c As Int32 = CInt(0)
-
         Try
 
             InitControls()
@@ -494,7 +492,7 @@ Partial Public Class FRMHHSPUM
 
                         ' The load line always uses tank 0 and the quantity as currently shown,
                         ' which is the calculated one unless it was edited afterwards.
-                        rc = oCleBoll.AggiungeProdottoSpum(CStr(NTSCStr(edCodVinoOttenuto.Text)), edLottoVinoOttenuto.Text, 0, NTSCShort(edCausaleCarico.Text), NTSCDec(Me.edQtaVinoOttenuto.Text))
+                        rc = oCleBoll.AggiungeProdottoSpum(NTSCStr(edCodVinoOttenuto.Text), edLottoVinoOttenuto.Text, 0, NTSCShort(edCausaleCarico.Text), NTSCDec(Me.edQtaVinoOttenuto.Text))
 
                     Case DialogResult.No
                         rc = False
@@ -513,10 +511,6 @@ Partial Public Class FRMHHSPUM
     End Function
 
     Public Overridable Sub cmdAggiungiProdotto_Click(sender As Object, e As EventArgs) Handles cmdAggiungiProdotto.Click
-        Dim c As CLE__CLDP
-
-        c = New CLE__CLDP
-
         Try
 
             AggiungiProdotto()
@@ -532,7 +526,7 @@ Partial Public Class FRMHHSPUM
         Try
             ' Each base wine becomes its own unload line with its tank and unload reason. Nothing
             ' here checks for an empty code or a zero quantity first.
-            rc = oCleBoll.AggiungeProdottoSpum(CStr(NTSCStr(edCodVinoPrincipale.Text)), edLottoVinoPrincipale.Text, NTSCShort(edVascaVinoPrincipale.Text), NTSCShort(edCausaleScarico.Text), NTSCDec(Me.edQtaVinoPrincipale.Text))
+            rc = oCleBoll.AggiungeProdottoSpum(NTSCStr(edCodVinoPrincipale.Text), edLottoVinoPrincipale.Text, NTSCShort(edVascaVinoPrincipale.Text), NTSCShort(edCausaleScarico.Text), NTSCDec(Me.edQtaVinoPrincipale.Text))
 
             ' The total only ever grows here and is not rebuilt from the document. After
             ' Ripristina it counts only the Adds made since the reset.

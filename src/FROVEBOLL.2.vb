@@ -91,8 +91,7 @@ Partial Public Class FROVEBOLL
   Public Overrides Sub InitControls_Corpo()
     MyBase.InitControls_Corpo()
 
-    Dim c As Boolean
-    c = grvRighe.AddColumnBackColor("backcolor_ec_riga")
+    grvRighe.AddColumnBackColor("backcolor_ec_riga")
   End Sub
 
   Public Overrides Sub Bindcontrols()
@@ -216,7 +215,6 @@ Partial Public Class FROVEBOLL
 #Region " Controls Evento PageEAD"
 
   Private Sub cePageEAD_EseguiEADRiserva(sender As Object, ByRef e As NTSEventArgs)
-    Dim objPar1 As New CLE__CLDP
     Try
       '20513 - 14/07/2022 - usare come metodo di stampa il codice condiviso nella libirita
       StampaEADRiserva()
@@ -227,7 +225,6 @@ Partial Public Class FROVEBOLL
   End Sub
 
   Private Sub cePageEAD_EseguiInvioEADProva(sender As Object, ByRef e As NTSEventArgs)
-    Dim objPar1 As New CLE__CLDP
     Try
       InvioEAD(False)
     Catch ex As Exception
@@ -237,7 +234,6 @@ Partial Public Class FROVEBOLL
   End Sub
 
   Private Sub cePageEAD_EseguiInvioEADReale(sender As Object, ByRef e As NTSEventArgs)
-    Dim objPar1 As New CLE__CLDP
     Try
       InvioEAD(True)
     Catch ex As Exception
@@ -248,7 +244,6 @@ Partial Public Class FROVEBOLL
 
 
   Private Sub cePageEAD_EseguiEADAggiornaCliente(sender As Object, ByRef e As NTSEventArgs)
-    Dim objPar1 As New CLE__CLDP
     Try
       If oApp.MsgBoxInfoYesNo_DefNo(oApp.Tr(Me, 127940796626250418, String.Format("Rileggere i dati dell'EAD dall'anagrafica del cliente?{0}(Non deve essere presente il numero di ARC)", vbNewLine))) = DialogResult.Yes Then
         ' This runs only when the user answers Yes. It uses the first header row, so dttET must

@@ -165,7 +165,7 @@ Partial Public Class FROVEBOLL
 
             ' When the contractor box is unchecked, the account field is disabled and the
             ' header value is forced to 0. Any account entered earlier is lost.
-            If CType(Me.ckEt_hhcommittente, CheckEdit).Checked Then
+            If Me.ckEt_hhcommittente.Checked Then
 
                 MyBase.GctlSetVisEnab(Me.edEt_hhcontocommit, False)
 
