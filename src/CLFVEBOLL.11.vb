@@ -11,8 +11,6 @@ Partial Public Class CLFVEBOLL
   ''' </summary>
   Public Overridable Sub CaricaRigheEAD(fileXML As IE815xml)
     Try
-      Dim index As Integer = 0
-      Dim nomeArt As String = ""
       Dim dsDati As DataSet = New DataSet
       For Each rigaDoc As DataRow In dttEC.Rows
         ' Every ec_codart must exist in ARTICO, because row 0 of the result is read without a
@@ -20,7 +18,6 @@ Partial Public Class CLFVEBOLL
         oCldBoll.LeggiTabellaSemplice(strDittaCorrente, "ARTICO", dsDati, False, "ar_codart=" & CStrSQL(rigaDoc("ec_codart")))
         If NTSCStr(dsDati.Tables(0).Rows(0)("ar_hhcodcategoria")).Trim > "" Then
           If NTSCStr(dsDati.Tables(0).Rows(0)("ar_hhcpa")) Like "W[2-3]00" Then
-            index += 1
             Dim oIE815C As IE815C = New IE815C
             oIE815C.CODICEART = NTSCStr(rigaDoc("ec_codart"))
             oIE815C.CPA = NTSCStr(dsDati.Tables(0).Rows(0)("ar_hhcpa"))
@@ -232,7 +229,6 @@ Partial Public Class CLFVEBOLL
     Return bRetVal
   End Function
   Public Overridable Sub BeforeColUpdate_TESTA_et_hhda(ByVal sender As Object, ByVal e As System.Data.DataColumnChangeEventArgs)
-    Dim SQLWhere As String = ""
     Dim dtTemp As DataTable
     Try
       ' The lookup runs only for a non-empty value that differs from the current one, so
@@ -255,7 +251,6 @@ Partial Public Class CLFVEBOLL
 
   End Sub
   Public Overridable Sub BeforeColUpdate_TESTA_et_hhdaa(ByVal sender As Object, ByVal e As System.Data.DataColumnChangeEventArgs)
-    Dim SQLWhere As String = ""
     Dim dtTemp As DataTable
     Try
       ' Unlike the DA check, a value made only of spaces is not looked up here.
@@ -273,7 +268,6 @@ Partial Public Class CLFVEBOLL
 
   End Sub
   Public Overridable Sub BeforeColUpdate_TESTA_xx_hhdatachiusura(ByVal sender As Object, ByVal e As System.Data.DataColumnChangeEventArgs)
-    Dim SQLWhere As String = ""
     Try
       ' Dates up to 01/01/1900 are treated as unset and skip the check. A closing date equal to
       ' the departure date is allowed.

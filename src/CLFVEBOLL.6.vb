@@ -331,15 +331,11 @@ Partial Public Class CLFVEBOLL
     Public Overridable Sub PDB_LetturaSaldiVuoti()
         Dim dtwST As DataTable = New DataTable
         Dim nIndex As Integer
-        Dim i As Integer = 0
 
         'se trovo il vuoto in distinta base carico il vuoto calcolandolo dalla causale di magazzino di ritiro + causali di vendita vuoti
 
         Dim dPrezzoVuoto As Decimal = 0
         'il prezzo del vuoto lo prendo dall'articolo vuoto
-        Dim dCalcolatemp As Decimal = 0
-        Dim nContatore As Integer = 0
-        Dim strPrezzoCalcolato As String = "N"
 
         Try
             If DirectCast(oCldBoll, CLHVEBOLL).PDB_LetturaSaldiVuoti(strDittaCorrente, NTSCInt(dttET.Rows(0).Item("et_conto")), dtwST) Then
@@ -347,9 +343,6 @@ Partial Public Class CLFVEBOLL
                     ' The per-row values are reset so a price found for one empty is not carried
                     ' to the next.
                     dPrezzoVuoto = 0
-                    dCalcolatemp = 0
-                    nContatore = 0
-                    strPrezzoCalcolato = "N"
 
                     ' A price is looked up only for customers whose test returns
                     ' PDB_ADDEBITOVUOTI. Otherwise the slot price stays 0.

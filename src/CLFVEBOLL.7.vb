@@ -91,10 +91,6 @@ Partial Public Class CLFVEBOLL
     Public Sub PDB_InserVuotoCastelletto(ByVal strCodart As String, ByVal dQtaArt As Decimal, ByVal bStorna As Boolean)
         Dim i As Integer
         Dim dPrezzoVt As Decimal = 0
-        Dim dPrezzoAc As Decimal = 0
-        Dim nRigaVuoto As Integer = 1
-        Dim nRigaVuotoAstello As Integer = 0
-        Dim strHhDtScarVuoto As String = ""
         Dim bCausBollaResa As Boolean = False
 
         Try
@@ -119,8 +115,6 @@ Partial Public Class CLFVEBOLL
             If Not NTSCStr(dttET.Rows(0).Item("et_tipork")) = "N" Then
 
                 dPrezzoVt = 0
-                dPrezzoAc = 0
-                nRigaVuotoAstello = 0
 
                 ' Containers are priced only for customers charged for them. Otherwise, or when no
                 ' condition is found, the slot gets price 0.

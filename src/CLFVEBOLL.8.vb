@@ -220,7 +220,6 @@ Partial Public Class CLFVEBOLL
 
 
         Dim nValidi As Integer = 0
-        Dim CodART As String = ""
 
         'verifica articoli: se ci sono vino/spumante capacità litri e gradalc <> 0
         Dim dsA As New DataSet

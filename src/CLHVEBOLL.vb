@@ -864,7 +864,6 @@ Public Class CLHVEBOLL
     'tabella movhhpromo, codice ditta
     Public Overridable Function PromoApri(ByVal strDitta As String, ByVal nConto As Integer, ByRef dsPromo As DataSet) As Boolean
         Dim strSQL As String = ""
-        Dim strWhere As String = ""
         Try
             'PER ora lo apre dal primo documento di vendita dove c'è la macinatura, quindi vede un documento 
             'se stessi facendo la prima nota ne vedrebbe mille probabilmente quindi apre quello lo trova lo riapre lo rimodifichi
@@ -886,7 +885,6 @@ Public Class CLHVEBOLL
     'tabella movhhpromo, codice ditta
     Public Overridable Function PromoSalva(ByVal strDitta As String, ByVal nConto As Integer, ByRef dsPromo As DataSet) As Boolean
         Dim strSQL As String = ""
-        Dim strWhere As String = ""
         Try
             ' The delete and each insert are separate Execute calls without a transaction here. A
             ' failure part-way returns False with the earlier rows already deleted.
@@ -971,7 +969,6 @@ Public Class CLHVEBOLL
     'gestione frequenti e memorizzati
     Public Overridable Function FrequentiApri(ByVal strDitta As String, ByVal nConto As Integer, ByVal nDest As Integer, ByVal DataDoc As Date, ByVal nGiorni As Short, ByVal nDocumenti As Short, ByVal TipiDocumento As String, ByRef dsFrequenti As DataSet) As Boolean
         Dim strSQL As String = ""
-        Dim strWhere As String = ""
         Try
             'ATTENZIONE si considerano solo le causali dove almeno uno tra carico e scarico è abilitato
 

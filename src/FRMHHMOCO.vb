@@ -138,7 +138,6 @@ Partial Public Class FRMHHMOCO
         End If
     End Sub
     Public Overridable Sub FRMHHMOCO_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim i As Integer = 0
         Try
             '
             ' Inizializza controlli

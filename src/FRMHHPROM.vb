@@ -98,7 +98,6 @@ Partial Public Class FRMHHPROM
         End If
     End Sub
     Public Overridable Sub FRMHHPROM_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim actionCode As Integer = 0
         Try
             InitControls()
             oCleBoll.PromoApri(ds)

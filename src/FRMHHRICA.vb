@@ -84,7 +84,6 @@ Partial Public Class FRMHHRICA
 
 
     Public Overridable Sub FRMHHMOCO_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
-        Dim Cont As Integer = 0
         Try
             ' Controls are configured before defaults are loaded, and the rules are set last so
             ' they see the initial values.

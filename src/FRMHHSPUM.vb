@@ -335,8 +335,6 @@ Partial Public Class FRMHHSPUM
     ''' the totals.
     ''' </summary>
     Private Sub edGradoTotale_Validated(sender As Object, e As EventArgs) Handles edGradoTotale.Validated
-        Dim pDescrizione As String = ""
-        Dim strMSG As String = ""
 
         Try
             If oCleBoll Is Nothing Then Exit Sub
@@ -348,8 +346,6 @@ Partial Public Class FRMHHSPUM
     End Sub
 
     Private Sub edGrammiHL_Validated(sender As Object, e As EventArgs) Handles edGrammiHL.Validated
-        Dim pDescrizione As String = ""
-        Dim strMSG As String = ""
 
         Try
 
@@ -453,7 +449,6 @@ Partial Public Class FRMHHSPUM
 
     Public Overridable Function Salva() As Boolean
         Dim rc As Boolean = True
-        Dim dwRes As System.Windows.Forms.DialogResult
         Dim dwRes1 As DialogResult
 
         Try
@@ -547,7 +542,6 @@ Partial Public Class FRMHHSPUM
     ''' degree plus 1.5, e.g. 11.5 gives 13.00.
     ''' </summary>
     Private Sub EseguiCalcolo()
-        Dim rc As Boolean = True
 
         ' Each run overwrites the obtained quantity and degree, so hand edits to them are lost on
         ' the next Add or the next change of degree or grams.
@@ -570,7 +564,6 @@ Partial Public Class FRMHHSPUM
     End Sub
 
     Private Sub cmdStampaSpum_Click(sender As Object, e As EventArgs) Handles cmdStampaSpum.Click
-        Dim rc As Boolean = True
         ' The flag is restored whatever Salva does, so the form leaves it as it found it. This
         ' button does not close the form.
         Dim bRiapriDocSuSalva_Inizio As Int32 = oCleBoll.bRiapriDocSuSalva

@@ -76,7 +76,6 @@ Partial Public Class NTSHHCCMR
     ''' Ricopio il codice per compatibilità con vecchi programmi forms
     ''' </summary>
     Public Sub GestisciEventiEntity(ByVal sender As System.Object, ByRef e As SytaVan.NTSEventArgs)
-        Dim oControl As Control = Nothing
         Try
             ' Gestione degli eventi dell'entity non gestiti dalla UI base:
             ' vengono passati al modulo chiamante

@@ -324,7 +324,6 @@ Partial Public Class NTSHHCEAD
     ''' after NTSSetParam has found the form.
     ''' </summary>
     Public Sub GestisciEventiEntity(ByVal sender As Object, ByRef e As NTSEventArgs)
-        Dim ctlSource As Control = Nothing
 
         Try
 

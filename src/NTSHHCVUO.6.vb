@@ -127,7 +127,6 @@ Partial Public Class NTSHHCVUO
     ''' before any event arrives.
     ''' </summary>
     Public Sub GestisciEventiEntity(ByVal sender As Object, ByRef e As NTSEventArgs)
-        Dim oControl As Control = Nothing
         Try
             oParent.GestisciEventiEntity(sender, e)
         Catch ex As Exception
