@@ -197,7 +197,6 @@ Partial Public Class CLFVEBOLL : Inherits CLEVEBOLL
                             Else
                                 dttETC_PREC.Rows(0)("tm_hhresovuoto" & k.ToString) = CLN__STD.NTSCDec(dttETC_PREC.Rows(0)("tm_hhresovuoto" & k.ToString)) + CLN__STD.NTSCDec(CauzThoRow("mvv_quant"))
                             End If
-                            '1132 perde indice
                             k = MAX_VUOTI + 1
                         End If
                     Next k

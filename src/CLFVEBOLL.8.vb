@@ -185,7 +185,6 @@ Partial Public Class CLFVEBOLL
   ''' draft number is assigned only when all checks passed.
   ''' </summary>
   Public Overridable Function VerificaDatiEAD() As Boolean
-    '79344.0 
     Dim bRitorno As Boolean = True
     If bRitorno Then
       'se bRitorno = False -> NON CONTINUARE

@@ -860,7 +860,7 @@ Public Class CLHVEBOLL
         Return bRet
     End Function
 
-    'inserimento nuovo documento punti promo e1618051,0 
+    'inserimento nuovo documento punti promo
     'tabella movhhpromo, codice ditta
     Public Overridable Function PromoApri(ByVal strDitta As String, ByVal nConto As Integer, ByRef dsPromo As DataSet) As Boolean
         Dim strSQL As String = ""
@@ -881,7 +881,7 @@ Public Class CLHVEBOLL
         End Try
     End Function
 
-    'inserimento nuovo documento punti promo e1618051,0 
+    'inserimento nuovo documento punti promo
     'tabella movhhpromo, codice ditta
     Public Overridable Function PromoSalva(ByVal strDitta As String, ByVal nConto As Integer, ByRef dsPromo As DataSet) As Boolean
         Dim strSQL As String = ""

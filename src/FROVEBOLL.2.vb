@@ -216,7 +216,7 @@ Partial Public Class FROVEBOLL
 
   Private Sub cePageEAD_EseguiEADRiserva(sender As Object, ByRef e As NTSEventArgs)
     Try
-      '20513 - 14/07/2022 - usare come metodo di stampa il codice condiviso nella libirita
+      'usare come metodo di stampa il codice condiviso nella libirita
       StampaEADRiserva()
     Catch ex As Exception
       GestErr(ex, Me)
@@ -299,7 +299,7 @@ Partial Public Class FROVEBOLL
   Public Overridable Sub StampaEADRiserva()
     Try
       If Not DirectCast(oCleBoll, CLFVEBOLL).VerificaDatiEAD Then Exit Sub
-      '20513 - 14/07/2022 - usare come metodo di stampa il codice condiviso nella libirita
+      'usare come metodo di stampa il codice condiviso nella libirita
       If Me.Salva(-1, False) = False Then Exit Sub
       ' Printing always builds the EAD in "PROVA" mode, whatever kind of send was done before.
       Dim EadPbf As New AcciseAuto.cEad("PROVA", CLN__STD.NTSCStr(oCleBoll.dttET.Rows(0).Item("et_tipork")), CLN__STD.NTSCInt(oCleBoll.dttET.Rows(0).Item("et_anno")), CLN__STD.NTSCStr(oCleBoll.dttET.Rows(0).Item("et_serie")), CLN__STD.NTSCInt(oCleBoll.dttET.Rows(0).Item("et_numdoc")), oApp.DbAp.Connect, oApp.Db.Connect)

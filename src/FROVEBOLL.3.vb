@@ -158,7 +158,6 @@ Partial Public Class FROVEBOLL
             ' and restored after. This is skipped while the document number is 0.
             If e.PrevPage.Equals(tsBoll.TabPages(NumTabVuoti - 1)) Then
 
-                'Controllo incluso x conf. 31628
                 If NTSCInt(edNumDoc.Text) <> 0 Then
                     NTSFormClearDataBinding(Me)
 
