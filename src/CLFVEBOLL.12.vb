@@ -14,7 +14,7 @@ Partial Public Class CLFVEBOLL
   ''' gets its description copied into xx_codhhtd.
   ''' </summary>
   Public Overridable Sub BeforeColUpdate_TESTA_et_codhhtd(ByVal sender As Object, ByVal e As System.Data.DataColumnChangeEventArgs)
-    Dim strErr As String = ""
+    Dim strDescrizione As String = ""
     Try
       ' NTSCInt runs before anything else, so any proposed value it converts to 0 takes the
       ' no-code path and never reaches the table lookup. Writing 0 back stores the converted
@@ -27,9 +27,9 @@ Partial Public Class CLFVEBOLL
         Exit Sub
       End If
       ' The lookup is limited to strDittaCorrente, so the same code can be valid for one company
-      ' and unknown for another. After a successful check, strErr holds the text written to
+      ' and unknown for another. After a successful check, strDescrizione holds the text written to
       ' xx_codhhtd. It must not be reset between this call and that assignment.
-      If Not oCldBoll.ValCodiceDb(e.ProposedValue.ToString, strDittaCorrente, "TABHHTD", "N", strErr, Nothing, "", "", "") Then
+      If Not oCldBoll.ValCodiceDb(e.ProposedValue.ToString, strDittaCorrente, "TABHHTD", "N", strDescrizione, Nothing, "", "", "") Then
         ' While the column is still changing, the row still holds the old value. Reading it back
         ' here makes the edit a no-op instead of storing the unknown code. xx_codhhtd is left
         ' untouched, so it still matches the restored code.
@@ -41,7 +41,7 @@ Partial Public Class CLFVEBOLL
         Exit Sub
       End If
       ' Reached only for a nonzero code that passed the lookup.
-      e.Row("xx_codhhtd") = strErr
+      e.Row("xx_codhhtd") = strDescrizione
     Catch ex As Exception
       ' Exceptions go to GestErr and are not rethrown. The change still completes with whatever
       ' ProposedValue held when the error occurred.
@@ -54,7 +54,7 @@ Partial Public Class CLFVEBOLL
   ''' the zero case, which writes "regola base" as the description instead of clearing it.
   ''' </summary>
   Public Overridable Sub BeforeColUpdate_TESTA_et_codhhod(ByVal sender As Object, ByVal e As System.Data.DataColumnChangeEventArgs)
-    Dim strErr As String = ""
+    Dim strDescrizione As String = ""
     Try
       If NTSCInt(e.ProposedValue) = 0 Then
         e.ProposedValue = 0
@@ -62,9 +62,9 @@ Partial Public Class CLFVEBOLL
         e.Row("xx_codhhod") = "regola base"
         Exit Sub
       End If
-      ' As with the document code, the lookup uses the current company, and strErr supplies the
+      ' As with the document code, the lookup uses the current company, and strDescrizione supplies the
       ' description on success.
-      If Not oCldBoll.ValCodiceDb(e.ProposedValue.ToString, strDittaCorrente, "TABHHOD", "N", strErr, Nothing, "", "", "") Then
+      If Not oCldBoll.ValCodiceDb(e.ProposedValue.ToString, strDittaCorrente, "TABHHOD", "N", strDescrizione, Nothing, "", "", "") Then
         ' Restores the previous code and leaves xx_codhhod as it was, so code and description stay
         ' paired.
         e.ProposedValue = e.Row(e.Column.ColumnName)  'per recuperare il valore precedente
@@ -73,7 +73,7 @@ Partial Public Class CLFVEBOLL
         Exit Sub
       End If
       ' Reached only for a nonzero code that passed the lookup.
-      e.Row("xx_codhhod") = strErr
+      e.Row("xx_codhhod") = strDescrizione
     Catch ex As Exception
       GestErr(ex, Me, "")
     End Try

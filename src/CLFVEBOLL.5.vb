@@ -186,9 +186,9 @@ Partial Public Class CLFVEBOLL : Inherits CLEVEBOLL
                             dttETC_PREC.Rows(0)("tm_serie") = CLN__STD.NTSCStr(CauzThoRow("mvv_serie"))
                             dttETC_PREC.Rows(0)("tm_numdoc") = CLN__STD.NTSCInt(CauzThoRow("mvv_numdoc"))
                             dttETC_PREC.Rows(0)("tm_hhvuoto" & k.ToString) = CLN__STD.NTSCStr(CauzThoRow("mvv_codart"))
-                            Dim b As String = ""
-                            PDB_vCampo(strDittaCorrente, "ARTICO", "ar_descr", "ar_codart=" & CStrSQL(CLN__STD.NTSCStr(CauzThoRow("mvv_codart"))), b)
-                            dttETC_PREC.Rows(0)("tm_hhdesvuoto" & k.ToString) = b
+                            Dim strDescr As String = ""
+                            PDB_vCampo(strDittaCorrente, "ARTICO", "ar_descr", "ar_codart=" & CStrSQL(CLN__STD.NTSCStr(CauzThoRow("mvv_codart"))), strDescr)
+                            dttETC_PREC.Rows(0)("tm_hhdesvuoto" & k.ToString) = strDescr
                             dttETC_PREC.Rows(0)("tm_hhprzvuoto" & k.ToString) = CLN__STD.NTSCDec(CauzThoRow("mvv_prezzo"))
                             ' Movements of type "C" count as delivered. Every other type counts as
                             ' returned.

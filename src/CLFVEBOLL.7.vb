@@ -22,10 +22,10 @@ Partial Public Class CLFVEBOLL
 
 
     Private Sub PDB_ScorreDistintaBase(ByVal strCodart As String, ByVal dQta As Decimal, ByVal bStorna As Boolean)
-        Dim strDtaPo As String = ""
-        Dim ds As New DataTable
-        Dim f As New DataTable
-        Dim strConn As String = ""
+        Dim strHaVuoto As String = ""
+        Dim dtbFigli As New DataTable
+        Dim dtbFiglieCollegate As New DataTable
+        Dim strErrore As String = ""
         Dim iLivelli As Int32 = 0
         Dim strTipoCaricoSc As String = ""
         Dim strHhCodDbVuotiForn As String = ""
@@ -47,29 +47,29 @@ Partial Public Class CLFVEBOLL
         ' Set on every recursion level, before the child search that uses it.
         oCleComm.oCldComm.strPDBDibaVuotiForn = strHhCodDbVuotiForn
 
-        If Not oCleComm.TrattaDbDoc_TrovaFiglieLav(ds, f, gstrTipoArtConf, gbUsaFiltroCommessa, gbRiportaFasiFantasmi, gbUsaFiltroPadre, _
-                                        strDittaCorrente, strConn, strCodart, 0, 1, CLN__STD.NTSCDate(dttET.Rows(0).Item("et_datdoc")), 0, " ", 0, _
+        If Not oCleComm.TrattaDbDoc_TrovaFiglieLav(dtbFigli, dtbFiglieCollegate, gstrTipoArtConf, gbUsaFiltroCommessa, gbRiportaFasiFantasmi, gbUsaFiltroPadre, _
+                                        strDittaCorrente, strErrore, strCodart, 0, 1, CLN__STD.NTSCDate(dttET.Rows(0).Item("et_datdoc")), 0, " ", 0, _
                                          CLN__STD.NTSCDate(dttET.Rows(0).Item("et_datdoc")), dQta, dQta, 0, "", 0, iLivelli, 0D, "N", "", _
                                           "", 0, 0, 0, 0, 0, False, "", "", 0, 0, "", "", "", "", "", "", "", dtoGestStab.nCodStab) Then
             'non ci sono figlie
-            If strConn <> "" Then
-                ThrowRemoteEvent(New NTSEventArgs("", strConn))
+            If strErrore <> "" Then
+                ThrowRemoteEvent(New NTSEventArgs("", strErrore))
             End If
 
         Else
 
-            For Each rw As DataRow In ds.Rows
+            For Each rw As DataRow In dtbFigli.Rows
 
 
-                ' Reset on every row. When the lookup finds no single row, strDtaPo is left
+                ' Reset on every row. When the lookup finds no single row, strHaVuoto is left
                 ' untouched, so an earlier "S" would otherwise carry over.
-                strDtaPo = "N"
+                strHaVuoto = "N"
 
-                PDB_vCampo(strDittaCorrente, "ARTICO", "ar_hhvuoto", "ar_codart=" & CStrSQL(rw.Item("md_codfigli")), strDtaPo)
+                PDB_vCampo(strDittaCorrente, "ARTICO", "ar_hhvuoto", "ar_codart=" & CStrSQL(rw.Item("md_codfigli")), strHaVuoto)
 
                 ' Only items flagged as containers get a slot. Any other child is walked again as
                 ' a bill of materials, and recursion stops where the lookup reports no children.
-                If strDtaPo = "S" Then
+                If strHaVuoto = "S" Then
 
                     'INSERIMENTO VUOTO
                     PDB_InserVuotoCastelletto(NTSCStr(rw.Item("md_codfigli")), NTSCDec(rw.Item("md_quant")), bStorna)

@@ -80,8 +80,8 @@ Partial Public Class CLFVEBOLL
             If qta > 0 AndAlso CapacitàFustella > 0 Then
               ' The result must be a whole number of containers of this capacity. 1500 with
               ' capacity 750 gives 2, while 1600 leaves 100 and is rejected.
-              Dim newQ As Decimal = qta Mod CapacitàFustella
-              If newQ = 0 Then
+              Dim dResto As Decimal = qta Mod CapacitàFustella
+              If dResto = 0 Then
                 qta /= CapacitàFustella
               Else
                 ThrowRemoteEvent(New NTSEventArgs("", Me.oApp.Tr(Me, 128679562036871750, $"Attenzione! La quantità di vino sfuso non è corretta: il numero di bottiglie ottenuto non è intero ({qta} / {CapacitàFustella} = {qta / CapacitàFustella}) ")))

@@ -4,7 +4,7 @@ Public Class FRMHHFREQ
     Public oCleBoll As CLEVEBOLL    'oggetto entità bolla
     Public oCallParams As CLE__CLDP
     Public ds As New System.Data.DataSet()
-    Public dcPromo As New BindingSource
+    Public dcFreq As New BindingSource
     Public TipoDoc As String    'tipo documento corrente
 #End Region
 
@@ -208,11 +208,11 @@ Public Class FRMHHFREQ
         CType(oCleBoll, CLFVEBOLL).FrequentiApri(ckDestinazione.Checked, ds)
 
         ' Salva reads the table by this same name.
-        dcPromo.DataSource = ds.Tables("FREQUENTI")
+        dcFreq.DataSource = ds.Tables("FREQUENTI")
         ' Accepting after the load marks every row Unchanged. Any later row state then comes only
         ' from edits made in the grid.
         ds.AcceptChanges()
-        grFreq.DataSource = dcPromo
+        grFreq.DataSource = dcFreq
 
     End Sub
 

@@ -83,7 +83,7 @@ Partial Public Class FRMHHRICA
     End Sub
 
 
-    Public Overridable Sub FRMHHMOCO_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
+    Public Overridable Sub FRMHHRICA_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         Try
             ' Controls are configured before defaults are loaded, and the rules are set last so
             ' they see the initial values.
@@ -137,7 +137,7 @@ Partial Public Class FRMHHRICA
         edAltroVinoOttenuto.Text = ""
     End Sub
 
-    Public Overridable Sub FRMHHMOCO_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Public Overridable Sub FRMHHRICA_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         Try
 
         Catch ex As Exception

@@ -121,7 +121,7 @@ Partial Public Class FRMHHSPUM
         InitControlsBeginEndInit(Me, True)
     End Sub
 
-    Public Overridable Sub FRMHHMOCO_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Public Overridable Sub FRMHHSPUM_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
 
             InitControls()
@@ -183,7 +183,7 @@ Partial Public Class FRMHHSPUM
         LitriVascaSciroppo = Nothing
     End Sub
 
-    Public Overridable Sub FRMHHMOCO_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Public Overridable Sub FRMHHSPUM_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         Try
         Catch ex As Exception
             GestErr(ex, Me)
@@ -566,7 +566,7 @@ Partial Public Class FRMHHSPUM
     Private Sub cmdStampaSpum_Click(sender As Object, e As EventArgs) Handles cmdStampaSpum.Click
         ' The flag is restored whatever Salva does, so the form leaves it as it found it. This
         ' button does not close the form.
-        Dim bRiapriDocSuSalva_Inizio As Int32 = oCleBoll.bRiapriDocSuSalva
+        Dim bRiapriDocSuSalva_Inizio As Boolean = oCleBoll.bRiapriDocSuSalva
 
         Try
             Salva()

@@ -443,10 +443,9 @@ Partial Public Class FROVEBOLL
     Public Overridable Sub tlbDichiarazioneSpum_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles tlbDichiarazioneSpum.ItemClick
         Dim keyPar As New CLE__CLDP
         Dim cModulo As FRMHHSPUM = Nothing
-        ' The Boolean flag is held in an Integer, so True becomes -1 and converts back to True
-        ' when restored in Finally. The dialog therefore cannot leave the reopen-on-save setting
+        ' The flag is restored in Finally, so the dialog cannot leave the reopen-on-save setting
         ' changed, even when saving or printing throws.
-        Dim nPrimoGiro As Integer = CType(oCleBoll, CLEMGDOCU).bRiapriDocSuSalva
+        Dim bRiapriDocSuSalvaPrec As Boolean = CType(oCleBoll, CLEMGDOCU).bRiapriDocSuSalva
 
         Try
             cModulo = New FRMHHSPUM
@@ -477,7 +476,7 @@ Partial Public Class FROVEBOLL
                 cModulo.Dispose()
             End If
             cModulo = Nothing
-            CType(oCleBoll, CLEMGDOCU).bRiapriDocSuSalva = nPrimoGiro
+            CType(oCleBoll, CLEMGDOCU).bRiapriDocSuSalva = bRiapriDocSuSalvaPrec
 
         End Try
     End Sub

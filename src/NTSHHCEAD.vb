@@ -340,10 +340,10 @@ Partial Public Class NTSHHCEAD
 #Region "Eventi Controllo"
 
     ''' <summary>
-    ''' Handles cmdEADRiserva despite the method name. The host tells the four actions apart by the
-    ''' second argument of NTSEventArgs: "RISERVA", "PROVA", "REALE", "AGGCLIENTE".
+    ''' The host tells the four actions apart by the second argument of NTSEventArgs: "RISERVA",
+    ''' "PROVA", "REALE", "AGGCLIENTE".
     ''' </summary>
-    Private Sub cmdInvioEADRiserva_Click(sender As Object, e As EventArgs) Handles cmdEADRiserva.Click
+    Private Sub cmdEADRiserva_Click(sender As Object, e As EventArgs) Handles cmdEADRiserva.Click
         Try
             Dim e1 As New NTSEventArgs("EAD", "RISERVA")
             ' RaiseEvent runs the host handlers synchronously, so their exceptions are caught and
