@@ -150,9 +150,8 @@ Partial Public Class NTSHHCVUO
                 If nRow > 0 Then
                     ' The balance for slot N is the previous quantity plus the consigned quantity
                     ' in the same slot, always read from the first row of dttETC. For example,
-                    ' prec 10 and cons 5 give 15. ocleBoll must be a CLEMGDOCU here, because CType
-                    ' on a reference type throws if it is not.
-                    Dim qtResiPrec As Decimal = CLN__STD.NTSCDec(CType(ocleBoll, CLEMGDOCU).dttETC.Rows(0)("tm_hhprecvuoto" & nRow)) + CLN__STD.NTSCDec(CType(ocleBoll, CLEMGDOCU).dttETC.Rows(0)("tm_hhconsvuoto" & nRow))
+                    ' prec 10 and cons 5 give 15.
+                    Dim qtResiPrec As Decimal = CLN__STD.NTSCDec(ocleBoll.dttETC.Rows(0)("tm_hhprecvuoto" & nRow)) + CLN__STD.NTSCDec(ocleBoll.dttETC.Rows(0)("tm_hhconsvuoto" & nRow))
                     ' The test is strictly greater, so returning exactly the balance is accepted.
                     ' With a balance of 15, 15 passes and 16 is rejected.
                     If qtResiPrec < CLN__STD.NTSCDec(oEd.Text) Then
@@ -176,51 +175,51 @@ Partial Public Class NTSHHCVUO
     ''' entered, while the change list stores it as an integer.
     ''' </summary>
     Private Sub edTm_hhresovuoto1_ValidatedAndChanged(sender As Object, e As EventArgs) Handles edTm_hhresovuoto1.ValidatedAndChanged
-        CType(Me.ocleBoll, CLEMGDOCU).dttETC.Rows(0)("tm_hhresovuoto1") = Me.edTm_hhresovuoto1.Text
+        Me.ocleBoll.dttETC.Rows(0)("tm_hhresovuoto1") = Me.edTm_hhresovuoto1.Text
         ' The change list is keyed by the container code in tm_hhvuoto1, not by the slot number.
         ' If two slots hold the same code, they share one entry, and the last one edited wins.
-        If ocleBoll.VuotiResiMod.ContainsKey(CLN__STD.NTSCStr(CType(Me.ocleBoll, CLEMGDOCU).dttETC.Rows(0)("tm_hhvuoto1"))) Then
-            ocleBoll.VuotiResiMod(CLN__STD.NTSCStr(CType(Me.ocleBoll, CLEMGDOCU).dttETC.Rows(0)("tm_hhvuoto1"))) = CLN__STD.NTSCInt(Me.edTm_hhresovuoto1.Text)
+        If ocleBoll.VuotiResiMod.ContainsKey(CLN__STD.NTSCStr(Me.ocleBoll.dttETC.Rows(0)("tm_hhvuoto1"))) Then
+            ocleBoll.VuotiResiMod(CLN__STD.NTSCStr(Me.ocleBoll.dttETC.Rows(0)("tm_hhvuoto1"))) = CLN__STD.NTSCInt(Me.edTm_hhresovuoto1.Text)
         Else
             ' Add is reached only when the key is absent, so it cannot raise a duplicate-key
             ' error.
-            ocleBoll.VuotiResiMod.Add(CLN__STD.NTSCStr(CType(Me.ocleBoll, CLEMGDOCU).dttETC.Rows(0)("tm_hhvuoto1")), CLN__STD.NTSCInt(Me.edTm_hhresovuoto1.Text))
+            ocleBoll.VuotiResiMod.Add(CLN__STD.NTSCStr(Me.ocleBoll.dttETC.Rows(0)("tm_hhvuoto1")), CLN__STD.NTSCInt(Me.edTm_hhresovuoto1.Text))
         End If
     End Sub
 
     Private Sub edTm_hhresovuoto2_ValidatedAndChanged(sender As Object, e As EventArgs) Handles edTm_hhresovuoto2.ValidatedAndChanged
-        CType(Me.ocleBoll, CLEMGDOCU).dttETC.Rows(0)("tm_hhresovuoto2") = Me.edTm_hhresovuoto2.Text
-        If ocleBoll.VuotiResiMod.ContainsKey(CLN__STD.NTSCStr(CType(Me.ocleBoll, CLEMGDOCU).dttETC.Rows(0)("tm_hhvuoto2"))) Then
-            ocleBoll.VuotiResiMod(CLN__STD.NTSCStr(CType(Me.ocleBoll, CLEMGDOCU).dttETC.Rows(0)("tm_hhvuoto2"))) = CLN__STD.NTSCInt(Me.edTm_hhresovuoto2.Text)
+        Me.ocleBoll.dttETC.Rows(0)("tm_hhresovuoto2") = Me.edTm_hhresovuoto2.Text
+        If ocleBoll.VuotiResiMod.ContainsKey(CLN__STD.NTSCStr(Me.ocleBoll.dttETC.Rows(0)("tm_hhvuoto2"))) Then
+            ocleBoll.VuotiResiMod(CLN__STD.NTSCStr(Me.ocleBoll.dttETC.Rows(0)("tm_hhvuoto2"))) = CLN__STD.NTSCInt(Me.edTm_hhresovuoto2.Text)
         Else
-            ocleBoll.VuotiResiMod.Add(CLN__STD.NTSCStr(CType(Me.ocleBoll, CLEMGDOCU).dttETC.Rows(0)("tm_hhvuoto2")), CLN__STD.NTSCInt(Me.edTm_hhresovuoto2.Text))
+            ocleBoll.VuotiResiMod.Add(CLN__STD.NTSCStr(Me.ocleBoll.dttETC.Rows(0)("tm_hhvuoto2")), CLN__STD.NTSCInt(Me.edTm_hhresovuoto2.Text))
         End If
     End Sub
 
     Private Sub edTm_hhresovuoto3_ValidatedAndChanged(sender As Object, e As EventArgs) Handles edTm_hhresovuoto3.ValidatedAndChanged
-        CType(Me.ocleBoll, CLEMGDOCU).dttETC.Rows(0)("tm_hhresovuoto3") = Me.edTm_hhresovuoto3.Text
-        If ocleBoll.VuotiResiMod.ContainsKey(CLN__STD.NTSCStr(CType(Me.ocleBoll, CLEMGDOCU).dttETC.Rows(0)("tm_hhvuoto3"))) Then
-            ocleBoll.VuotiResiMod(CLN__STD.NTSCStr(CType(Me.ocleBoll, CLEMGDOCU).dttETC.Rows(0)("tm_hhvuoto3"))) = CLN__STD.NTSCInt(Me.edTm_hhresovuoto3.Text)
+        Me.ocleBoll.dttETC.Rows(0)("tm_hhresovuoto3") = Me.edTm_hhresovuoto3.Text
+        If ocleBoll.VuotiResiMod.ContainsKey(CLN__STD.NTSCStr(Me.ocleBoll.dttETC.Rows(0)("tm_hhvuoto3"))) Then
+            ocleBoll.VuotiResiMod(CLN__STD.NTSCStr(Me.ocleBoll.dttETC.Rows(0)("tm_hhvuoto3"))) = CLN__STD.NTSCInt(Me.edTm_hhresovuoto3.Text)
         Else
-            ocleBoll.VuotiResiMod.Add(CLN__STD.NTSCStr(CType(Me.ocleBoll, CLEMGDOCU).dttETC.Rows(0)("tm_hhvuoto3")), CLN__STD.NTSCInt(Me.edTm_hhresovuoto3.Text))
+            ocleBoll.VuotiResiMod.Add(CLN__STD.NTSCStr(Me.ocleBoll.dttETC.Rows(0)("tm_hhvuoto3")), CLN__STD.NTSCInt(Me.edTm_hhresovuoto3.Text))
         End If
     End Sub
 
     Private Sub edTm_hhresovuoto4_ValidatedAndChanged(sender As Object, e As EventArgs) Handles edTm_hhresovuoto4.ValidatedAndChanged
-        CType(Me.ocleBoll, CLEMGDOCU).dttETC.Rows(0)("tm_hhresovuoto4") = Me.edTm_hhresovuoto4.Text
-        If ocleBoll.VuotiResiMod.ContainsKey(CLN__STD.NTSCStr(CType(Me.ocleBoll, CLEMGDOCU).dttETC.Rows(0)("tm_hhvuoto4"))) Then
-            ocleBoll.VuotiResiMod(CLN__STD.NTSCStr(CType(Me.ocleBoll, CLEMGDOCU).dttETC.Rows(0)("tm_hhvuoto4"))) = CLN__STD.NTSCInt(Me.edTm_hhresovuoto4.Text)
+        Me.ocleBoll.dttETC.Rows(0)("tm_hhresovuoto4") = Me.edTm_hhresovuoto4.Text
+        If ocleBoll.VuotiResiMod.ContainsKey(CLN__STD.NTSCStr(Me.ocleBoll.dttETC.Rows(0)("tm_hhvuoto4"))) Then
+            ocleBoll.VuotiResiMod(CLN__STD.NTSCStr(Me.ocleBoll.dttETC.Rows(0)("tm_hhvuoto4"))) = CLN__STD.NTSCInt(Me.edTm_hhresovuoto4.Text)
         Else
-            ocleBoll.VuotiResiMod.Add(CLN__STD.NTSCStr(CType(Me.ocleBoll, CLEMGDOCU).dttETC.Rows(0)("tm_hhvuoto4")), CLN__STD.NTSCInt(Me.edTm_hhresovuoto4.Text))
+            ocleBoll.VuotiResiMod.Add(CLN__STD.NTSCStr(Me.ocleBoll.dttETC.Rows(0)("tm_hhvuoto4")), CLN__STD.NTSCInt(Me.edTm_hhresovuoto4.Text))
         End If
     End Sub
 
     Private Sub edTm_hhresovuoto5_ValidatedAndChanged(sender As Object, e As EventArgs) Handles edTm_hhresovuoto5.ValidatedAndChanged
-        CType(Me.ocleBoll, CLEMGDOCU).dttETC.Rows(0)("tm_hhresovuoto5") = Me.edTm_hhresovuoto5.Text
-        If ocleBoll.VuotiResiMod.ContainsKey(CLN__STD.NTSCStr(CType(Me.ocleBoll, CLEMGDOCU).dttETC.Rows(0)("tm_hhvuoto5"))) Then
-            ocleBoll.VuotiResiMod(CLN__STD.NTSCStr(CType(Me.ocleBoll, CLEMGDOCU).dttETC.Rows(0)("tm_hhvuoto5"))) = CLN__STD.NTSCInt(Me.edTm_hhresovuoto5.Text)
+        Me.ocleBoll.dttETC.Rows(0)("tm_hhresovuoto5") = Me.edTm_hhresovuoto5.Text
+        If ocleBoll.VuotiResiMod.ContainsKey(CLN__STD.NTSCStr(Me.ocleBoll.dttETC.Rows(0)("tm_hhvuoto5"))) Then
+            ocleBoll.VuotiResiMod(CLN__STD.NTSCStr(Me.ocleBoll.dttETC.Rows(0)("tm_hhvuoto5"))) = CLN__STD.NTSCInt(Me.edTm_hhresovuoto5.Text)
         Else
-            ocleBoll.VuotiResiMod.Add(CLN__STD.NTSCStr(CType(Me.ocleBoll, CLEMGDOCU).dttETC.Rows(0)("tm_hhvuoto5")), CLN__STD.NTSCInt(Me.edTm_hhresovuoto5.Text))
+            ocleBoll.VuotiResiMod.Add(CLN__STD.NTSCStr(Me.ocleBoll.dttETC.Rows(0)("tm_hhvuoto5")), CLN__STD.NTSCInt(Me.edTm_hhresovuoto5.Text))
         End If
     End Sub
 
