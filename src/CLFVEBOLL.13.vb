@@ -300,7 +300,7 @@ Partial Public Class CLFVEBOLL
         Try
             'Se i due valori sono uguali non devo eseguire nessun before e
             'non devo nemmeno eseguire l'after, per far ciò popolo la variabile
-            'strPrevCelValue
+            'strPromoPrevCelValue
             If ValoriUguali(e.ProposedValue.ToString(), e.Row(e.Column.ColumnName).ToString()) Then
                 strPromoPrevCelValue = e.Column.ColumnName.ToUpper() & ";"
                 Exit Sub
@@ -333,10 +333,10 @@ Partial Public Class CLFVEBOLL
         Dim mi As System.Reflection.MethodInfo
 
         Try
-            'Se strPrevCelValue contine il nome della colonna vuol dire
+            'Se strPromoPrevCelValue contine il nome della colonna vuol dire
             'che non esegua il before update e nemmeno l'after.
             If strPromoPrevCelValue.IndexOf(e.Column.ColumnName.ToUpper() & ";") > -1 Then
-                'Tolgo il nome della colonna da strPrevCelValue
+                'Tolgo il nome della colonna da strPromoPrevCelValue
                 strPromoPrevCelValue = strPromoPrevCelValue.Remove(strPromoPrevCelValue.IndexOf(e.Column.ColumnName.ToUpper() & ";"), e.Column.ColumnName.ToUpper().Length + 1)
                 Exit Sub
             End If

@@ -67,7 +67,7 @@ Partial Public Class CLFVEBOLL
             ' Example for one slot with 10 delivered, 4 returned at 2.50: a pickup gives -25 + 10
             ' = -15; otherwise 25 - 10 = 15. All 60 slots are summed, and empty slots add 0.
             For nIndex As Integer = 1 To MAX_VUOTI Step 1
-                'winbool determina se sto ritirando (1) o fornendo vuoti e quindi emettendo (0)
+                'bRitirodaFarein determina se sto ritirando (True) o fornendo vuoti e quindi emettendo (False)
                 If bRitirodaFarein Then
                     dEurocau = dEurocau + (NTSCDec(dttETC.Rows(0).Item("tm_hhconsvuoto" & nIndex.ToString)) * NTSCDec(dttETC.Rows(0).Item("tm_hhprzvuoto" & nIndex.ToString))) * -1
                     dEurocau = dEurocau + (NTSCDec(dttETC.Rows(0).Item("tm_hhresovuoto" & nIndex.ToString)) * NTSCDec(dttETC.Rows(0).Item("tm_hhprzvuoto" & nIndex.ToString)))
