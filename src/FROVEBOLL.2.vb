@@ -265,7 +265,7 @@ Partial Public Class FROVEBOLL
       ' The document is saved before anything is sent, and a failed save stops the send. cEad
       ' receives only the document key (type, year, series, number) and the two connections, not
       ' the rows held in the form.
-      If Me.Salva(-1, False) = False Then Exit Sub
+      If Me.Salva(True, False) = False Then Exit Sub
       ' IIf returns Object, so ToString is needed to pass the mode string "REALE" or "PROVA".
       Dim EadPbf As New AcciseAuto.cEad(IIf(InvioReale, "REALE", "PROVA").ToString, CLN__STD.NTSCStr(oCleBoll.dttET.Rows(0).Item("et_tipork")), CLN__STD.NTSCInt(oCleBoll.dttET.Rows(0).Item("et_anno")), CLN__STD.NTSCStr(oCleBoll.dttET.Rows(0).Item("et_serie")), CLN__STD.NTSCInt(oCleBoll.dttET.Rows(0).Item("et_numdoc")), oApp.DbAp.Connect, oApp.Db.Connect)
       EadPbf.CodiceDitta = Me.DittaCorrente
@@ -300,7 +300,7 @@ Partial Public Class FROVEBOLL
     Try
       If Not DirectCast(oCleBoll, CLFVEBOLL).VerificaDatiEAD Then Exit Sub
       'usare come metodo di stampa il codice condiviso nella libirita
-      If Me.Salva(-1, False) = False Then Exit Sub
+      If Me.Salva(True, False) = False Then Exit Sub
       ' Printing always builds the EAD in "PROVA" mode, whatever kind of send was done before.
       Dim EadPbf As New AcciseAuto.cEad("PROVA", CLN__STD.NTSCStr(oCleBoll.dttET.Rows(0).Item("et_tipork")), CLN__STD.NTSCInt(oCleBoll.dttET.Rows(0).Item("et_anno")), CLN__STD.NTSCStr(oCleBoll.dttET.Rows(0).Item("et_serie")), CLN__STD.NTSCInt(oCleBoll.dttET.Rows(0).Item("et_numdoc")), oApp.DbAp.Connect, oApp.Db.Connect)
       EadPbf.CodiceDitta = Me.DittaCorrente
