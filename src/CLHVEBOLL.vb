@@ -868,7 +868,7 @@ Public Class CLHVEBOLL
             'PER ora lo apre dal primo documento di vendita dove c'è la macinatura, quindi vede un documento 
             'se stessi facendo la prima nota ne vedrebbe mille probabilmente quindi apre quello lo trova lo riapre lo rimodifichi
             'lo rivaluti e lo riaggiorna
-            strSQL = "SELECT MOVHHPROMO.*, ISNULL(ax_num1, 0) AS ax_num1 FROM MOVHHPROMO LEFT JOIN anaext ON mpr_conto = ax_conto WHERE mpr_flag = 'N' AND mpr_conto = " & nConto.ToString
+            strSQL = "SELECT MOVHHPROMO.*, ISNULL(ax_num1, 0) AS ax_num1 FROM MOVHHPROMO LEFT JOIN anaext ON anaext.codditt = MOVHHPROMO.codditt AND mpr_conto = ax_conto WHERE MOVHHPROMO.codditt = " & CStrSQL(strDitta) & " AND mpr_flag = 'N' AND mpr_conto = " & nConto.ToString
 
 
             dsPromo = OpenRecordset(strSQL, , "MOVHHPROMO")
@@ -888,7 +888,7 @@ Public Class CLHVEBOLL
         Try
             ' The delete and each insert are separate Execute calls without a transaction here. A
             ' failure part-way returns False with the earlier rows already deleted.
-            strSQL = "DELETE FROM MOVHHPROMO WHERE mpr_conto = " & nConto.ToString
+            strSQL = "DELETE FROM MOVHHPROMO WHERE codditt = " & CStrSQL(strDitta) & " AND mpr_flag = 'N' AND mpr_conto = " & nConto.ToString
             Dim nret As Integer = Execute(strSQL)
             If nret = -1 Then
                 Return False

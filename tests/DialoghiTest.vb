@@ -188,8 +188,8 @@ Public Class DialoghiTest
   Public Sub PuntiPromozioneDopoIlSalvataggio()
     amb.Esegui("UPDATE anagra SET an_hhflpromo = 'S';
       INSERT INTO settings (codditt, se_programma, se_sezione, se_nome, se_valore) VALUES ('PROVA', 'BSVEBOLL', 'Opzioni', 'PDB_PromozionePunti', '-1');
-      INSERT INTO anaext (codditt, ax_conto, ax_num1) VALUES ('PROVA', 1001, 100);
-      INSERT INTO movhhpromo (codditt, mpr_conto, mpr_tipork, mpr_anno, mpr_numdoc, mpr_punti, mpr_flag) VALUES ('PROVA', 1001, 'B', 2000, 1, 40, 'N'), ('PROVA', 1001, 'B', 2000, 2, 50, 'N'), ('PROVA', 1001, 'B', 1999, 9, 70, 'S')")
+      INSERT INTO anaext (codditt, ax_conto, ax_num1) VALUES ('PROVA', 1001, 100), ('ALTRA', 1001, 500);
+      INSERT INTO movhhpromo (codditt, mpr_conto, mpr_tipork, mpr_anno, mpr_numdoc, mpr_punti, mpr_flag) VALUES ('PROVA', 1001, 'B', 2000, 1, 40, 'N'), ('PROVA', 1001, 'B', 2000, 2, 50, 'N'), ('PROVA', 1001, 'B', 1999, 9, 70, 'S'), ('ALTRA', 1001, 'B', 2000, 8, 5, 'N')")
     NuovaBolla()
     NelDialogo(Of FRMHHPROM)("tlbSalva",
       Sub(dlg)
@@ -208,7 +208,8 @@ Public Class DialoghiTest
         Assert.Equal("120", dlg.edPunti.Text)
       End Sub)
     Assert.Equal({"ATTENZIONE:" & vbCrLf & "Raggiunti i punti necessari per chiudere la promozione."}, amb.oApp.Messaggi)
-    Assert.Equal("40 50 30", amb.Valore("SELECT string_agg(mpr_punti::text, ' ' ORDER BY mpr_numdoc) FROM movhhpromo WHERE mpr_conto = 1001"))
+    ' the rows of another company, and those already closed, are kept as they are
+    Assert.Equal("PROVA40 PROVA50 PROVA30 ALTRA5 PROVA70", amb.Valore("SELECT string_agg(codditt || mpr_punti, ' ' ORDER BY mpr_numdoc) FROM movhhpromo WHERE mpr_conto = 1001"))
   End Sub
 
   <Fact>
